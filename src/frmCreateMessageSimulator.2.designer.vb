@@ -1,0 +1,55 @@
+Partial Class frmCreateMessageSimulator
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Private WithEvents btnHideFieldsFrom As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnHideFields As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents pnlOptionsPermission As System.Windows.Forms.Panel
+    Private WithEvents btnOptionsPermission As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Friend WithEvents tlpOptionsTracking As System.Windows.Forms.TableLayoutPanel
+    Private WithEvents btnOptionsTrackingUsingButtons As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Friend WithEvents tlpOptionsTrackingDetails As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents chbReadingRequest As System.Windows.Forms.CheckBox
+    Friend WithEvents chbReceiptRequest As System.Windows.Forms.CheckBox
+    Friend WithEvents tlpAdditionalOptions As System.Windows.Forms.TableLayoutPanel
+    Private WithEvents btnDirectResponsesTo As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnPostponementDelivery As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnOptionsSaveSendElement As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Friend WithEvents tlpTextFormat As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpTextFormatClipboard As System.Windows.Forms.TableLayoutPanel
+    Private WithEvents btnTextFormatClipboardPaste As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Friend WithEvents TableLayoutPanel9 As System.Windows.Forms.TableLayoutPanel
+    Private WithEvents btnTextFormatClipboardFormat As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnTextFormatClipboardCut As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnTextFormatClipboardCopy As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents tlpTextFormat_Format As System.Windows.Forms.TableLayoutPanel
+    Private WithEvents btnTextFormatRichText As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnTextFormatHTML As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnTextFormatNormalText As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents tlpTextFormatFont As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpTextFormatFontDetail1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpTextFormatFontDetail2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpTextFormatFontDetail3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpTextFormatPargraph As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpTextFormatPargraphDetail1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpTextFormatPargraphDetail2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpTextFormatPargraphDetail3 As System.Windows.Forms.TableLayoutPanel
+    Private WithEvents ddlTextFormatFontSize As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Private WithEvents ddlTextFormatFont As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Private WithEvents btnTextFormatUnderLine As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnTextFormatItalic As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnTextFormatBold As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnTextFormatStrikethrough As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnTextFormatClearFormating As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnTextFormatSubscript As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnTextFormatSuperscript As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnLtrDirection As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnUnderLine As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnTextFormatGrowFont As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnTextFormatFontColor As ComponentFactory.Krypton.Toolkit.KryptonColorButton
+    Private WithEvents btnTextFormatTextHighlightColor As ComponentFactory.Krypton.Toolkit.KryptonColorButton
+    Private WithEvents btnTextFormatShrinkFont As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnTextFormatChangeCase As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Private WithEvents btnTextFormatNumbering As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Private WithEvents btnTextFormatMultiLevelList As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Friend WithEvents tlpTextFormatStyle As System.Windows.Forms.TableLayoutPanel
+End Class

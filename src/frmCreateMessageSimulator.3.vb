@@ -1,0 +1,195 @@
+Partial Public Class frmCreateMessageSimulator
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Dim strAttachment As String
+
+
+    Private WithEvents btnCut As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnCopy As ComponentFactory.Krypton.Toolkit.KryptonButton
+
+
+    '////////////////////////////////////////////////////////////////////////////////////////////////////////
+    Private Sub tmrClipboard_Tick(sender As System.Object, e As System.EventArgs) Handles tmrClipboard.Tick
+        Try
+            ' The buttons are disabled only when all three conditions hold together; in every
+            ' other case the tick leaves them as they are.
+            If My.Computer.Clipboard.GetText() = "" And (rtbMessageBody.Focused = False) And (rtbMessageBody.SelectedText <> "") Then
+                btnPaste.Enabled = False
+                btnTextFormatClipboardPaste.Enabled = False
+                btnCopy.Enabled = False
+
+                btnTextFormatClipboardCopy.Enabled = False
+                btnCut.Enabled = False
+                btnTextFormatClipboardCut.Enabled = False
+            End If
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("73:" & ex.Message)
+        End Try
+    End Sub
+
+
+    '////////////////////////////////////////////////////////////////////////////////////////////////////////
+    Private Sub rtbMessageBody_MouseCaptureChanged(sender As Object, e As System.EventArgs) Handles rtbMessageBody.MouseCaptureChanged
+        Try
+            ' In copy-format mode, releasing the mouse after a selection first applies the stored
+            ' format to that selection, then refreshes the toolbar from the result.
+            If objEditor.CopyFormat = True Then
+                ' update objEditor
+                ReflectChangesOnDocument()
+                ReflectSelectedTextToEditor()
+            End If
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("74:" & ex.Message)
+        End Try
+    End Sub
+
+
+    '////////////////////////////////////////////////////////////////////////////////////////////////////
+    Private Sub rtbMessageBody_SelectionChanged(sender As Object, e As System.EventArgs) Handles rtbMessageBody.SelectionChanged
+        Try
+            If objEditor.CopyFormat = False Then
+                ' update all toolbar according to selected text format
+                ReflectSelectedTextToEditor()
+
+                ' Cut and Copy stay enabled only while some text is selected.
+                If rtbMessageBody.SelectionLength > 0 Then
+                    btnCut.Enabled = True
+                    btnCopy.Enabled = True
+                Else
+                    btnCut.Enabled = False
+                    btnCopy.Enabled = False
+                End If
+            Else
+                ' update applied format on selected text
+                ReflectChangesOnDocument()
+            End If
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("75:" & ex.Message)
+        End Try
+    End Sub
+
+    '////////////////////////////////////////////////////////////////////////////////////////////////////////
+    Private Sub SetSizeOfMe()
+        Try
+            Dim intlocX As Integer
+            ' Centres the form horizontally, e.g. a 1920-wide screen and a 1000-wide form give X =
+            ' 460.
+            intlocX = (My.Computer.Screen.Bounds.Width - Me.Width) / 2
+            Me.Location = New Point(intlocX, 0)
+            ' The height leaves room for frmExams plus a 30-pixel gap.
+            Me.Height = My.Computer.Screen.Bounds.Height - frmExams.Height - 30
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("76:" & ex.Message)
+        End Try
+    End Sub
+
+    '////////////////////////////////////////////////////////////////////////////////////////////////////////
+    Private Sub btnReviewSpelling_Click(sender As Object, e As EventArgs) Handles btnReviewSpelling.Click
+        ' A body of only spaces or line breaks counts as empty.
+        If String.IsNullOrEmpty(rtbMessageBody.Text) Or rtbMessageBody.Text.Trim = "" Then
+
+            MsgBox("لا يوجد محتوى للتدقيق")
+            Exit Sub
+        End If
+        SpellDicWord()
+    End Sub
+
+    '////////////////////////////////////////////////////////////////////////////////////////////////////////
+    Sub SpellDicWord()
+        ' create instance of Word reference
+        On Error Resume Next
+        ' With On Error Resume Next, a failing step does not stop the method; every later line
+        ' still runs, including the completion message.
+        Dim appWord = CreateObject("Word.Application")
+        appWord.Visible = False
+
+        Dim objWordDoc = appWord.Documents.Add()
+        Dim objWordRange = objWordDoc.Range
+
+        ' The body is copied into a hidden new document, and CheckSpelling then shows Word's own
+        ' dialog for it.
+        objWordRange.Text = rtbMessageBody.Text 'specify text to be checked
+        objWordDoc.Activate() 'activate current document
+        objWordDoc.CheckSpelling() 'check the spelling
+
+        Dim arrLineSeparators() As Char = {ControlChars.Cr, ControlChars.Lf}
+        Dim strText = rtbMessageBody.Text
+        ' Carriage returns and line feeds are trimmed from both ends of the corrected text. This
+        ' also removes any leading blank lines the body had.
+        rtbMessageBody.Text = objWordDoc.Range.Text.Trim(arrLineSeparators) 'remove unwanted new lines
+
+        ' The document only exists for the check, so it is closed without saving.
+        objWordDoc.Close(SaveChanges:=False)
+        appWord.Quit()
+        If objGlobalCandidate.CAN_Language = Language.Arabic Then
+            MessageBox.Show(".تم الإنتهاء من التدقيق", "التدقيق الإملائي", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            MessageBox.Show("The spelling check is complete.", "Spell Checker", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+    End Sub
+
+    '////////////////////////////////////////////////////////////////////////////////////////////////////////
+    'Fill Data Message
+    Public Sub FillMessage()
+        Dim dtMessage As DataTable
+        If TempMessageState = eMessageState.Update Then
+            ' Rows(0) requires intMessageID to match an existing message.
+            dtMessage = OutlookDB.GetOneMessage(mdlVariables.intMessageID)
+            ' msgAttachment holds full paths separated by ";", e.g. "C:\a\x.doc;D:\y.pdf;". The
+            ' list then shows "x.doc" and "y.pdf".
+            If Not dtMessage.Rows(0)("msgAttachment") Is DBNull.Value Then
+                strAttachment = dtMessage.Rows(0)("msgAttachment")
+                'Remove last ";"
+                If strAttachment.EndsWith(";") Then
+                    ' The trailing ";" is dropped first so Split gives no empty last entry.
+                    strAttachment = strAttachment.Remove(strAttachment.Length - 1, 1)
+                End If
+
+                Dim arrAttachment() = strAttachment.Split(";")
+                For i As Integer = 0 To arrAttachment.Length - 1
+                    Dim temp() = arrAttachment(i).Split("\")
+                    lstViewAttach.Items.Add(temp(temp.Length - 1)).ImageIndex = 0
+                Next
+                ' Restores the trailing ";" so strAttachment keeps its stored form.
+                strAttachment &= ";"
+            End If
+            ' To and Subject are filled only when msgBody is not null.
+            If Not dtMessage.Rows(0)("msgBody") Is DBNull.Value Then
+                txtTo.Text = CheckNullToStr(dtMessage.Rows(0)("msgTo"))
+                txtSubject.Text = CheckNullToStr(dtMessage.Rows(0)("msgSubject"))
+                rtbMessageBody.Text = CheckNullToStr(vbNewLine & dtMessage.Rows(0)("msgBody"))
+            End If
+        Else
+            ' An ID of 0 means there is no source message, and nothing is loaded.
+            If intMessageID <> 0 Then
+                dtMessage = OutlookDB.GetOneMessage(mdlVariables.intMessageID)
+                If Not dtMessage.Rows(0)("msgAttachment") Is DBNull.Value Then
+                    strAttachment = dtMessage.Rows(0)("msgAttachment")
+                    'Remove last ";"
+                    If strAttachment.EndsWith(";") Then
+                        strAttachment = strAttachment.Remove(strAttachment.Length - 1, 1)
+                    End If
+
+                    Dim arrAttachment() = strAttachment.Split(";")
+                    For i As Integer = 0 To arrAttachment.Length - 1
+                        Dim temp() = arrAttachment(i).Split("\")
+                        lstViewAttach.Items.Add(temp(temp.Length - 1)).ImageIndex = 0
+                    Next
+                    strAttachment &= ";"
+                End If
+                If Not dtMessage.Rows(0)("msgBody") Is DBNull.Value Then
+                    ' The English heading follows three blank lines and runs straight into the
+                    ' body. The Arabic heading has no leading blank lines and ends with a new
+                    ' line.
+                    Dim OriginalMassage As String = vbCr + vbCr + vbCr + " --Original Message --"
+                    If objGlobalCandidate.CAN_Language = Language.Arabic Then
+                        OriginalMassage = "-- الرسالة الأصلية  --" & vbNewLine
+                    End If
+
+                    rtbMessageBody.Text = OriginalMassage & dtMessage.Rows(0)("msgBody")
+                End If
+            End If
+        End If
+    End Sub
+
+End Class

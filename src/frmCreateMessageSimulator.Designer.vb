@@ -1,0 +1,54 @@
+Partial Class frmCreateMessageSimulator
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Private WithEvents imageListSmall As System.Windows.Forms.ImageList
+    Friend WithEvents TableLayoutPanel15 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents KryptonGallery1 As ComponentFactory.Krypton.Ribbon.KryptonGallery
+    Friend WithEvents KryptonGalleryRange3 As ComponentFactory.Krypton.Ribbon.KryptonGalleryRange
+    Friend WithEvents tabReview As ComponentFactory.Krypton.Navigator.KryptonPage
+    Friend WithEvents tlpMessage As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpInsert As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpReview As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents pnlMain As System.Windows.Forms.Panel
+    Friend WithEvents tlpMessageGroup As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents pnlMeesageBody As System.Windows.Forms.Panel
+    Friend WithEvents SplitContainerMessageBody As System.Windows.Forms.SplitContainer
+    Friend WithEvents pnlHeaderMessage As System.Windows.Forms.Panel
+    Friend WithEvents grpFieldsHeaderMessage As System.Windows.Forms.GroupBox
+    Friend WithEvents txtCc As System.Windows.Forms.TextBox
+    Friend WithEvents txtTo As System.Windows.Forms.TextBox
+    Friend WithEvents lblAttachments As System.Windows.Forms.Label
+    Friend WithEvents lblSubject As System.Windows.Forms.Label
+    Friend WithEvents txtSubject As System.Windows.Forms.TextBox
+    Friend WithEvents lstViewAttach As System.Windows.Forms.ListView
+    Private WithEvents btnTo As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnSendEmail As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnCc As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents tlpFileWrap As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpMainPage As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel6 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlGroupMessageDetails As System.Windows.Forms.Panel
+    Friend WithEvents rtbMessageBody As System.Windows.Forms.RichTextBox
+    Friend WithEvents grpMessageDetails As System.Windows.Forms.GroupBox
+    Friend WithEvents tlpClipBoard As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpClipBoardDeatails As System.Windows.Forms.TableLayoutPanel
+    Private WithEvents btnPaste As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Friend WithEvents tlpFontFormat As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpFontFamily As System.Windows.Forms.TableLayoutPanel
+    Private WithEvents ddlFontSize As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Private WithEvents ddlFont As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Private WithEvents btnGrowFont As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnShrinkFont As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnBullets As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnNumbering As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnClearFormating As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents tlpFontFamily2 As System.Windows.Forms.TableLayoutPanel
+    Private WithEvents btnBold As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnItalic As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnTextHighlightColor As ComponentFactory.Krypton.Toolkit.KryptonColorButton
+    Private WithEvents btnFontColor As ComponentFactory.Krypton.Toolkit.KryptonColorButton
+    Private WithEvents btnAlignRight As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnAlignCenter As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnAlignLeft As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+End Class

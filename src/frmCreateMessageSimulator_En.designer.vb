@@ -1,0 +1,54 @@
+Partial Class frmCreateMessageSimulator_En
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents chbReceiptRequest As System.Windows.Forms.CheckBox
+    Friend WithEvents tlpAdditionalOptions As System.Windows.Forms.TableLayoutPanel
+    Private WithEvents btnDirectResponsesTo As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnPostponementDelivery As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnOptionsSaveSendElement As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Friend WithEvents tlpTextFormat As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpTextFormatClipboard As System.Windows.Forms.TableLayoutPanel
+    Private WithEvents btnTextFormatClipboardPaste As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Friend WithEvents TableLayoutPanel9 As System.Windows.Forms.TableLayoutPanel
+    Private WithEvents btnTextFormatClipboardFormat As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnTextFormatClipboardCut As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnTextFormatClipboardCopy As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents tlpTextFormat_Format As System.Windows.Forms.TableLayoutPanel
+    Private WithEvents btnTextFormatRichText As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnTextFormatHTML As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnTextFormatNormalText As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnLtrDirection As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnUnderLine As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents tlpTextFormatStyle As System.Windows.Forms.TableLayoutPanel
+    Private WithEvents galTextFormatStyle As ComponentFactory.Krypton.Ribbon.KryptonGallery
+    Friend WithEvents imgListStyleBox As System.Windows.Forms.ImageList
+    Private WithEvents btnTextFormatEdit As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Friend WithEvents tlpReviewLanguage As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpReviewAudit As System.Windows.Forms.TableLayoutPanel
+    Private WithEvents btnReviewThesaurus As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnReviewNumberOfWords As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnReviewSpelling As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnReviewResearch As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnReviewLanguage As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Private WithEvents btnReviewTranslation As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Friend WithEvents tmrClipboard As System.Windows.Forms.Timer
+    Friend WithEvents imgListIcons As System.Windows.Forms.ImageList
+    Private WithEvents btnTextFormatChangeStyle As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Friend WithEvents rtbMessageBody As System.Windows.Forms.RichTextBox
+    Friend WithEvents tlbTextFormatEdit As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpTextFormatFont As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpTextFormatFontDetail1 As System.Windows.Forms.TableLayoutPanel
+    Private WithEvents btnTextFormatChangeCase As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Private WithEvents btnTextFormatClearFormating As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents ddlTextFormatFontSize As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Private WithEvents ddlTextFormatFont As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Private WithEvents btnTextFormatShrinkFont As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Private WithEvents btnTextFormatGrowFont As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents tlpTextFormatFontDetail2 As System.Windows.Forms.TableLayoutPanel
+    Private WithEvents btnTextFormatUnderLine As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnTextFormatFontColor As ComponentFactory.Krypton.Toolkit.KryptonColorButton
+    Private WithEvents btnTextFormatItalic As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnTextFormatTextHighlightColor As ComponentFactory.Krypton.Toolkit.KryptonColorButton
+    Private WithEvents btnTextFormatBold As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Private WithEvents btnTextFormatStrikethrough As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+End Class

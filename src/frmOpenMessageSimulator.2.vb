@@ -1,0 +1,90 @@
+Imports System
+Imports System.IO
+Imports System.Data.SqlClient
+Imports Microsoft.Office.Core
+Imports System.Data.SqlServerCE
+Imports Microsoft.Win32
+
+Partial Public Class frmOpenMessageSimulator
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+#Region "Form Events"
+
+
+    Private Sub btnSaveAs_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSaveAs.Click
+        ' Any failure is swallowed, so the user sees no error.
+        Try
+            Dim objSaveFileDialog As New SaveFileDialog()
+            objSaveFileDialog.Filter = "txt files (*.txt)|*.txt|All files (*.*)|*.*"
+            objSaveFileDialog.FilterIndex = 1
+            objSaveFileDialog.RestoreDirectory = True
+
+            If objSaveFileDialog.ShowDialog() = DialogResult.OK Then
+                ' The chosen path is not passed on; OutlookDB.PrintMsg handles the message for
+                ' intCurrentMessageID.
+                OutlookDB.PrintMsg(intCurrentMessageID)
+                Dim myStream As Stream
+                ' OpenFile creates or truncates the chosen file. It is closed at once so the
+                ' handle is not held.
+                myStream = objSaveFileDialog.OpenFile()
+                If (myStream IsNot Nothing) Then
+                    myStream.Close()
+                End If
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub lstViewAttachments_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+        Try
+            ' Guards Items(0) against an empty list.
+            If lstViewAttachments.Items.Count > 0 Then
+                Dim objSaveFileDialog As New SaveFileDialog()
+                objSaveFileDialog.Title = "This Dialog is to save specifc file"
+                objSaveFileDialog.Filter = "All files|*.*"
+                ' Always uses the first listed attachment, whichever item was clicked; the list is
+                ' non-empty here.
+                objSaveFileDialog.FileName = lstViewAttachments.Items(0).Text
+
+                If objSaveFileDialog.ShowDialog() = DialogResult.OK Then
+                    Dim myStream As Stream
+                    myStream = objSaveFileDialog.OpenFile()
+                    If (myStream IsNot Nothing) Then
+                        Dim objStreamWriter As IO.StreamWriter = New IO.StreamWriter(myStream)
+                        ' The file receives the chosen path as one line of text, not the
+                        ' attachment's contents.
+                        objStreamWriter.WriteLine(objSaveFileDialog.FileName)
+                        objStreamWriter.Flush()
+                        myStream.Close()
+                    End If
+
+                End If
+            End If
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub lstViewAttachments_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Try
+            If lstViewAttachments.Items.Count > 0 Then
+                Dim strFilepath As String
+                ' Every language other than Arabic opens from the English folder.
+                If GlobalDeclarations.objGlobalCandidate.CAN_Language = Language.Arabic Then
+                    strFilepath = strArabicFolderPath & "\" & lstViewAttachments.Items(0).Text
+                Else
+                    strFilepath = strEnglishFolderPath & "\" & lstViewAttachments.Items(0).Text
+                End If
+                If strFilepath.Trim.Length > 0 Then
+                    ShellExecute(strFilepath)
+                End If
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+#End Region
+
+End Class
