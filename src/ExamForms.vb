@@ -161,21 +161,21 @@ Public Class ExamForms
 
         If Not objMicrosoftWindow Is Nothing Then
             Select Case objGlobalCurrentExam
-                Case TAGICITExams.Internet, TAGICITExams.IT
+                Case EVVENIXExams.Internet, EVVENIXExams.IT
                     Exit Sub
-                Case TAGICITExams.Access
+                Case EVVENIXExams.Access
                     SetWindowPos(objMicrosoftWindow.hWndAccessApp, 0, 0, 0, intScreenWidth, intScreenHeight - (intExamTitleHeight + 30), 0)
                     strApp = "Access"
                     strAppStatus = "قواعد بيانات"
-                Case TAGICITExams.Excel
+                Case EVVENIXExams.Excel
                     objExcelApplication.ActiveWorkbook.Windows(1).WindowState = cwxlMaximized
                     strApp = "Excel"
                     strAppStatus = "أوراق العمل"
-                Case TAGICITExams.PowerPoint
+                Case EVVENIXExams.PowerPoint
                     objMicrosoftWindow.WindowState = SWMAXIMIZE
                     strApp = "PowerPoint"
                     strAppStatus = "عروض تقديمية"
-                Case TAGICITExams.Word
+                Case EVVENIXExams.Word
                     objMicrosoftWindow.WindowState = SWNORMAL
                     strApp = "Word"
                     strAppStatus = "معالج النصوص"
@@ -201,7 +201,7 @@ Public Class ExamForms
             End If
             ' Access was already sized with SetWindowPos. The other applications get 75% of the
             ' free area at the top-left, so 1920 x 990 gives 1440 x about 742.
-            If objGlobalCurrentExam <> TAGICITExams.Access Then
+            If objGlobalCurrentExam <> EVVENIXExams.Access Then
                 objMicrosoftWindow.Left = 0
                 objMicrosoftWindow.Top = 0
                 objMicrosoftWindow.Height = (intScreenHeight - (intExamTitleHeight + 30)) * 0.75
@@ -220,11 +220,11 @@ Public Class ExamForms
 
         Dim cbrBarID As Integer = 2
         Dim objCmdBar As Object
-        If objGlobalCurrentExam = TAGICITExams.Excel Then
+        If objGlobalCurrentExam = EVVENIXExams.Excel Then
             cbrBarID = 1
         End If
 
-        If objGlobalCurrentExam = TAGICITExams.Word Then
+        If objGlobalCurrentExam = EVVENIXExams.Word Then
             cbrBarID = 41
         End If
 
@@ -247,11 +247,11 @@ Public Class ExamForms
 
         Dim cbrBarID As Integer = 2
         Dim objCmdBar As Object
-        If objGlobalCurrentExam = TAGICITExams.Excel Then
+        If objGlobalCurrentExam = EVVENIXExams.Excel Then
             cbrBarID = 1
         End If
 
-        If objGlobalCurrentExam = TAGICITExams.Word Then
+        If objGlobalCurrentExam = EVVENIXExams.Word Then
             cbrBarID = 41
         End If
 

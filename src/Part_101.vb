@@ -31,7 +31,7 @@ Partial Public Class Part_101
             ' language depends on the Windows locale. 0x800706BA means the Access COM server no
             ' longer answers. Any other exception is rethrown.
             If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Or ex.Message = "The RPC server is unavailable. (استثناء من HRESULT: 0x800706BA)" Then
-                EVVENIXMessage.Show(objGlobalKeys.GetKey(MIRIBEXKeys._81, EVVENIXLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
+                EVVENIXMessage.Show(objGlobalKeys.GetKey(81, EVVENIXLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
                 ' All of this part's sub-questions, 1262 to 1272 inclusive, are reported as
                 ' failed.
                 For i = 1262 To 1272
@@ -61,7 +61,7 @@ Partial Public Class Part_101
             End If
         Catch ex As Exception
             If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Or ex.Message = "The RPC server is unavailable. (استثناء من HRESULT: 0x800706BA)" Then
-                EVVENIXMessage.Show(objGlobalKeys.GetKey(MIRIBEXKeys._81, EVVENIXLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
+                EVVENIXMessage.Show(objGlobalKeys.GetKey(81, EVVENIXLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
                 For i = 1262 To 1272
                     ReportQuestion(i)
                 Next

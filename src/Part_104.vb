@@ -48,11 +48,11 @@ Public Class Part_104
             ' wording, so this only matches those two system languages. A rejected call means the
             ' presentation program was busy; bolErr makes CheckOpen wait before trying again.
             If CStr(ex.Message) = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Or CStr(ex.Message) = "Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
-                TAGICITMessage.Show(objGlobalKeys.GetKey(82, TAGICITLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
+                EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
                 bolErr = True
                 CheckOpen()
             ElseIf CStr(ex.Message) = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Or CStr(ex.Message) = "The RPC server is unavailable. (استثناء من HRESULT: 0x800706BA)" Then
-                TAGICITMessage.Show(objGlobalKeys.GetKey(81, TAGICITLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
+                EVVENIXMessage.Show(objGlobalKeys.GetKey(81, EVVENIXLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
                 ' IDs 1297 to 1303 are every sub-question in this part: one each for questions 1,
                 ' 2, 3 and 5, and three for question 4.
                 For id As Integer = 1297 To 1303
@@ -85,11 +85,11 @@ Public Class Part_104
 
         Catch ex As Exception
             If CStr(ex.Message) = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Or CStr(ex.Message) = "Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
-                TAGICITMessage.Show(objGlobalKeys.GetKey(82, TAGICITLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
+                EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
                 bolErr = True
                 CheckOpen()
             ElseIf CStr(ex.Message) = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Or CStr(ex.Message) = "The RPC server is unavailable. (استثناء من HRESULT: 0x800706BA)" Then
-                TAGICITMessage.Show(objGlobalKeys.GetKey(81, TAGICITLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
+                EVVENIXMessage.Show(objGlobalKeys.GetKey(81, EVVENIXLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
                 For id As Integer = 1297 To 1303
                     ReportQuestion(id, False)
                 Next

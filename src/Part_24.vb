@@ -103,7 +103,7 @@ Public Class Part_24
             If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Or ex.Message = "The RPC server is unavailable. (استثناء من HRESULT: 0x800706BA)" Then
                 'error - The RPC server is unavailable this strange error occurs opening third file in part 14 
                 'report Excel File Doesn's opened
-                TAGICITMessage.Show(objGlobalKeys.GetKey(81, TAGICITLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False, "Message")
+                EVVENIXMessage.Show(objGlobalKeys.GetKey(81, EVVENIXLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False, "Message")
                 objUnhandledExceptionRegister.UnhandledExceptionWrite(ex)
 
                 Return False
@@ -111,7 +111,7 @@ Public Class Part_24
                 'error - in some very rare cases, may be one case in each 10000 times
                 'test part 20 / after deleting comment: Call was rejected by callee/ Message filter indicated that the application is busy. (Exception from HRESULT: 0x8001010A (RPC_E_SERVERCALL_RETRYLATER))/
                 'this error is handled in PartBase function CheckNewData
-                TAGICITMessage.Show(objGlobalKeys.GetKey(82, TAGICITLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False, "Message")
+                EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False, "Message")
                 ' Setting this flag makes every later CheckOpen wait five seconds first, so Excel
                 ' has time to stop being busy.
                 bolErr = True

@@ -23,7 +23,7 @@ Partial Public Class Part_27
             objGlobalCandidate.Can_Mark += (objGlobalCandidate.Can_Part_Mark) / objGlobalExam.EXAM_PARTS_NO
         Catch ex As Exception
             If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Or ex.Message = "The RPC server is unavailable. (استثناء من HRESULT: 0x800706BA)" Then
-                EVVENIXMessage.Show(objGlobalKeys.GetKey(MIRIBEXKeys._81, EVVENIXLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
+                EVVENIXMessage.Show(objGlobalKeys.GetKey(81, EVVENIXLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
                 ' 282 to 291 and 294 are this part's sub-questions. 294 is reported separately
                 ' because it falls outside that run.
                 For i = 282 To 291
@@ -51,7 +51,7 @@ Partial Public Class Part_27
             End If
         Catch ex As Exception
             If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Or ex.Message = "The RPC server is unavailable. (استثناء من HRESULT: 0x800706BA)" Then
-                EVVENIXMessage.Show(objGlobalKeys.GetKey(MIRIBEXKeys._81, EVVENIXLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
+                EVVENIXMessage.Show(objGlobalKeys.GetKey(81, EVVENIXLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
                 For i = 282 To 291
                     ReportQuestion(i)
                 Next

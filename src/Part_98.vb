@@ -58,7 +58,7 @@ Partial Public Class Part_98
             ' Only the lost-server error is handled here, matched by its English and Arabic
             ' message texts; any other exception is rethrown.
             If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Or ex.Message = "The RPC server is unavailable. (استثناء من HRESULT: 0x800706BA)" Then
-                EVVENIXMessage.Show(objGlobalKeys.GetKey(frmKeyIDS.MESSAGE_DB_NULL_CLOSE).Replace("@@@", intPartNumber),
+                EVVENIXMessage.Show(objGlobalKeys.GetKey(81).Replace("@@@", intPartNumber),
                                     MessageBoxButtons.OK, MessageBoxIcon.Exclamation,
                                     FormStartPosition.CenterScreen)
                 ' 1223 to 1233 covers every sub-question of this part, so all of them are reported
@@ -94,7 +94,7 @@ Partial Public Class Part_98
             End If
         Catch ex As Exception
             If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Or ex.Message = "The RPC server is unavailable. (استثناء من HRESULT: 0x800706BA)" Then
-                EVVENIXMessage.Show(objGlobalKeys.GetKey(frmKeyIDS.MESSAGE_DB_NULL_CLOSE).Replace("@@@", intPartNumber),
+                EVVENIXMessage.Show(objGlobalKeys.GetKey(81).Replace("@@@", intPartNumber),
                                     MessageBoxButtons.OK, MessageBoxIcon.Exclamation,
                                     FormStartPosition.CenterScreen)
                 For intQuestion As Integer = 1223 To 1233

@@ -65,7 +65,7 @@ Partial Public Class frmCreateNewContactsSimulator
                     bolEnterEmail = True
                 Else
                     ' If not, display the error message. 
-                    If MessageBox.Show(objGlobalKeys.GetKey(30, TAGICITLanguage.Nothing).Replace("###", vbCr), "Email Contacts", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) Then
+                    If MessageBox.Show(objGlobalKeys.GetKey(30, EVVENIXLanguage.Nothing).Replace("###", vbCr), "Email Contacts", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) Then
                         bolEnterEmail = True
                     End If
                 End If

@@ -54,7 +54,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
         Else
           ' Each "###" in message key 30 becomes a carriage return so the text breaks into lines.
           ' Yes keeps an address that failed IsValidEamil.
-          Select Case MessageBox.Show(objGlobalKeys.GetKey(30, TAGICITLanguage.[Nothing]).Replace("###", vbCr), "Email Contacts", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
+          Select Case MessageBox.Show(objGlobalKeys.GetKey(30, EVVENIXLanguage.[Nothing]).Replace("###", vbCr), "Email Contacts", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
             Case Windows.Forms.DialogResult.Yes
               bolValid = True
             Case Windows.Forms.DialogResult.No

@@ -1,0 +1,20 @@
+#!/bin/bash
+# Builds AlbeTia with its stand-ins and tests.
+#   bash build.sh        build only
+#   bash build.sh test   build, then run the NUnit tests under Mono (in Xvfb when there is no display)
+#   bash build.sh run    build, then start the program under Mono (in Xvfb when there is no display)
+set -e
+cd "$(dirname "$0")"
+dotnet build tests/AlbeTia.Tests/AlbeTia.Tests.vbproj -nologo -v q
+export MONO_IOMAP=all
+X=""
+[ -z "$DISPLAY" ] && X="xvfb-run -a -s -screen\ 0\ 1280x1024x24"
+case "$1" in
+  test)
+    NUNIT=$(ls -d ~/.nuget/packages/nunit.consolerunner/3.16.3/tools)
+    cd tests/AlbeTia.Tests/bin/Debug/net48
+    eval $X mono "$NUNIT/nunit3-console.exe" AlbeTia.Tests.dll --noheader ;;
+  run)
+    cd src/bin/Debug/net48
+    eval $X mono AlbeTia.exe ;;
+esac
