@@ -452,7 +452,7 @@ Public Class TextCompressor
         Dim ok As Boolean = True
 
         Try
-            Using zip As Ionic.Utils.Zip.ZipFile = New Ionic.Utils.Zip.ZipFile()
+            Using zip As Ionic.Zip.ZipFile = New Ionic.Zip.ZipFile()
                 Dim commentString As String = "AnswersFiles-QA001" & vbCrLf
                 commentString &= objGlobalCandidate.CAN_Name & vbCrLf
                 commentString &= "Part ID: " & intPrtID & vbCrLf
@@ -484,7 +484,7 @@ Public Class TextCompressor
         Dim ok As Boolean = True
 
         Try
-            Using zip As Ionic.Utils.Zip.ZipFile = New Ionic.Utils.Zip.ZipFile(strFilePath)
+            Using zip As Ionic.Zip.ZipFile = New Ionic.Zip.ZipFile(strFilePath)
                 zip.Encoding = System.Text.Encoding.UTF8
                 If strPassword <> "" Then
                     zip.Password = strPassword

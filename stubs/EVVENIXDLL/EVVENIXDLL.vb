@@ -2,7 +2,7 @@
 ' registry serves; written from the program's calls.
 Imports System.Windows.Forms
 
-Namespace EVVENIXDLL
+Namespace Global.EVVENIXDLL
 
     ' [Nothing] asks for the candidate's current language.
     Public Enum EVVENIXLanguage

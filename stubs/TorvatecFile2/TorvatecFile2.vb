@@ -1,6 +1,6 @@
 ' Stand-in for the maker's TorvatecFile2 library, which no registry serves. The program uses it to
 ' hide strings; this stand-in refuses both ways and never encodes or decodes anything.
-Namespace TorvatecFile2
+Namespace Global.TorvatecFile2
 
     Public Class TorvatecFile2
 

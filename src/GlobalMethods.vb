@@ -1,0 +1,3 @@
+Module GlobalMethods
+
+End Module

@@ -1,0 +1,3 @@
+Module mdlFunctions
+
+End Module
