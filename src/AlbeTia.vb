@@ -54,7 +54,7 @@ Public Class PartsBase
 
         ' An unknown ID still gets a row, filled with "Error", so it shows in the report.
         row("rep_sub_ques_id") = intSubQuestionID
-        row("rep_answer") = intSubQuestionID
+        row("rep_answer") = False
         row("rep_ques_report") = "Error"
         row("rep_part_id") = intPartID
         row("rep_part_number") = "Error"

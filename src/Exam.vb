@@ -12,7 +12,7 @@ Public Class Exam
   Private strExamEnglishName      As String
   Private strExamArabicName       As String
   Private intExamPassMark         As Integer
-  Private intExamTimeDuration     As Language
+  Private intExamTimeDuration     As Integer
   Private intExamPartsNo          As Integer
   Private intExamLvlID            As Integer
   ''' <summary>

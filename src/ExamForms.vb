@@ -51,7 +51,11 @@ Public Class ExamForms
     Public Shared Sub DisableCloseButton(form As Form)
 
         Dim hSysMenu As Integer 'handle to system menu
-        hSysMenu = GetSystemMenu(form.Handle.ToInt32, 0)
+        Try
+            hSysMenu = GetSystemMenu(form.Handle.ToInt32, 0)
+        Catch ex As EntryPointNotFoundException
+            Exit Sub ' user32 has no system menu here (Mono): the close button stays
+        End Try
 
         Dim cnt As Integer
         cnt = GetMenuItemCount(hSysMenu) 'get number of system menu items

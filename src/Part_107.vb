@@ -118,7 +118,7 @@ Public Class Part_107
                             ' Or does not short-circuit, so every test runs and any one that
                             ' throws skips this presentation. The first presentation that matches
                             ' is kept.
-                            If objPowerApplication.Presentations.Item(i).Slides(1).Shapes(4).TextFrame.TextRange.Text = "***" Or objPowerApplication.Presentations.Item(i).Slides(1).Shapes.Item("Rectangle 17").TextFrame.TextRange.Text.Trim.StartsWith("Contoso organization") Or objPowerApplication.Presentations.Item(i).Name = "Contoso Intellectual Proprty.pptx" Or objPowerApplication.Presentations.Item(i).Name = "intellectual property.ppsx" Then
+                            If objPowerApplication.Presentations.Item(i).Slides(1).Shapes(4).TextFrame.TextRange.Text = "***" OrElse objPowerApplication.Presentations.Item(i).Slides(1).Shapes.Item("Rectangle 17").TextFrame.TextRange.Text.Trim.StartsWith("Contoso organization") Or objPowerApplication.Presentations.Item(i).Name = "Contoso Intellectual Proprty.pptx" Or objPowerApplication.Presentations.Item(i).Name = "intellectual property.ppsx" Then
                                 IntUserDoc = i
 
                             End If

@@ -209,7 +209,7 @@ Public Class Part_110
                         Try
 
                             If objPowerApplication.Presentations.Item(IntCount).Name = "About the Exam.pptx" Or _
-                                objPowerApplication.Presentations.Item(IntCount).Name = "International Diploma in Business.pptx" Or _
+                                objPowerApplication.Presentations.Item(IntCount).Name = "International Diploma in Business.pptx" OrElse _
                                 objPowerApplication.Presentations.Item(IntCount).Slides(1).Shapes.Item("Rectangle 2").TextFrame.TextRange.Text.Trim.StartsWith("Please complete the below data to provide additional information") = True Then
                                 IntSysDoc = IntCount
                             End If

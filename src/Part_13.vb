@@ -138,7 +138,7 @@ Public Class Part_13
                         If objPowerApplication.Presentations.Item(i).Slides(1).Shapes.Count > 3 Then
                             ' VB's Or evaluates every operand. If any lookup throws, the Catch
                             ' leaves this presentation unmatched.
-                            If objPowerApplication.Presentations.Item(i).Slides(1).Shapes(4).TextFrame.TextRange.Text = "***" Or
+                            If objPowerApplication.Presentations.Item(i).Slides(1).Shapes(4).TextFrame.TextRange.Text = "***" OrElse
                                 objPowerApplication.Presentations.Item(i).Slides(1).Shapes.Item("Rectangle 17").TextFrame.TextRange.Text.Trim.StartsWith("مؤسسة النخبة للاستشارات") Or objPowerApplication.Presentations.Item(i).Name = "مؤسسة النخبة للاستشارات.pptx" Or
                             objPowerApplication.Presentations.Item(i).Name = "الملكية الفكرية.ppsx" Then
                                 IntUserDoc = i

@@ -49,7 +49,7 @@ Public Class Part_16
                 Question4()
 
                 Question5()
-            ElseIf (bolErr And CheckOpen()) Then
+            ElseIf (bolErr AndAlso CheckOpen()) Then
                 GlobalDeclarations.objGlobalCandidate.Can_Part_Mark = GlobalDeclarations.objGlobalCandidate.Can_Part_Mark + CInt(MyBase.GetSubQuestionMark(143))
 
                 Question1()
@@ -155,7 +155,7 @@ Public Class Part_16
                         ' Or evaluates every operand. If slide 1 has no shape named "Rectangle 2",
                         ' the lookup throws, and the presentation stays unmatched even when its
                         ' name fits.
-                        If (mdlVariables.objPowerApplication.Presentations().Item(intSlide).Name = "معلومات حول الامتحان.pptx" Or mdlVariables.objPowerApplication.Presentations().Item(intSlide).Name = "الدبلوم الدولي في إدارة الأعمال.pptx" Or Trim(mdlVariables.objPowerApplication.Presentations().Item(intSlide).Slides(1).Shapes.Item("Rectangle 2").TextFrame.TextRange.Text.StartsWith("الرجاء تعبئة البيانات أدناه للحصول على معلومات إضافية"))) Then
+                        If (mdlVariables.objPowerApplication.Presentations().Item(intSlide).Name = "معلومات حول الامتحان.pptx" Or mdlVariables.objPowerApplication.Presentations().Item(intSlide).Name = "الدبلوم الدولي في إدارة الأعمال.pptx" OrElse Trim(mdlVariables.objPowerApplication.Presentations().Item(intSlide).Slides(1).Shapes.Item("Rectangle 2").TextFrame.TextRange.Text.StartsWith("الرجاء تعبئة البيانات أدناه للحصول على معلومات إضافية"))) Then
                             IntSysDoc = intSlide
                         End If
                     Catch ex As Exception

@@ -458,7 +458,7 @@ Public Class TextCompressor
                 commentString &= "Part ID: " & intPrtID & vbCrLf
                 commentString &= Now
 
-                zip.Encoding = System.Text.Encoding.UTF8
+                zip.ProvisionalAlternateEncoding = System.Text.Encoding.UTF8
 
                 If strPassword <> "" Then
                     zip.Password = strPassword
@@ -485,7 +485,7 @@ Public Class TextCompressor
 
         Try
             Using zip As Ionic.Zip.ZipFile = New Ionic.Zip.ZipFile(strFilePath)
-                zip.Encoding = System.Text.Encoding.UTF8
+                zip.ProvisionalAlternateEncoding = System.Text.Encoding.UTF8
                 If strPassword <> "" Then
                     zip.Password = strPassword
                 End If

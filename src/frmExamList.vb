@@ -51,7 +51,10 @@ Public Class frmExamList
             localVariable = objGlobalKeys.GetKey(5, EVVENIXLanguage.[Nothing]).Replace("@@@@", CurrentExamInfo.ExamName.ToUpper())
             If EVVENIXMessage.Show(localVariable, MessageBoxButtons.YesNo, MessageBoxIcon.Question, FormStartPosition.CenterParent, False, "Message") = Windows.Forms.DialogResult.Yes Then
                 strGlobalCCTID = CurrentExamInfo.CCTID
-                objGlobalExam = New Exam(CurrentExamInfo.ExamID, strGlobalCCTID)
+                objGlobalExam = New Exam()
+                Dim objExam As New Exam(CurrentExamInfo.ExamID, strGlobalCCTID)
+                If objGlobalExam Is Nothing Then Exit Sub
+                objGlobalExam = objExam
                 Call GlobalSetCurrentExam()
 
                 If objGlobalCurrentExam = EVVENIXExams.IT Then
@@ -326,6 +329,12 @@ Public Class frmExamList
                 objGlobalCandidate.CAN_Language = Language.Arabic
             End If
             tblParts = objGetData.GetEVVENIXITWin8_1ExamParts(objGlobalExam.EXAM_PARTS_NO, examid, objGlobalCandidate.CAN_Language)
+
+        ElseIf Environment.OSVersion.Version.Major = 10 Or Environment.OSVersion.Platform = PlatformID.Unix Then
+            If objGlobalExam.EXAM_ID = 6 Or objGlobalExam.EXAM_ID = 14 Then
+                objGlobalCandidate.CAN_Language = Language.Arabic
+            End If
+            tblParts = objGetData.GetEVVENIXITWin10ExamParts(objGlobalExam.EXAM_PARTS_NO, examid, objGlobalCandidate.CAN_Language)
 
         Else
             EVVENIXMessage.Show(objGlobalKeys.GetKey(46, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Error, FormStartPosition.CenterParent, False, "Message")

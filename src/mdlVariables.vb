@@ -9,4 +9,23 @@ Module mdlVariables
     Public bolGetAllContact, bolSetSearchContact, bolIsHide As Boolean
     ' The calendar's shown day and the day a new appointment or meeting starts on.
     Public nextDate As Date, dateAppointment As String
+
+    ' Typing exam: minutes of the Arabic and English parts, the counts of the English part and
+    ' their ...Ar twins of the Arabic part, and the word lists compared.
+    Public intArabicPartTime, intEnglishPartTime As Integer
+    Public intCorrectWord, intWrongWord, intForgetWord, intSpeedOfTyping As Integer
+    Public intCorrectWordAr, intWrongWordAr, intForgetWordAr, intSpeedOfTypingAr As Integer
+    Public arrWrongWord, arrForgetWord, arrAllFileWords, arrFileWords, arrAllTypedFileWords, arrTypedFileWords As ArrayList
+
+    ' Office parts: the hosts (late bound, see stubs/Office), the open document, the workbooks ("Tow": the
+    ' second) and their sheets, the paragraphs and slides being graded, the graded file's path, and the exam
+    ' folders in lower case, as the parts compare them with FullName.ToLower.
+    Public objWordApplication, objWordDocument, objExcelApplication, objPowerApplication, objPresentation, objAccessApplication As Object
+    Public objWorkbookOne, objWorkbookTow, objWorkbookOneSheetOne, objWorkbookOneSheetTow, objWorkbookOneSheetThree As Object
+    Public objWorkbookTowSheetOne, objWorkbookTowSheetTow, objMainRange, objSlide As Object
+    Public arrParagraphs, arrSlide As ArrayList
+    Public strDBPath As String
+    Public strArabicFolderPath As String = "c:\الشهادة الدولية", strEnglishFolderPath As String = "c:\evvenix"
+    ' Internet and Outlook parts: their database file and the connection string's start.
+    Public strInternetFilePath As String, strProvider As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source="
 End Module
