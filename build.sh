@@ -11,9 +11,10 @@ X=""
 [ -z "$DISPLAY" ] && X="xvfb-run -a -s -screen\ 0\ 1280x1024x24"
 case "$1" in
   test)
-    NUNIT=$(ls -d ~/.nuget/packages/nunit.consolerunner/3.16.3/tools)
+    # In-process from the tests' folder, so Application.StartupPath is the folder of the program's data.
     cd tests/AlbeTia.Tests/bin/Debug/net48
-    eval $X mono "$NUNIT/nunit3-console.exe" AlbeTia.Tests.dll --noheader ;;
+    cp -rn ~/.nuget/packages/nunit.consolerunner/3.16.3/tools/* .
+    eval $X mono nunit3-console.exe AlbeTia.Tests.dll --inprocess --noheader ;;
   run)
     cd src/bin/Debug/net48
     eval $X mono AlbeTia.exe ;;

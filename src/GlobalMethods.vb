@@ -27,7 +27,8 @@ Module GlobalMethods
     ''' <summary>
     ''' Unpacks a part's files as frmTypingExam.CopyExamFiles does: the candidate's exam folder (Arabic or
     ''' English) is emptied, each file is decrypted from "EVVENIX Files" ("[Temp]" standing for the temp folder),
-    ''' a .zip is extracted to C:\, and the folder is made if no file made it.
+    ''' a .zip is extracted to C:\, and the folder is made if no file made it. The rows come back with "[Temp]"
+    ''' replaced, so the parts open the files where they are.
     ''' </summary>
     Private Function UnpackPartFiles(ByVal intPartID As Integer) As DataTable
         Dim tblFiles As DataTable = New GetSDFData().GetPartFilesByPartID(intPartID)
@@ -35,7 +36,8 @@ Module GlobalMethods
         Dim strDest As String = If(objGlobalCandidate.CAN_Language = Language.Arabic, strArabicFolderPath, strEnglishFolderPath)
         If My.Computer.FileSystem.DirectoryExists(strDest) Then My.Computer.FileSystem.DeleteDirectory(strDest, FileIO.DeleteDirectoryOption.DeleteAllContents)
         For Each rowFile As DataRow In tblFiles.Rows
-            objCompressor.DecompressFile(CStr(rowFile("tefl_filePath")).Replace("[Temp]", IO.Path.GetTempPath))
+            rowFile("tefl_filePath") = CStr(rowFile("tefl_filePath")).Replace("[Temp]", IO.Path.GetTempPath)
+            objCompressor.DecompressFile(rowFile("tefl_filePath"))
             If CStr(rowFile("tefl_filePath")).ToLower.EndsWith(".zip") Then TextCompressor.Decompress(rowFile("tefl_filePath"), "C:\", "")
         Next
         My.Computer.FileSystem.CreateDirectory(strDest)
@@ -83,5 +85,19 @@ Module GlobalMethods
         Dim strFull As String = IO.Path.GetFullPath(strPath)
         Dim strFolder As String = IO.Path.GetDirectoryName(strFull)
         Return IO.Directory.Exists(strFolder) AndAlso IO.Directory.GetFiles(strFolder).Any(Function(f) String.Equals(f, strFull, StringComparison.OrdinalIgnoreCase))
+    End Function
+    ''' <summary>
+    ''' Reads the Access database at strDBPath with strSQL. Any error, such as a table the candidate did not
+    ''' create, gives Nothing, which the Access parts check for.
+    ''' </summary>
+    Public Function AccessExecuteSQLNewOffice(ByVal strDBPath As String, ByVal strSQL As String) As DataTable
+        Try
+            Dim dtbl As New DataTable
+            Dim objAdapter As New OleDb.OleDbDataAdapter(strSQL, strProvider & strDBPath)
+            objAdapter.Fill(dtbl)
+            Return dtbl
+        Catch ex As Exception
+            Return Nothing
+        End Try
     End Function
 End Module

@@ -115,10 +115,10 @@ Public Class Part_107
 
                         ' Shapes(4) needs at least four shapes on the first slide.
                         If objPowerApplication.Presentations.Item(i).Slides(1).Shapes.Count > 3 Then
-                            ' Or does not short-circuit, so every test runs and any one that
-                            ' throws skips this presentation. The first presentation that matches
-                            ' is kept.
-                            If objPowerApplication.Presentations.Item(i).Slides(1).Shapes(4).TextFrame.TextRange.Text = "***" OrElse objPowerApplication.Presentations.Item(i).Slides(1).Shapes.Item("Rectangle 17").TextFrame.TextRange.Text.Trim.StartsWith("Contoso organization") Or objPowerApplication.Presentations.Item(i).Name = "Contoso Intellectual Proprty.pptx" Or objPowerApplication.Presentations.Item(i).Name = "intellectual property.ppsx" Then
+                            ' The names are tested first and OrElse stops at the first match, so a
+                            ' missing shape skips this presentation only when no name fits. The
+                            ' first presentation that matches is kept.
+                            If objPowerApplication.Presentations.Item(i).Name = "Contoso Intellectual Proprty.pptx" OrElse objPowerApplication.Presentations.Item(i).Name = "intellectual property.ppsx" OrElse objPowerApplication.Presentations.Item(i).Slides(1).Shapes(4).TextFrame.TextRange.Text = "***" OrElse objPowerApplication.Presentations.Item(i).Slides(1).Shapes.Item("Rectangle 17").TextFrame.TextRange.Text.Trim.StartsWith("Contoso organization") Then
                                 IntUserDoc = i
 
                             End If

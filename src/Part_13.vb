@@ -136,11 +136,12 @@ Public Class Part_13
                     Try
                         ' Shapes is 1-based, so Shapes(4) needs at least four shapes.
                         If objPowerApplication.Presentations.Item(i).Slides(1).Shapes.Count > 3 Then
-                            ' VB's Or evaluates every operand. If any lookup throws, the Catch
-                            ' leaves this presentation unmatched.
-                            If objPowerApplication.Presentations.Item(i).Slides(1).Shapes(4).TextFrame.TextRange.Text = "***" OrElse
-                                objPowerApplication.Presentations.Item(i).Slides(1).Shapes.Item("Rectangle 17").TextFrame.TextRange.Text.Trim.StartsWith("مؤسسة النخبة للاستشارات") Or objPowerApplication.Presentations.Item(i).Name = "مؤسسة النخبة للاستشارات.pptx" Or
-                            objPowerApplication.Presentations.Item(i).Name = "الملكية الفكرية.ppsx" Then
+                            ' The names are tested first and OrElse stops at the first match, so a
+                            ' missing shape matters only when no name fits; then the Catch leaves
+                            ' this presentation unmatched.
+                            If objPowerApplication.Presentations.Item(i).Name = "مؤسسة النخبة للاستشارات.pptx" OrElse
+                            objPowerApplication.Presentations.Item(i).Name = "الملكية الفكرية.ppsx" OrElse objPowerApplication.Presentations.Item(i).Slides(1).Shapes(4).TextFrame.TextRange.Text = "***" OrElse
+                                objPowerApplication.Presentations.Item(i).Slides(1).Shapes.Item("Rectangle 17").TextFrame.TextRange.Text.Trim.StartsWith("مؤسسة النخبة للاستشارات") Then
                                 IntUserDoc = i
                             End If
                         End If

@@ -152,9 +152,9 @@ Public Class Part_16
                 ''''Check sys_doc
                 If IntSysDoc = -1 Then
                     Try
-                        ' Or evaluates every operand. If slide 1 has no shape named "Rectangle 2",
-                        ' the lookup throws, and the presentation stays unmatched even when its
-                        ' name fits.
+                        ' OrElse skips the shape lookup when the name fits. Otherwise a slide 1
+                        ' with no shape named "Rectangle 2" throws, and the presentation stays
+                        ' unmatched.
                         If (mdlVariables.objPowerApplication.Presentations().Item(intSlide).Name = "معلومات حول الامتحان.pptx" Or mdlVariables.objPowerApplication.Presentations().Item(intSlide).Name = "الدبلوم الدولي في إدارة الأعمال.pptx" OrElse Trim(mdlVariables.objPowerApplication.Presentations().Item(intSlide).Slides(1).Shapes.Item("Rectangle 2").TextFrame.TextRange.Text.StartsWith("الرجاء تعبئة البيانات أدناه للحصول على معلومات إضافية"))) Then
                             IntSysDoc = intSlide
                         End If

@@ -13,7 +13,7 @@ Public Class UnhandledExceptionRegister
                 My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\Bugs Report")
             End If
 
-            Dim tblBugReport As New DataTable
+            Dim tblBugReport As New DataTable("BugReport")
             tblBugReport.Columns.Add("bug_time", GetType(Date))
             tblBugReport.Columns.Add("bug_message", GetType(String))
             tblBugReport.Columns.Add("bug_location", GetType(String))

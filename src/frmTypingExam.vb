@@ -110,6 +110,10 @@ Public Class frmTypingExam
         ' Sorting by tefl_id fixes which row is the passage (0) and which is the answer document
         ' (1).
         iRow = otblParts.Select("tefl_texp_id_ExamsParts2013 = " + intPartID.ToString, "tefl_id")
+        ' "[Temp]" is the temp folder here too, as when the files were decrypted.
+        For Each rowFile As DataRow In iRow
+            rowFile("tefl_filePath") = CStr(rowFile("tefl_filePath")).Replace("[Temp]", Path.GetTempPath)
+        Next
         If intPartNumber = 0 Then
 
             If Not My.Computer.FileSystem.FileExists(iRow(0)("tefl_filePath")) Then
@@ -869,10 +873,10 @@ Public Class frmTypingExam
 
         If intPartNumber = 0 Then
             If objGlobalCandidate.CAN_Language = Language.Arabic Then
-                strDest = "C:\الشهادة الدولية"
+                strDest = strArabicFolderPath
             End If
         Else
-            strDest = "C:\EVVENIX"
+            strDest = strEnglishFolderPath
         End If
 
         Try
@@ -922,10 +926,10 @@ Check:
         If StillInProcess() Then GoTo Check
 
         Threading.Thread.Sleep(5000)
-        Dim dirToDeleteFrom As String = "C:\EVVENIX"
-        ' Arabic candidates use the Arabic-named folder and all others use C:\EVVENIX.
-        If objGlobalCandidate.CAN_Language = Language.Arabic Then
-            dirToDeleteFrom = "C:\الشهادة الدولية"
+        Dim dirToDeleteFrom As String = strEnglishFolderPath
+        ' As when copying, part 0 uses the Arabic folder and the other part the English one.
+        If intPartNumber = 0 Then
+            dirToDeleteFrom = strArabicFolderPath
         End If
 
         Try

@@ -19,13 +19,15 @@ Module mdlVariables
 
     ' Office parts: the hosts (late bound, see stubs/Office), the open document, the workbooks ("Tow": the
     ' second) and their sheets, the paragraphs and slides being graded, the graded file's path, and the exam
-    ' folders in lower case, as the parts compare them with FullName.ToLower.
+    ' folders (settings, "[Temp]" standing for the user's temp folder as in the exam files' paths) in lower
+    ' case, as the parts compare them with FullName.ToLower.
     Public objWordApplication, objWordDocument, objExcelApplication, objPowerApplication, objPresentation, objAccessApplication As Object
     Public objWorkbookOne, objWorkbookTow, objWorkbookOneSheetOne, objWorkbookOneSheetTow, objWorkbookOneSheetThree As Object
     Public objWorkbookTowSheetOne, objWorkbookTowSheetTow, objMainRange, objSlide As Object
     Public arrParagraphs, arrSlide As ArrayList
     Public strDBPath As String
-    Public strArabicFolderPath As String = "c:\الشهادة الدولية", strEnglishFolderPath As String = "c:\evvenix"
+    Public strArabicFolderPath As String = My.Settings.ArabicFolderPath.Replace("[Temp]", IO.Path.GetTempPath).ToLower
+    Public strEnglishFolderPath As String = My.Settings.EnglishFolderPath.Replace("[Temp]", IO.Path.GetTempPath).ToLower
     ' Internet and Outlook parts: their database file and the connection string's start.
     Public strInternetFilePath As String, strProvider As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source="
 End Module

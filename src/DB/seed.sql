@@ -15,10 +15,11 @@ INSERT INTO EVVENIX_ExamsParts2013 SELECT *, 1, 1, 1 FROM (VALUES (1, 8, 1, 1), 
   (31, 1, 1, 1), (34, 1, 1, 1), (94, 1, 2, 1), (98, 1, 2, 1), (101, 1, 2, 1), (42, 11, 1, 1), (45, 11, 1, 1), (117, 11, 2, 1),
   (120, 11, 2, 1), (131, 6, 1, 1), (132, 6, 1, 2), (133, 14, 1, 1), (134, 14, 1, 2));
 
--- Files: (part, folder, name); A = the Arabic exam folder, E = the English one, T = the temp folder ([Temp]).
+-- Files: (part, folder, name); A = the Arabic exam folder, E = the English one (the ArabicFolderPath and
+-- EnglishFolderPath settings), T = the temp folder; "[Temp]" stands for the user's temp folder.
 -- For a typing part the first file is the text to copy, the second the answer document.
 INSERT INTO EVVENIX_ExamsFiles2013(tefl_texp_id_ExamsParts2013, tefl_fileName, tefl_filePath) SELECT column1, column3,
-  CASE column2 WHEN 'A' THEN 'C:\الشهادة الدولية\' WHEN 'E' THEN 'C:\EVVENIX\' ELSE '[Temp]' END || column3
+  CASE column2 WHEN 'A' THEN '[Temp]الشهادة الدولية\' WHEN 'E' THEN '[Temp]evvenix\' ELSE '[Temp]\' END || column3
 FROM (VALUES (1, 'A', 'اعتماد الشهادة الدولية.docx'), (4, 'A', 'عالم التقنية.docx'), (7, 'A', 'التعاون المشترك.docx'),
   (123, 'E', 'international certificate.docx'), (126, 'E', 'technology world.docx'), (129, 'E', 'joint cooperation.docx'),
   (10, 'A', 'شركة النخيل للخدمات.pptx'), (13, 'A', 'مؤسسة النخبة للاستشارات.pptx'), (16, 'A', 'معلومات حول الامتحان.pptx'),

@@ -38,6 +38,23 @@ Namespace My
             End Get
         End Property
 
+        ''' <summary>The Arabic and English exam folders; "[Temp]" stands for the user's temp folder.</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("[Temp]الشهادة الدولية")> _
+        Public ReadOnly Property ArabicFolderPath() As String
+            Get
+                Return CType(Me("ArabicFolderPath"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("[Temp]evvenix")> _
+        Public ReadOnly Property EnglishFolderPath() As String
+            Get
+                Return CType(Me("EnglishFolderPath"), String)
+            End Get
+        End Property
+
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("1")> _
         Public ReadOnly Property AgreementVersion() As String

@@ -1,0 +1,58 @@
+Imports System.Reflection
+
+''' <summary>
+''' Answers the program's message boxes as a candidate would and keeps their texts, and runs code in
+''' a domain where the program itself is the entry assembly (for ObjectFinder and CreateObject).
+''' </summary>
+Public Module ProgramHelper
+
+    Public MessageAnswer As DialogResult = DialogResult.OK
+    Public ReadOnly MessageTexts As New List(Of String)
+    Private WithEvents tmrMessages As Timer
+
+    ''' <summary>From now on every message box is answered with enmAnswer; the texts seen so far are cleared.</summary>
+    Public Sub AnswerMessages(ByVal enmAnswer As DialogResult)
+        MessageAnswer = enmAnswer
+        MessageTexts.Clear()
+        If tmrMessages Is Nothing Then tmrMessages = New Timer With {.Interval = 100, .Enabled = True}
+    End Sub
+
+    Private Sub tmrMessages_Tick(sender As Object, e As EventArgs) Handles tmrMessages.Tick
+        For Each frmOpen As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Dim fldText As FieldInfo = frmOpen.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            If fldText IsNot Nothing AndAlso frmOpen.Visible Then
+                MessageTexts.Add(fldText.GetValue(frmOpen))
+                frmOpen.DialogResult = MessageAnswer
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Starts the program (AlbeTia.exe) in its own domain, runs objAction there once the login is up,
+    ''' then closes the program. objAction passes its results back with AppDomain.SetData; they are
+    ''' returned by name.
+    ''' </summary>
+    Public Function RunInProgram(ByVal objAction As CrossAppDomainDelegate, ParamArray arrNames() As String) As Object()
+        Dim strBase As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim domProgram As AppDomain = AppDomain.CreateDomain("program", Nothing, New AppDomainSetup With {.ApplicationBase = strBase, .ConfigurationFile = strBase & "AlbeTia.exe.config"})
+        Dim thrProgram As New Threading.Thread(Sub() domProgram.ExecuteAssembly(strBase & "AlbeTia.exe"))
+        thrProgram.Start()
+        Try
+            Do
+                Threading.Thread.Sleep(200)
+                domProgram.DoCallBack(AddressOf CountForms)
+            Loop Until CInt(domProgram.GetData("forms")) > 0
+            domProgram.DoCallBack(objAction)
+            Return arrNames.Select(Function(n) domProgram.GetData(n)).ToArray()
+        Finally
+            domProgram.DoCallBack(AddressOf Application.Exit)
+            thrProgram.Join(10000)
+            AppDomain.Unload(domProgram)
+        End Try
+    End Function
+
+    Private Sub CountForms()
+        AppDomain.CurrentDomain.SetData("forms", Application.OpenForms.Count)
+    End Sub
+
+End Module
