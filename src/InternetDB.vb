@@ -972,10 +972,10 @@ Public Class InternetDB
 
         ''Build Favorites Folders
         Public Shared Sub LoadFoldersIntoMenu(mnuItemFavorites As ToolStripMenuItem, tblFolders As DataTable)
-            ' The upper bound is read once. With 7 items, i runs 5, 6, 7, which removes three
-            ' items from the end and leaves four. Rows are read through favHeader and favURL, so
+            ' The upper bound is read once. With 10 items, i runs 9 and 10, which removes the two
+            ' favourites after the eight fixed items. Rows are read through favHeader and favURL, so
             ' the table passed in must have those columns.
-            For i = 5 To mnuItemFavorites.DropDownItems.Count
+            For i = 9 To mnuItemFavorites.DropDownItems.Count
                 mnuItemFavorites.DropDownItems.RemoveAt(mnuItemFavorites.DropDownItems.Count - 1)
             Next
             For Each R As DataRow In tblFolders.Rows

@@ -1,6 +1,87 @@
 Partial Class InternetMain11
     Inherits System.Windows.Forms.Form
 
+    'Form overrides dispose to clean up the component list.
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents btnTurnonSSites, btnCloseView, btnSearchNow, btnStopSearch As System.Windows.Forms.Button
+    Friend WithEvents Panel1, pnlView As System.Windows.Forms.Panel
+    Friend WithEvents ToolStrip2, ToolStrip3, tsFind, tsAddressBar, msCommandBar As System.Windows.Forms.ToolStrip
+    Friend WithEvents tsbAddtoFav, tsddbOptions, tsdHome, tsdPrint,
+        tsbZoom As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents tsAddtoFavorites, AddToFavoritesBarToolStripMenuItem, AddCurrentTabsToFavoritesToolStripMenuItem,
+        ImportAndToolStripMenuItem, tsOrganizeFavorites, MatchWholeWordOnlyToolStripMenuItem,
+        MatchCaseToolStripMenuItem, MatchDiacriticToolStripMenuItem, MatchAlefHamzaToolStripMenuItem,
+        MatchKashidaToolStripMenuItem, FileToolStripMenuItem, OpenNewTapToolStripMenuItem, DupTabToolStripMenuItem,
+        NewWindowToolStripMenuItem, NewSessionToolStripMenuItem, OpenInImmersiveBrowserToolStripMenuItem, mnOpen,
+        EditToolStripMenuItem1, SaveToolStripMenuItem, mnSaveAs, CloseTabToolStripMenuItem, mnPageSetup, mnPrint,
+        PrintPreviewToolStripMenuItem, SendToolStripMenuItem, SendByToolStripMenuItem, LinkByEmailToolStripMenuItem,
+        ShortcutToDesktopToolStripMenuItem, ImportToolStripMenuItem, PropertiesToolStripMenuItem,
+        ExitToolStripMenuItem, EditToolStripMenuItem, CutToolStripMenuItem, mnCopy, mnPaste,
+        SelectAllToolStripMenuItem, FindOnThisPageToolStripMenuItem, ViewToolStripMenuItem, ToolsBarsToolStripMenuItem,
+        mnMenuBar, FavouritesBarToolStripMenuItem, mnCommandBar, mnStatusBar, mnLockToolBar, ExplorerToolStripMenuItem,
+        mnFavourites, mnHistory, mnFeeds, GoToToolStripMenuItem, mnGoBack, mnGoForward, HomeToolStripMenuItem,
+        RefreshToolStripMenuItem, StopToolStripMenuItem, Zoom95ToolStripMenuItem, ZoomInToolStripMenuItem,
+        ZoomOutToolStripMenuItem, ToolStripMenuItem2, ToolStripMenuItem3, ToolStripMenuItem4, ToolStripMenuItem5,
+        ToolStripMenuItem6, ToolStripMenuItem7, ToolStripMenuItem8, ToolStripMenuItem9, ToolStripMenuItem10,
+        ToolStripMenuItem11, CustomToolStripMenuItem, TextSizeToolStripMenuItem, LargestToolStripMenuItem,
+        LargeToolStripMenuItem, MediumToolStripMenuItem, SmallerToolStripMenuItem, SmallestToolStripMenuItem,
+        EncodingToolStripMenuItem, AutoSelectToolStripMenuItem, WesternEuropeanWindowsToolStripMenuItem,
+        UnicodeUTF8ToolStripMenuItem, ToolStripMenuItem1, CyrllicKOI8UToolStripMenuItem,
+        LefttorightDocumentToolStripMenuItem, RighttoleftDocumentToolStripMenuItem, StyleToolStripMenuItem,
+        NoStyleToolStripMenuItem, DefaultStyleToolStripMenuItem, CaretBrowsingToolStripMenuItem,
+        SourceToolStripMenuItem, SecurityReportToolStripMenuItem, InternationalPrivasyPolicyToolStripMenuItem,
+        FullScreenToolStripMenuItem, mnuItemFavorites, mnAddToFavorites, AddToFavouriteBarToolStripMenuItem,
+        AddCurrentTabsToFavouritesToolStripMenuItem, mnOrganizeFavorites, FavouritesBarToolStripMenuItem1,
+        BingToolStripMenuItem, HelpToolStripMenuItem, DeleteBrowsingHistoryToolStripMenuItem,
+        InprivateBrowsingToolStripMenuItem, TurnToolStripMenuItem, ActiveXFilteringToolStripMenuItem,
+        FixToolStripMenuItem, ReopenToolStripMenuItem, AddSiteToAppsToolStripMenuItem, ViewDownloadsToolStripMenuItem,
+        mnPopupBlocker, mnPopupBlockerSub, PopupBlockerSettingsToolStripMenuItem, SmartscreetFilterToolStripMenuItem,
+        CheckThisWebsiteToolStripMenuItem, TurnOnSmartScreenFilterToolStripMenuItem,
+        ReportUnsafeWebsiteToolStripMenuItem, ManageMediaLicensesToolStripMenuItem, ManageAddonesToolStripMenuItem,
+        CompatibilityViewSettingsToolStripMenuItem, SubscribeToThisFeedToolStripMenuItem,
+        FeedDicoveryToolStripMenuItem, WindowsUpdateToolStripMenuItem, PerformanceDashboardToolStripMenuItem,
+        F12DeveloperToolsToolStripMenuItem, OneToolStripMenuItem, SendToOneNoteToolStripMenuItem,
+        ReportWebsiteProblemsToolStripMenuItem, mnInternetOptions, mnHelp, InternetExplorerHelpToolStripMenuItem,
+        WhatsNewInToolStripMenuItem, OnlineSupportToolStripMenuItem, AboutInternetExplorerToolStripMenuItem, msdPrint,
+        PrintPreviewToolStripMenuItem1, ToolStripMenuItem21, ToolStripMenuItem22, ToolStripMenuItem23,
+        ToolStripMenuItem20, ToolStripMenuItem19, ToolStripMenuItem18, ToolStripMenuItem17, ToolStripMenuItem16,
+        ToolStripMenuItem12, ToolStripMenuItem15, ToolStripMenuItem14, ToolStripMenuItem13,
+        CustomToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator21, ToolStripSeparator22, ToolStripSeparator23, ToolStripSeparator24,
+        ToolStripSeparator1, ToolStripSeparator2, ToolStripSeparator3, ToolStripSeparator4, ToolStripSeparator8,
+        ToolStripSeparator5, ToolStripSeparator6, ToolStripSeparator9, ToolStripSeparator10, ToolStripSeparator7,
+        ToolStripSeparator11, ToolStripSeparator20, ToolStripSeparator12, ToolStripSeparator13, ToolStripSeparator14,
+        ToolStripSeparator15, ToolStripSeparator16, ToolStripSeparator17, ToolStripSeparator18, ToolStripSeparator19,
+        ToolStripSeparator27, ToolStripSeparator26, ToolStripSeparator25 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tabExplBar As System.Windows.Forms.TabControl
+    Friend WithEvents tabFavorites, tabFeeds, tabHistory As System.Windows.Forms.TabPage
+    Friend WithEvents trFavorites, trHistory As System.Windows.Forms.TreeView
+    Friend WithEvents ImglstFavorite, imglstHistory As System.Windows.Forms.ImageList
+    Friend WithEvents tblSearchHistory, TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtSearchHistory As System.Windows.Forms.TextBox
+    Friend WithEvents cmtViewBy, cmbAddress As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents tsCloseSearch, tsbtnPrevious, tsbtnNext, tsbtnBack, tsbtnForward, btnSearch, btnGo, tsbtnHome,
+        tsbtnView, tsbtnTools, ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tslFind, tslMatches, ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tstxtSearch As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents InternetStatusBar As System.Windows.Forms.StatusStrip
+    Friend WithEvents lblStatus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents conMnuBack, conMnuForward As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ContextMenuBars As System.Windows.Forms.ContextMenu
+    Friend WithEvents cmnMenuButton, cmnFavoriteMenu, cmnCommandBar, cmnStatusBar, MenuItem1, cmnLockTheToolbars,
+        cmnShowtabs, cmnCustomize, MenuItem4, MenuItem5, MenuItem6, MenuItem7,
+        MenuItem8 As System.Windows.Forms.MenuItem
+    Private components As System.ComponentModel.IContainer
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.

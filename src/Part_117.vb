@@ -75,7 +75,7 @@ Public Class Part_117
 
     Private Sub Question4()
         Try
-            GetPageSetup()
+            GetOptions()
 
             ' An exact string comparison, so the trailing slash is required.
             If objOptions.HomePage = "http://www.portal.example/" Then

@@ -96,7 +96,7 @@ Public Class Part_42
 
     Private Sub Question4()
         Try
-            GetPageSetup()
+            GetOptions()
             ' The home page must equal this string, trailing slash included.
             If objOptions.HomePage = "http://www.society.example/" Then
                 objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(516))

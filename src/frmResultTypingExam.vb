@@ -104,8 +104,9 @@ Public Class frmResultTypingExam
         Dim intErrorCount As Integer = 0
         Dim strPath As String = ""
 
-        ' This folder is not created here. It must already exist, or WriteXml fails.
+        ' The folder is made if it is missing, as WriteXml needs it.
         strPath = Application.StartupPath & "\LocalData\Demo\Local Marks\"
+        My.Computer.FileSystem.CreateDirectory(strPath)
 
         If intErrorCount = 0 Then
             Dim dsData As New DataSet("TORVATEC-Demo")

@@ -1132,7 +1132,7 @@ Check:
                 End If
             End If
         Next
-        If strTypedWords.Length > 300 Then
+        If strTypedWords.Count(Function(strWord) strWord <> "") > 300 Then
             EVVENIXMessage.Show("عذرا لقد تجاوزت الحد المسموح به لادخال النص", MessageBoxButtons.OK, MessageBoxIcon.Error _
                                      , FormStartPosition.CenterScreen, False, "Message")
             ' The cut assumes exactly one space between words: the letters of the first 300 words

@@ -30,4 +30,7 @@ Module mdlVariables
     Public strEnglishFolderPath As String = My.Settings.EnglishFolderPath.Replace("[Temp]", IO.Path.GetTempPath).ToLower
     ' Internet and Outlook parts: their database file and the connection string's start.
     Public strInternetFilePath As String, strProvider As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source="
+    ' Internet simulator: its options (InternetOptions row 1), and the favourite being added with its folder.
+    Public objOptions As New clsInternetOptions
+    Public strFavoriteName, strFavoriteURL As String, intParentFolder As Integer
 End Module
