@@ -15,4 +15,30 @@ Public Class BugReportTests
         Assert.AreEqual("second error" & vbNewLine & vbNewLine, Global.AlbeTia.My.MyProject.Forms.frmBugReport.txtDetails.Text)
     End Sub
 
+    <Test>
+    Public Sub AnExceptionNoFormHandlesIsReportedInTheBugReportForm()
+        Dim arrResults() As Object = RunInProgram(AddressOf ForceUnhandledException, "shown")
+        StringAssert.StartsWith("forced" & vbNewLine, arrResults(0))
+    End Sub
+
+    Private Shared Sub ForceUnhandledException()
+        Dim frmOpen As Form = Application.OpenForms(0)
+        frmOpen.BeginInvoke(New MethodInvoker(Sub()
+                                                  Dim tmrFault As New Timer With {.Interval = 10, .Enabled = True}
+                                                  AddHandler tmrFault.Tick, Sub()
+                                                                                tmrFault.Stop()
+                                                                                Throw New ApplicationException("forced")
+                                                                            End Sub
+                                              End Sub))
+        For intWait As Integer = 1 To 50
+            Threading.Thread.Sleep(100)
+            Dim frmReport As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Name = "frmBugReport")
+            If frmReport IsNot Nothing Then
+                AppDomain.CurrentDomain.SetData("shown", frmReport.Controls("txtDetails").Text)
+                frmReport.BeginInvoke(New MethodInvoker(AddressOf frmReport.Close))
+                Exit For
+            End If
+        Next
+    End Sub
+
 End Class
