@@ -97,6 +97,32 @@ Partial Public Class Part_101
         End Try
     End Sub
 
+    ''' <summary>
+    ''' 1264 to 1268, one a translation: translation code 1 to 5 of [In Progress Translations] has this amount (its fourth
+    ''' field), the amount the table of Question1 gives that code.
+    ''' </summary>
+    Private Sub Question2()
+        Dim arrAmounts() As Integer = {150, 200, 90, 120, 60}
+        Dim bRight(4) As Boolean
+        Try
+            Dim dtInProgress As DataTable = AccessExecuteSQLNewOffice(strDBPath, "select * from [In Progress Translations]")
+            If dtInProgress IsNot Nothing AndAlso dtInProgress.Columns.Count >= 4 Then
+                For Each Row As DataRow In dtInProgress.Rows
+                    Dim intCode As Integer = CheckNullToZero(Row(0))
+                    If intCode >= 1 And intCode <= 5 AndAlso CheckNull(Row(3)) = arrAmounts(intCode - 1) Then bRight(intCode - 1) = True
+                Next
+            End If
+        Catch ex As Exception
+        End Try
+        For i = 0 To 4
+            If bRight(i) Then
+                objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(1264 + i))
+            Else
+                ReportQuestion(1264 + i)
+            End If
+        Next
+    End Sub
+
     Private Sub Question3()
         Try
             Dim dtInProgress As DataTable = AccessExecuteSQLNewOffice(strDBPath, "select * from [Translation Work]")

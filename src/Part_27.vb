@@ -105,6 +105,31 @@ Partial Public Class Part_27
         End Try
     End Sub
 
+    ''' <summary>
+    ''' 284 to 287, one a name: the table الأكاديميات (made in Question1) holds this academy name in its first field.
+    ''' </summary>
+    Private Sub Question2()
+        Dim arrNames() As String = {"أكاديمية اللغات", "أكاديمية الإدارة", "أكاديمية التقنية", "أكاديمية المحاسبة"}
+        Dim arrFound(3) As Boolean
+        Try
+            Dim dtAcademies As DataTable = AccessExecuteSQLNewOffice(strDBPath, "select * from [الأكاديميات]")
+            If dtAcademies IsNot Nothing Then
+                For Each Row As DataRow In dtAcademies.Rows
+                    Dim intName As Integer = Array.IndexOf(arrNames, CheckNull(Row(0)))
+                    If intName >= 0 Then arrFound(intName) = True
+                Next
+            End If
+        Catch ex As Exception
+        End Try
+        For i = 0 To 3
+            If arrFound(i) Then
+                objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(284 + i))
+            Else
+                ReportQuestion(284 + i)
+            End If
+        Next
+    End Sub
+
     Private Sub Question3()
         Try
             Dim dtTrainingProgram As DataTable = AccessExecuteSQLNewOffice(strDBPath, "select * from [البرنامج التدريبي]")

@@ -107,6 +107,32 @@ Partial Public Class Part_31
         End Try
     End Function
 
+    ''' <summary>
+    ''' 332 to 335, one a field: the table الطلاب has this field with this DAO type (10 Text, 8 Date/Time, 1 Yes/No)
+    ''' and, for a text field, this size. A missing table or field fails its sub-questions.
+    ''' </summary>
+    Private Sub Question1()
+        Dim arrFields(,) As Object = {{"اسم الطالب", 10, 50}, {"تاريخ الميلاد", 8, 0}, {"الهاتف", 10, 15}, {"مسجل", 1, 0}}
+        Dim tblStudents As dao.TableDef = Nothing
+        Try
+            For Each tbl As dao.TableDef In objAccessApplication.CurrentDb.TableDefs
+                If tbl.Attributes = 0 And tbl.Name = "الطلاب" Then tblStudents = tbl
+            Next
+        Catch ex As Exception
+        End Try
+        For N As Integer = 0 To 3
+            Try
+                Dim fld = tblStudents.Fields(arrFields(N, 0))
+                If fld.Type = arrFields(N, 1) And (arrFields(N, 2) = 0 Or fld.Size = arrFields(N, 2)) Then
+                    objGlobalCandidate.Can_Part_Mark += CInt(MyBase.GetSubQuestionMark(332 + N))
+                    Continue For
+                End If
+            Catch ex As Exception
+            End Try
+            Call MyBase.ReportQuestion(332 + N, False)
+        Next
+    End Sub
+
     Private Sub Question2()
         Try
 

@@ -119,6 +119,31 @@ Public Class Part_34
         End Try
     End Sub
 
+    Private Sub Question2()
+        '2.	Correct the mistake in the translation amount order, so that the translations table is according to the translation code. 8 marks
+        ' 373 to 377, one a translation: translation code 1 to 5 of [ترجمات حالية] has this amount (its fourth field),
+        ' the amount the table of Question1 gives that code.
+        Dim arrAmounts() As Integer = {150, 200, 90, 120, 60}
+        Dim booRight(4) As Boolean
+        Try
+            Dim dtblCurrent As DataTable = AccessExecuteSQLNewOffice(strDBPath, "select * from [ترجمات حالية]")
+            If dtblCurrent IsNot Nothing AndAlso dtblCurrent.Columns.Count >= 4 Then
+                For Each dr As DataRow In dtblCurrent.Rows
+                    Dim intCode As Integer = CheckNullToZero(dr(0))
+                    If intCode >= 1 And intCode <= 5 AndAlso CheckNull(dr(3)) = arrAmounts(intCode - 1) Then booRight(intCode - 1) = True
+                Next
+            End If
+        Catch ex As Exception
+        End Try
+        For i As Integer = 0 To 4
+            If booRight(i) Then
+                objGlobalCandidate.Can_Part_Mark += CInt(Me.GetSubQuestionMark(373 + i))
+            Else
+                Me.ReportQuestion(373 + i)
+            End If
+        Next
+    End Sub
+
     Private Sub Question3()
         Try
             '3.	Delete all the undesired data (not required) using the form that has the same name (undesired data). 

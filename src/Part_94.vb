@@ -119,6 +119,31 @@ Public Class Part_94
         End Try
     End Sub
 
+    ''' <summary>
+    ''' 1175 to 1178, one a name: the table Academies (made in Question1) holds this academy name in its first field.
+    ''' </summary>
+    Private Sub Question2()
+        Dim arrNames() As String = {"Languages Academy", "Management Academy", "Technology Academy", "Accounting Academy"}
+        Dim booFound(3) As Boolean
+        Try
+            Dim dtblAcademies As DataTable = AccessExecuteSQLNewOffice(strDBPath, "select * from [Academies]")
+            If dtblAcademies IsNot Nothing Then
+                For Each dr As DataRow In dtblAcademies.Rows
+                    Dim intName As Integer = Array.IndexOf(arrNames, CheckNull(dr(0)))
+                    If intName >= 0 Then booFound(intName) = True
+                Next
+            End If
+        Catch ex As Exception
+        End Try
+        For i As Integer = 0 To 3
+            If booFound(i) Then
+                objGlobalCandidate.Can_Part_Mark += CInt(Me.GetSubQuestionMark(1175 + i))
+            Else
+                Me.ReportQuestion(1175 + i)
+            End If
+        Next
+    End Sub
+
     Private Sub Question3()
         Try
             'Copy all Data form table M entitled Training Program

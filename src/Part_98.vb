@@ -108,6 +108,32 @@ Partial Public Class Part_98
         End Try
     End Function
 
+    ''' <summary>
+    ''' 1223 to 1226, one a field: the table Students has this field with this DAO type (10 Text, 8 Date/Time, 1 Yes/No)
+    ''' and, for a text field, this size. A missing table or field fails its sub-questions.
+    ''' </summary>
+    Private Sub Question1()
+        Dim arrFields(,) As Object = {{"Student Name", 10, 50}, {"Birth Date", 8, 0}, {"Phone", 10, 15}, {"Registered", 1, 0}}
+        Dim TblStudents As dao.TableDef = Nothing
+        Try
+            For Each TblDf As dao.TableDef In objAccessApplication.CurrentDb().TableDefs
+                If TblDf.Attributes = 0 And TblDf.Name = "Students" Then TblStudents = TblDf
+            Next
+        Catch ex As Exception
+        End Try
+        For intField As Integer = 0 To 3
+            Try
+                Dim fldStudent = TblStudents.Fields(arrFields(intField, 0))
+                If fldStudent.Type = arrFields(intField, 1) And (arrFields(intField, 2) = 0 Or fldStudent.Size = arrFields(intField, 2)) Then
+                    objGlobalCandidate.Can_Part_Mark += CInt(MyBase.GetSubQuestionMark(1223 + intField))
+                    Continue For
+                End If
+            Catch ex As Exception
+            End Try
+            MyBase.ReportQuestion(1223 + intField)
+        Next
+    End Sub
+
     Private Sub Question2()
         Try
             Dim bQueAllDist As Boolean = True

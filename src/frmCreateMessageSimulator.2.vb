@@ -531,7 +531,7 @@ Partial Public Class frmCreateMessageSimulator
         End Try
     End Sub
 
-    Private Sub btnRtlDirection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRtlDirection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRtlDirection.Click
         Try
             ' Direction is expressed only through alignment: RTL sets right alignment and unchecks
             ' both LTR buttons. If the click unchecked it, both RTL buttons are checked again, so
@@ -621,7 +621,7 @@ Partial Public Class frmCreateMessageSimulator
         End Try
     End Sub
 
-    Private Sub btnCut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCut.Click
         Try
             rtbMessageBody.Cut()
             ' Paste buttons are enabled after a cut or copy, and nothing here disables them again.
@@ -640,7 +640,7 @@ Partial Public Class frmCreateMessageSimulator
         End Try
     End Sub
 
-    Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
         Try
             rtbMessageBody.Copy()
             btnPaste.Enabled = True

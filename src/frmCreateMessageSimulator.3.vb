@@ -153,10 +153,9 @@ Partial Public Class frmCreateMessageSimulator
                 ' Restores the trailing ";" so strAttachment keeps its stored form.
                 strAttachment &= ";"
             End If
-            ' To and Subject are filled only when msgBody is not null.
+            txtTo.Text = CheckNullToStr(dtMessage.Rows(0)("msgTo"))
+            txtSubject.Text = CheckNullToStr(dtMessage.Rows(0)("msgSubject"))
             If Not dtMessage.Rows(0)("msgBody") Is DBNull.Value Then
-                txtTo.Text = CheckNullToStr(dtMessage.Rows(0)("msgTo"))
-                txtSubject.Text = CheckNullToStr(dtMessage.Rows(0)("msgSubject"))
                 rtbMessageBody.Text = CheckNullToStr(vbNewLine & dtMessage.Rows(0)("msgBody"))
             End If
         Else
@@ -191,5 +190,227 @@ Partial Public Class frmCreateMessageSimulator
             End If
         End If
     End Sub
+
+#Region " Send, address book, attachments and font buttons "
+
+    ''' <summary>
+    ''' Stores the message in Sent Items (folder 6) with the attachments' paths; Cc follows To in
+    ''' msgTo. A reply or forward marks its original (intMessageID), and an edited draft is moved.
+    ''' </summary>
+    Private Sub btnSendEmail_Click(sender As Object, e As EventArgs) Handles btnSendEmail.Click
+        Try
+            Dim strTo As String = txtTo.Text.Trim
+            If txtCc.Text.Trim <> "" Then strTo = strTo.TrimEnd(";"c) & ";" & txtCc.Text.Trim
+            If TempMessageState = eMessageState.Update Then
+                OutlookDB.UpdateMessage(intMessageID, strTo, strAttachment, OutlookFolders.SentItems, rtbMessageBody.Text, txtSubject.Text, True, strmsgTextColor)
+                ' Sent, so closing no longer asks to save the draft.
+                TempMessageState = eMessageState.New
+            Else
+                OutlookDB.ForwardMsg(If(TempMessageState = eMessageState.New, -1, intMessageID), strTo, strAttachment, OutlookFolders.SentItems, rtbMessageBody.Text, txtSubject.Text, True, strmsgTextColor)
+            End If
+            For Each frm As frmOutLookMainSimulator In Application.OpenForms.OfType(Of frmOutLookMainSimulator)().ToList
+                If frm.treeViewMailFolders.SelectedNode IsNot Nothing Then frm.FillMessages(frm.treeViewMailFolders.SelectedNode.Tag, 0)
+            Next
+            Me.Close()
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("77:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The address book (FrmTo) returns the chosen addresses in strMessageTo, which are added to To
+    ''' or Cc.
+    ''' </summary>
+    Private Sub btnTo_Click(sender As Object, e As EventArgs) Handles btnTo.Click, btnCc.Click
+        Try
+            strMessageTo = Nothing
+            FrmTo.ShowDialog()
+            If Not strMessageTo = Nothing Then
+                If sender Is btnCc Then txtCc.Text &= strMessageTo & ";" Else txtTo.Text &= strMessageTo & ";"
+            End If
+            FrmTo.Dispose()
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("78:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnAttachFile_Click(sender As Object, e As EventArgs) Handles btnAttachFile.Click
+        Try
+            Using dlgOpen As New OpenFileDialog With {.Multiselect = True, .InitialDirectory = strArabicFolderPath}
+                If dlgOpen.ShowDialog(Me) = DialogResult.OK Then
+                    For Each strFile As String In dlgOpen.FileNames
+                        AddAttachment(strFile)
+                    Next
+                End If
+            End Using
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("79:" & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>Adds the file's full path to strAttachment and its name to the list, as FillMessage does.</summary>
+    Friend Sub AddAttachment(ByVal strFile As String)
+        strAttachment &= strFile & ";"
+        lstViewAttach.Items.Add(strFile.Split("\"c, "/"c).Last).ImageIndex = 0
+    End Sub
+
+    ''' <summary>Delete removes the selected attachments; the list and strAttachment keep the same order.</summary>
+    Private Sub lstViewAttach_KeyDown(sender As Object, e As KeyEventArgs) Handles lstViewAttach.KeyDown
+        Try
+            If e.KeyCode <> Keys.Delete Then Exit Sub
+            Dim lstPaths As New List(Of String)(("" & strAttachment).Split(New Char() {";"c}, StringSplitOptions.RemoveEmptyEntries))
+            For Each objItem As ListViewItem In lstViewAttach.SelectedItems.Cast(Of ListViewItem).Reverse.ToList
+                If objItem.Index < lstPaths.Count Then lstPaths.RemoveAt(objItem.Index)
+                objItem.Remove()
+            Next
+            strAttachment = String.Concat(lstPaths.Select(Function(strPath) strPath & ";"))
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("80:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnFontColor_Click(sender As Object, e As EventArgs) Handles btnFontColor.Click, btnTextFormatFontColor.Click, btnFontColor.SelectedColorChanged, btnTextFormatFontColor.SelectedColorChanged
+        Try
+            objEditor.FontColor = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonColorButton).SelectedColor
+            objEditor.isFontColor = True
+            ReflectChangesOnDocument()
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("81:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnTextHighlightColor_SelectedColorChanged(sender As Object, e As EventArgs) Handles btnTextHighlightColor.SelectedColorChanged, btnTextFormatTextHighlightColor.SelectedColorChanged
+        Try
+            objEditor.HighlightColor = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonColorButton).SelectedColor
+            objEditor.isHighlightColor = True
+            ReflectChangesOnDocument()
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("82:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnGrowFont_Click(sender As Object, e As EventArgs) Handles btnGrowFont.Click, btnTextFormatGrowFont.Click
+        Try
+            objEditor.ComplexFontSize += 1
+            ReflectChangesOnDocument()
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("83:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnShrinkFont_Click(sender As Object, e As EventArgs) Handles btnShrinkFont.Click, btnTextFormatShrinkFont.Click
+        Try
+            If objEditor.ComplexFontSize > 1 Then objEditor.ComplexFontSize -= 1
+            ReflectChangesOnDocument()
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("84:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnClearFormating_Click(sender As Object, e As EventArgs) Handles btnClearFormating.Click
+        Try
+            If rtbMessageBody.SelectionFont IsNot Nothing Then
+                objEditor.DefualtValues()
+                ReflectChangesOnDocument()
+            End If
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("85:" & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Numbers the selected lines "1. ", "2. "... (as ReflectSelectedTextToEditor detects them), or
+    ''' removes the numbers when the button is unchecked. Bullets are turned off.
+    ''' </summary>
+    Private Sub btnNumbering_Click(sender As Object, e As EventArgs) Handles btnNumbering.Click
+        Try
+            Dim bolNumber As Boolean = btnNumbering.Checked, intPos As Integer = 0, intNumber As Integer = 1
+            Dim intStart As Integer = rtbMessageBody.SelectionStart, intEnd As Integer = intStart + rtbMessageBody.SelectionLength
+            rtbMessageBody.SelectionBullet = False
+            btnBullets.Checked = False
+            For Each strLine As String In rtbMessageBody.Lines
+                If intPos + strLine.Length >= intStart AndAlso intPos <= intEnd Then
+                    Dim objMatch As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(strLine, "^[1-9][0-9]?\. ")
+                    rtbMessageBody.Select(intPos, objMatch.Length)
+                    rtbMessageBody.SelectedText = If(bolNumber, intNumber & ". ", "")
+                    ' The text after the line moves by the change in the number's length.
+                    Dim intShift As Integer = rtbMessageBody.SelectionStart - intPos - objMatch.Length
+                    intPos += intShift
+                    intEnd += intShift
+                    intNumber += 1
+                End If
+                intPos += strLine.Length + 1
+            Next
+            btnNumbering.Checked = bolNumber
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("86:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnTextFormatNumbering_Click(sender As Object, e As EventArgs) Handles btnTextFormatNumbering.Click
+        btnNumbering.Checked = Not btnNumbering.Checked
+        btnNumbering_Click(sender, e)
+    End Sub
+
+    Private Sub btnTextFormatParagraphMark_Click(sender As Object, e As EventArgs) Handles btnTextFormatParagraphMark.Click
+        If btnTextFormatParagraphMark.Checked Then AddPargtaphmark() Else RemovePargtaphmark()
+    End Sub
+
+    Private Sub ddlFont_Leave(sender As Object, e As EventArgs) Handles ddlFont.Leave, ddlTextFormatFont.Leave
+        Try
+            Dim strFont As String = CType(sender, ComboBox).Text
+            If FontFamily.Families.Any(Function(objFamily) objFamily.Name.ToLower = strFont.ToLower) OrElse MessageBox.Show("The font '" & strFont & "' is not available on your system. Do You want to use it any way?", "Microsoft", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes Then
+                objEditor.ComplexFontName = strFont
+            End If
+            objEditor.isComplexFontName = True
+            ReflectChangesOnDocument()
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("87:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ddlFont_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ddlFont.SelectedIndexChanged, ddlTextFormatFont.SelectedIndexChanged
+        Try
+            objEditor.ComplexFontName = CType(sender, ComboBox).Text
+            objEditor.isComplexFontName = True
+            ReflectChangesOnDocument()
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("88:" & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>Sizes above 0 and below 1639 are taken; other text is refused with a message.</summary>
+    Private Sub ddlFontSize_Leave(sender As Object, e As EventArgs) Handles ddlFontSize.Leave, ddlTextFormatFontSize.Leave
+        Try
+            Dim dblSize As Double
+            If Not Double.TryParse(CType(sender, ComboBox).Text, dblSize) Then
+                MessageBox.Show("This is not a valid number", "Microsoft", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            ElseIf dblSize > 0 And dblSize < 1639 Then
+                objEditor.ComplexFontSize = CInt(dblSize)
+            Else
+                MessageBox.Show("The number must be between 1 and 1638", "Microsoft", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            End If
+            objEditor.isComplexFontSize = True
+            ReflectChangesOnDocument()
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("89:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ddlFontSize_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ddlFontSize.SelectedIndexChanged, ddlTextFormatFontSize.SelectedIndexChanged
+        Try
+            objEditor.ComplexFontSize = CInt(CType(sender, ComboBox).Text)
+            objEditor.isComplexFontSize = True
+            ReflectChangesOnDocument()
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("90:" & ex.Message)
+        End Try
+    End Sub
+
+#End Region
 
 End Class

@@ -120,7 +120,7 @@ Partial Public Class frmCreateMessageSimulator
     End Sub
 
 #Region "Tab File"
-    Private Sub tabCtrlMainMenu_Selected(ByVal sender As Object, ByVal e As ComponentFactory.Krypton.Navigator.KryptonPageEventArgs)
+    Private Sub tabCtrlMainMenu_Selected(ByVal sender As Object, ByVal e As ComponentFactory.Krypton.Navigator.KryptonPageEventArgs) Handles tabCtrlMainMenu.Selected
 
         Try
             With CType(sender, ComponentFactory.Krypton.Docking.KryptonDockableNavigator)

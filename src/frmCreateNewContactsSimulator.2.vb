@@ -18,14 +18,14 @@ Partial Public Class frmCreateNewContactsSimulator
     ''' <summary>
     ''' The chosen menu entry's text becomes the caption of btnEmailAddress.
     ''' </summary>
-    Private Sub ToolStripcmsEmailAddress1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripcmsEmailAddress1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripcmsEmailAddress1.Click
         Try
             btnEmailAddress.Text = ToolStripcmsEmailAddress1.Text
         Catch ex As Exception
             objEx.DoMyExceptionEvent("33:" & ex.Message)
         End Try
     End Sub
-    Private Sub ToolStripcmsEmailAddress2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripcmsEmailAddress2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripcmsEmailAddress2.Click
         Try
             btnEmailAddress.Text = ToolStripcmsEmailAddress2.Text
 
@@ -33,7 +33,7 @@ Partial Public Class frmCreateNewContactsSimulator
             objEx.DoMyExceptionEvent("34:" & ex.Message)
         End Try
     End Sub
-    Private Sub ToolStripcmsEmailAddress3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripcmsEmailAddress3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripcmsEmailAddress3.Click
         Try
             btnEmailAddress.Text = ToolStripcmsEmailAddress3.Text
         Catch ex As Exception
@@ -45,7 +45,7 @@ Partial Public Class frmCreateNewContactsSimulator
     ''' An address is added each time the field loses focus, so leaving the field again calls
     ''' AddEmailAddress again.
     ''' </summary>
-    Private Sub txtEmailAddress_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtEmailAddress_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEmailAddress.LostFocus
         Try
             AddEmailAddress()
         Catch ex As Exception
@@ -65,7 +65,7 @@ Partial Public Class frmCreateNewContactsSimulator
                     bolEnterEmail = True
                 Else
                     ' If not, display the error message. 
-                    If MessageBox.Show(objGlobalKeys.GetKey(30, EVVENIXLanguage.Nothing).Replace("###", vbCr), "Email Contacts", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) Then
+                    If MessageBox.Show(objGlobalKeys.GetKey(30, EVVENIXLanguage.Nothing).Replace("###", vbCr), "Email Contacts", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.Yes Then
                         bolEnterEmail = True
                     End If
                 End If
@@ -119,7 +119,7 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub btnAddressBook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAddressBook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddressBook.Click
         Try
             frmAddressBook.Show()
         Catch ex As Exception
@@ -131,7 +131,7 @@ Partial Public Class frmCreateNewContactsSimulator
     ''' <summary>
     ''' Only one field group is visible at a time, and the visible one is docked to fill the area.
     ''' </summary>
-    Private Sub btnGeneral_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnGeneral_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGeneral.Click
         Try
             grpFieldsHeaderMessage.Visible = True
             grpFieldsHeaderMessageDetail.Visible = False
@@ -145,7 +145,7 @@ Partial Public Class frmCreateNewContactsSimulator
     ''' This is the counterpart of btnGeneral_Click. It shows the detail group and hides the general
     ''' one.
     ''' </summary>
-    Private Sub btnDetail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDetail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDetail.Click
         Try
             grpFieldsHeaderMessage.Visible = False
             grpFieldsHeaderMessageDetail.Visible = True
@@ -155,7 +155,7 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub btnBold_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnBold_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBold.Click
         Try
             ' The checked state of the button becomes the editor setting, and the document is then
             ' refreshed from the editor.
@@ -166,7 +166,7 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub btnUnderLine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnUnderLine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUnderLine.Click
         Try
             objEditor.ComplexUnderLine = btnUnderLine.Checked
             ReflectChangesOnDocument()
@@ -175,7 +175,7 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub btnItalic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnItalic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnItalic.Click
         Try
             objEditor.ComplexItalic = btnItalic.Checked
             ReflectChangesOnDocument()
@@ -184,7 +184,7 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub btnTextFormatAlignRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnTextFormatAlignRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTextFormatAlignRight.Click
         Try
             rtbNotes.SelectionAlignment = HorizontalAlignment.Right
 
@@ -201,7 +201,7 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub btnTextFormatAlignCenter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnTextFormatAlignCenter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTextFormatAlignCenter.Click
         Try
             rtbNotes.SelectionAlignment = HorizontalAlignment.Center
             If btnTextFormatAlignCenter.Checked Then
@@ -217,7 +217,7 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub btnTextFormatAlignLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnTextFormatAlignLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTextFormatAlignLeft.Click
         Try
             ' Left is the fallback alignment, so this handler has no revert branch.
             rtbNotes.SelectionAlignment = HorizontalAlignment.Left
@@ -229,7 +229,7 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub btnDecreaseIndent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDecreaseIndent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDecreaseIndent.Click
         Try
             objEditor.DecreaseIndent()
             ' The editor holds the indent value, and the selection is updated from it after each
@@ -241,7 +241,7 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub btnIncreaseIndent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnIncreaseIndent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncreaseIndent.Click
         Try
             objEditor.IncreaseIndent()
             ' The editor holds the indent value, and the selection is updated from it after each
@@ -252,7 +252,7 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub btnRtlDirection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRtlDirection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRtlDirection.Click
         Try
             ' The RTL and LTR buttons act as a pair. Clicking the checked one checks it again, so
             ' one of them always stays checked. Direction is expressed only through alignment.
@@ -267,7 +267,7 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub btnLtrDirection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLtrDirection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLtrDirection.Click
         Try
             ' This is the mirror of btnRtlDirection_Click. LTR maps to left alignment and unchecks
             ' RTL.
@@ -282,12 +282,12 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub btnTextFormatBullets_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnTextFormatBullets_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTextFormatBullets.Click
 
     End Sub
 
 
-    Private Sub btnTextHighlightColor_SelectedColorChanged(ByVal sender As System.Object, ByVal e As ComponentFactory.Krypton.Toolkit.ColorEventArgs)
+    Private Sub btnTextHighlightColor_SelectedColorChanged(ByVal sender As System.Object, ByVal e As ComponentFactory.Krypton.Toolkit.ColorEventArgs) Handles btnTextHighlightColor.SelectedColorChanged
         Try
             objEditor.HighlightColor = btnTextHighlightColor.SelectedColor
             ' The flag marks the highlight colour as one to apply in ReflectChangesOnDocument.
@@ -298,7 +298,7 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub btnFontColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnFontColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFontColor.Click
         Try
             objEditor.FontColor = btnFontColor.SelectedColor
             ' The flag marks the font colour as one to apply in ReflectChangesOnDocument.
@@ -309,12 +309,12 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub btnFontColor_SelectedColorChanged(ByVal sender As System.Object, ByVal e As ComponentFactory.Krypton.Toolkit.ColorEventArgs)
+    Private Sub btnFontColor_SelectedColorChanged(ByVal sender As System.Object, ByVal e As ComponentFactory.Krypton.Toolkit.ColorEventArgs) Handles btnFontColor.SelectedColorChanged
         ' Picking a colour applies it at once, in the same way as clicking the button.
         btnFontColor_Click(sender, e)
     End Sub
 
-    Private Sub ddlFont_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ddlFont_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ddlFont.Leave
         Try
             Dim FontFlag As Boolean = False
             Dim font As FontFamily
@@ -344,7 +344,7 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub ddlFont_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ddlFont_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ddlFont.SelectedIndexChanged
         Try
             objEditor.ComplexFontName = ddlFont.Text
             objEditor.isComplexFontName = True
@@ -355,7 +355,7 @@ Partial Public Class frmCreateNewContactsSimulator
     End Sub
 
 
-    Private Sub ddlFontSize_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ddlFontSize_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ddlFontSize.Leave
         Try
             Dim intFontSize As Integer
             Try
@@ -383,7 +383,7 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub ddlFontSize_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ddlFontSize_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ddlFontSize.SelectedIndexChanged
         Try
             ' Text that is not a number makes CInt throw, and the error is reported under code 58.
             objEditor.ComplexFontSize = CInt(ddlFontSize.Text)
@@ -393,7 +393,7 @@ Partial Public Class frmCreateNewContactsSimulator
             objEx.DoMyExceptionEvent("58:" & ex.Message)
         End Try
     End Sub
-    Private Sub btnGrowFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnGrowFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGrowFont.Click
         Try
             ' Each click changes the size by one. No bound is applied here.
             objEditor.ComplexFontSize += 1
@@ -403,7 +403,7 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub btnShrinkFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnShrinkFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShrinkFont.Click
         Try
             ' Each click changes the size by one. No bound is applied here.
             objEditor.ComplexFontSize -= 1
@@ -413,11 +413,11 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub btnTextFormatNumbering_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnTextFormatNumbering_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTextFormatNumbering.Click
 
     End Sub
 
-    Private Sub btnClearFormating_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnClearFormating_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearFormating.Click
         Try
             ' SelectionFont is Nothing when the selection mixes several fonts, so formatting is
             ' reset only when the selection has a single font.
@@ -430,7 +430,7 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub btnTextFormatParagraphMark_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnTextFormatParagraphMark_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTextFormatParagraphMark.Click
         Try
             If btnTextFormatParagraphMark.Checked Then
                 AddPargtaphmark()
@@ -442,7 +442,7 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub rtbNotes_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rtbNotes_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtbNotes.SelectionChanged
         Try
             ' While CopyFormat is off, the toolbar mirrors the formatting of the selection. While
             ' it is on, the stored format is applied to the new selection.
@@ -463,7 +463,7 @@ Partial Public Class frmCreateNewContactsSimulator
             objEx.DoMyExceptionEvent("64:" & ex.Message)
         End Try
     End Sub
-    Private Sub rtbNotes_MouseCaptureChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rtbNotes_MouseCaptureChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtbNotes.MouseCaptureChanged
         Try
             ' After the stored format is applied, the formatting is read back so the toolbar shows
             ' what was applied.
@@ -475,7 +475,7 @@ Partial Public Class frmCreateNewContactsSimulator
             objEx.DoMyExceptionEvent("65:" & ex.Message)
         End Try
     End Sub
-    Private Sub rtbNotes_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rtbNotes_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtbNotes.GotFocus
         Try
             ' Focus in the notes editor turns the formatting toolbar back on after ObjectFocus has
             ' turned it off.
@@ -597,7 +597,7 @@ Partial Public Class frmCreateNewContactsSimulator
     ''' The timer polls focus so the formatting toolbar is disabled whenever a field outside the
     ''' notes editor is active.
     ''' </summary>
-    Private Sub TimerEnabeld_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TimerEnabeld_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerEnabeld.Tick
         Try
             ObjectFocus()
         Catch ex As Exception

@@ -8,7 +8,7 @@ Partial Public Class frmCreateNewContactsSimulator
     Inherits KryptonForm
 
 #Region "Button Fubction"
-    Private Sub btnSaveAndClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSaveAndClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveAndClose.Click
         Try
             SaveContact()
             Me.Close()
@@ -29,7 +29,7 @@ Partial Public Class frmCreateNewContactsSimulator
         End Try
     End Sub
 
-    Private Sub btnSaveAndNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSaveAndNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveAndNew.Click
         Try
 
             SaveContact()
@@ -46,7 +46,7 @@ Partial Public Class frmCreateNewContactsSimulator
 
 
     ''*** frmContacts Name() Sub Form is being called. 
-    Private Sub btnName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnName.Click
 
         Try
             ' The name dialog is modal, so this handler waits until it closes.
@@ -57,7 +57,7 @@ Partial Public Class frmCreateNewContactsSimulator
 
     End Sub
 
-    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
             Dim lngResult As DialogResult
             Dim objOutlookDB As OutlookDB
@@ -89,7 +89,7 @@ Partial Public Class frmCreateNewContactsSimulator
     End Sub
 
     ''*** Subscreen frmContacts Info() is being called. 
-    Private Sub btnInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInfo.Click
         Try
             ''''decides whether to show or hide the pannel
             If btnInfo.Checked Then
@@ -119,7 +119,7 @@ Partial Public Class frmCreateNewContactsSimulator
     End Sub
 
     ''*** Subscreen frmContacts Print() is being called. 
-    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Try
             ''''decides whether to show or hide the pannel
             If btnPrint.Checked Then
@@ -152,7 +152,7 @@ Partial Public Class frmCreateNewContactsSimulator
     End Sub
 
     ''*** Subscreen frmContacts Help() is being called. 
-    Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
         Try
             ''''decides whether to show or hide the pannel
             If btnHelp.Checked Then
@@ -421,9 +421,9 @@ Partial Public Class frmCreateNewContactsSimulator
             txtNickName.Text = ""
             txtSpouse.Text = ""
             txtBWebPage.Text = ""
-            cobTitleDetail.Items.Clear()
-            cobSubSequentDetail.Items.Clear()
-            comCalsification.Items.Clear()
+            cobTitleDetail.Text = ""
+            cobSubSequentDetail.Text = ""
+            comCalsification.SelectedIndex = -1
             dtpBirthDate.Text = ""
             dtpAnniversary.Text = ""
         Catch ex As System.Exception
@@ -674,4 +674,34 @@ Partial Public Class frmCreateNewContactsSimulator
 
 #End Region 'HTML editor code to support WordPad Features
 
+    Private objEditor As New clsSimFont(Nothing, Nothing)
+
+    Public Sub New()
+        InitializeComponent()
+        objEx = New UnhandledExceptionRegister.cls_Exception
+    End Sub
+
+    ''' <summary>
+    ''' Opens on the contact tab with the general fields; for "Edit" the contact intContactID is
+    ''' loaded.
+    ''' </summary>
+    Private Sub frmCreateNewContactsSimulator_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            tabCtrlMainMenu.SelectedIndex = 1
+            SetSizeOfMe()
+            btnGeneral_Click(sender, e)
+            If strEditCase = "Edit" Then
+                Dim objContact As New OutlookContacts
+                OutlookDB.GetContact(intContactID, objContact)
+                If objContact IsNot Nothing Then SetFieldsText(objContact)
+            End If
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("1:" & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>The full name shows the name's parts, as the name dialog (frmCreateContactsName) sets them.</summary>
+    Private Sub NameParts_TextChanged(sender As Object, e As EventArgs) Handles txtTitle.TextChanged, txtFirst.TextChanged, txtMiddle.TextChanged, txtLast.TextChanged, txtSubSequent.TextChanged
+        txtAllName.Text = String.Join(" ", {txtTitle.Text, txtFirst.Text, txtMiddle.Text, txtLast.Text, txtSubSequent.Text}.Where(Function(strPart) strPart.Trim <> ""))
+    End Sub
 End Class

@@ -41,6 +41,7 @@ Partial Public Class frmCreateNewMeeting
     ''' </summary>
     Dim TempMeetingState As OutlookDB.eMeetingState = OutlookDB.eMeetingState.NewMeeting
     Private dtblMeeting As DataTable
+    Private DTMeeting As DataTable
     Private intCurrentMeetingID As Integer
     Private intHighImportance As Integer = 0
     Public strAttachment As String
@@ -116,7 +117,7 @@ Partial Public Class frmCreateNewMeeting
         End Try
     End Sub
 
-    Private Sub dtpStart_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dtpStart_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpStart.ValueChanged
         Try
             txtStartDate.Text = Me.dtpStart.Value.DayOfWeek.ToString & " " & Me.dtpStart.Value.Date
         Catch ex As Exception
@@ -124,14 +125,14 @@ Partial Public Class frmCreateNewMeeting
         End Try
     End Sub
 
-    Private Sub dtpEnd_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dtpEnd_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpEnd.ValueChanged
         Try
             txtEndDate.Text = Me.dtpEnd.Value.DayOfWeek.ToString & " " & Me.dtpEnd.Value.Date
         Catch ex As Exception
 
         End Try
     End Sub
-    Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
             OutlookDB.DeleteMeeting(intCurrentMeetingID)
             dateAppointment = Me.txtStartDate.Text

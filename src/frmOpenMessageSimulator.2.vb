@@ -36,7 +36,7 @@ Partial Public Class frmOpenMessageSimulator
         End Try
     End Sub
 
-    Private Sub lstViewAttachments_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub lstViewAttachments_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles lstViewAttachments.DoubleClick
         Try
             ' Guards Items(0) against an empty list.
             If lstViewAttachments.Items.Count > 0 Then
@@ -67,7 +67,7 @@ Partial Public Class frmOpenMessageSimulator
         End Try
     End Sub
 
-    Private Sub lstViewAttachments_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub lstViewAttachments_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles lstViewAttachments.SelectedIndexChanged
         Try
             If lstViewAttachments.Items.Count > 0 Then
                 Dim strFilepath As String

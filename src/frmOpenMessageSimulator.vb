@@ -88,7 +88,7 @@ Partial Public Class frmOpenMessageSimulator
         End Try
     End Sub
 
-    Private Sub tabCtrlMainMenu_Selected(sender As Object, e As Krypton.Navigator.KryptonPageEventArgs)
+    Private Sub tabCtrlMainMenu_Selected(sender As Object, e As Krypton.Navigator.KryptonPageEventArgs) Handles tabCtrlMainMenu.Selected
         Try
             Dim obj As Docking.KryptonDockableNavigator = sender
             ' A page with a blank name falls back to index 0.
@@ -182,7 +182,7 @@ Partial Public Class frmOpenMessageSimulator
         End Try
     End Sub
 
-    Private Sub btnReply_Click(sender As Object, e As EventArgs)
+    Private Sub btnReply_Click(sender As Object, e As EventArgs) Handles btnReply.Click
         Try
             Dim objCreateMessage As New frmCreateMessageSimulator(eMessageState.Reply)
             objCreateMessage.txtTo.Text &= "" & DTmsg.Rows(0)("msgFrom")
@@ -196,7 +196,7 @@ Partial Public Class frmOpenMessageSimulator
         End Try
     End Sub
 
-    Private Sub btnReplyAll_Click(sender As Object, e As EventArgs)
+    Private Sub btnReplyAll_Click(sender As Object, e As EventArgs) Handles btnReplyAll.Click
         Try
             Dim objCreateMessage As New frmCreateMessageSimulator(eMessageState.Reply)
             objCreateMessage.txtTo.Text &= "" & DTmsg.Rows(0)("msgFrom")
@@ -208,7 +208,7 @@ Partial Public Class frmOpenMessageSimulator
         End Try
     End Sub
 
-    Private Sub btnForward_Click(sender As Object, e As EventArgs)
+    Private Sub btnForward_Click(sender As Object, e As EventArgs) Handles btnForward.Click
         Try
 
             Dim objCreateMessage As New frmCreateMessageSimulator(eMessageState.Forwared)
@@ -220,7 +220,7 @@ Partial Public Class frmOpenMessageSimulator
         End Try
     End Sub
 
-    Private Sub btnDelete_Click(sender As Object, e As EventArgs)
+    Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
         Try
             ' Folder 7 passes True to DeleteMsg and every other folder passes False.
             Dim rBut As System.Windows.Forms.DialogResult = EVVENIXMessage.Show(GlobalDeclarations.objGlobalKeys.GetKey(41, EVVENIXLanguage.[Nothing]), MessageBoxButtons.YesNo, MessageBoxIcon.Question, FormStartPosition.CenterParent, False, "Message")
@@ -326,7 +326,7 @@ Partial Public Class frmOpenMessageSimulator
         End Try
     End Sub
 
-    Private Sub cmsHomeTagsFollowUp_Click(sender As Object, e As EventArgs)
+    Private Sub cmsHomeTagsFollowUp_Click(sender As Object, e As EventArgs) Handles cmsHomeTagsFollowUp.Click
         Try
             ' Menu indices map to follow-up states. Items 6 to 8 set nothing, and index 9 clears
             ' the flag. Adding or moving menu items shifts this mapping, and the same indices are
@@ -359,7 +359,7 @@ Partial Public Class frmOpenMessageSimulator
         End Try
     End Sub
 
-    Private Sub cmsHomeTagsFollowUp_Opened(sender As Object, e As EventArgs)
+    Private Sub cmsHomeTagsFollowUp_Opened(sender As Object, e As EventArgs) Handles cmsHomeTagsFollowUp.Opened
         Try
             ' ID 0 means no message is loaded, so there is no stored flag to show.
             If intCurrentMessageID = 0 Then

@@ -38,10 +38,11 @@ Public Module ProgramHelper
         Dim thrProgram As New Threading.Thread(Sub() domProgram.ExecuteAssembly(strBase & "AlbeTia.exe"))
         thrProgram.Start()
         Try
-            Do
+            For intWait As Integer = 1 To 100
                 Threading.Thread.Sleep(200)
                 domProgram.DoCallBack(AddressOf CountForms)
-            Loop Until CInt(domProgram.GetData("forms")) > 0
+                If CInt(domProgram.GetData("forms")) > 0 Then Exit For
+            Next
             domProgram.DoCallBack(objAction)
             Return arrNames.Select(Function(n) domProgram.GetData(n)).ToArray()
         Finally
