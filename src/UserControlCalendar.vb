@@ -100,8 +100,9 @@ Public Class UserControlCalendar
             Next
 
 
-            ' Operation 3 jumps straight to dateAppointment instead of stepping from the label.
-            NextPrev2(3, dateAppointment)
+            ' Operation 3 jumps straight to dateAppointment (today until a day is picked) instead of
+            ' stepping from the label.
+            NextPrev2(3, If(dateAppointment, CStr(Today)))
 
         Catch ex As Exception
 

@@ -1,6 +1,6 @@
 Imports System.Data.SqlServerCe
 Imports AgcaFile2
-Imports UnhandledExceptionRegister
+Imports AlbeTia.UnhandledExceptionRegister
 
 ''' <summary>
 ''' Contact card panel with a column of letter buttons. A click colours orange the header of the

@@ -13,6 +13,8 @@ Public Class frmLogin
         End If
         objGlobalCenter = New Center()
         objGlobalCandidate = New Candidate(txtCode.Text.Trim, txtPassword.Text, enmLanguage, If(cmbLevel.SelectedIndex = 1, Level.Advanced, Level.Beginner))
+        ' A new session starts with none of the parts an earlier, unfinished session left.
+        Call New GetSDFData().ClearTestedParts(objGlobalCandidate.CAN_ID)
         tblGlobalQuestionReport = New DataTable
         tblGlobalQuestionReport.Columns.Add("rep_sub_ques_id", GetType(Long))
         tblGlobalQuestionReport.Columns.Add("rep_answer", GetType(Boolean))

@@ -165,9 +165,8 @@ Partial Public Class frmOutLookMainSimulator
                     For i As Integer = lstViewMessages.Items.Count - 1 To 0 Step -1
                         If lstViewMessages.Items(i).SubItems(0).Text = strFrom Then
                             ' Only rows currently in the list are moved. Sub-item 0 is matched
-                            ' against the sender, and the text of sub-item 2 is passed as the
-                            ' message id.
-                            OutlookDB.ChangeMsgFolder(9, lstViewMessages.Items(i).SubItems(2).Text)
+                            ' against the sender, and the row's Tag is passed as the message id.
+                            OutlookDB.ChangeMsgFolder(9, lstViewMessages.Items(i).Tag)
                             lstViewMessages.Items.RemoveAt(i)
                         End If
                     Next

@@ -117,7 +117,7 @@ Partial Public Class frmOutLookMainSimulator
                     ' which is dropped here before splitting. For example, "5;-3;" becomes "5" and
                     ' "-3", a contact and a group. Positive IDs are contacts and negative ones are
                     ' groups.
-                    strData = Left(strData, Len(strData) - 1)
+                    strData = Microsoft.VisualBasic.Left(strData, Len(strData) - 1)
                     Dim strDataArray() As String = strData.Split(";")
                     ' Positive node tags are contact folders and negative tags are groups, as
                     ' LoadGroups sets them. On a folder, dragged contacts move into it and are

@@ -30,7 +30,7 @@ Partial Public Class frmOutLookMainSimulator
     Friend WithEvents tsMailEmptyItems As ToolStripMenuItem
     Friend WithEvents txtContactFolderName As System.Windows.Forms.TextBox
 
-    Dim objEx As UnhandledExceptionRegister.cls_Exception
+    Dim objEx As New UnhandledExceptionRegister.cls_Exception
     Dim tblTip As DataTable
     Friend Const LVM_SETEXTENDEDLISTVIEWSTYLE As Integer = 4150
 
@@ -88,7 +88,7 @@ Partial Public Class frmOutLookMainSimulator
             ' further.
             If keyData = (Keys.F4 Or Keys.Alt) Then
                 ' "###" in the localized text stands for a line break.
-                EVVENIXMessage.Show(objGlobalKeys.GetKey(35, EVVENIXLanguage.Nothing).Replace("###", vbCr), CStr("Microsoft Outlook 2013"), MessageBoxIcon.None, 48, False, "Message")
+                EVVENIXMessage.Show(objGlobalKeys.GetKey(35, EVVENIXLanguage.Nothing).Replace("###", vbCr), MessageBoxButtons.OK, MessageBoxIcon.None, FormStartPosition.CenterParent, False, "Message")
                 Return True
             End If
         Catch ex As Exception

@@ -130,7 +130,8 @@ Public Class frmTypingExam
             richFileOrderd.RightToLeft = RightToLeft.Yes
             richFileTypied.RightToLeft = RightToLeft.Yes
             richFileOrderd.Text = objWordDocument.Content.Text
-            InputLanguage.CurrentInputLanguage = ArabicInput
+            ' With no Arabic layout installed the default one stays (Mono refuses Nothing, .NET takes it so).
+            InputLanguage.CurrentInputLanguage = If(ArabicInput, InputLanguage.DefaultInputLanguage)
 
 
         ElseIf intPartNumber = 1 Then
@@ -147,7 +148,7 @@ Public Class frmTypingExam
             richFileOrderd.RightToLeft = RightToLeft.No
             richFileTypied.RightToLeft = RightToLeft.No
             richFileOrderd.Text = objWordDocument.Content.Text
-            InputLanguage.CurrentInputLanguage = EnglishInput
+            InputLanguage.CurrentInputLanguage = If(EnglishInput, InputLanguage.DefaultInputLanguage)
             ' The English part restarts the clock with its own length; the Arabic part's clock is
             ' set in Load.
             DatDuration = ("#12:" & intEnglishPartTime & ":00 AM#")

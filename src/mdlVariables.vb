@@ -6,7 +6,8 @@ Module mdlVariables
     Public intContactID, intFolderID, intGroupID, intNewToFolderID, intNewToGroupID, intDefaultEmailIndex, intFollowUp As Integer
     ' "New" or "Edit" for the form being opened; strEntryCase "NewContact" for a new contact.
     Public strEditCase, strEntryCase, strFolderName, strMessageTo As String
-    Public bolGetAllContact, bolSetSearchContact, bolIsHide As Boolean
+    ' The first Contacts visit lists every contact under the contacts search prompt.
+    Public bolGetAllContact As Boolean = True, bolSetSearchContact As Boolean = True, bolIsHide As Boolean
     ' The calendar's shown day and the day a new appointment or meeting starts on.
     Public nextDate As Date, dateAppointment As String
 

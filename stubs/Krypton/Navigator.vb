@@ -118,7 +118,9 @@ Namespace ComponentFactory.Krypton.Navigator
         ' Keeps a visible page selected and rebuilds the tab strip from the visible pages.
         Friend Sub Refresh2()
             If sel Is Nothing OrElse Not sel.Visible OrElse Not Pages.Contains(sel) Then
-                Dim p = Pages.FirstOrDefault(Function(q) q.Visible)
+                ' As Krypton: a hidden selected page gives way to the next visible page, else to the one before it.
+                Dim i = Pages.IndexOf(sel)
+                Dim p = Pages.Skip(i + 1).Concat(Pages.Take(Math.Max(i, 0)).Reverse()).FirstOrDefault(Function(q) q.Visible)
                 If p IsNot sel AndAlso (p IsNot Nothing Or sel IsNot Nothing) Then SelectedPage = p : Return
             End If
             bar.Items.Clear()

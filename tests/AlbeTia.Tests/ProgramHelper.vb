@@ -46,11 +46,16 @@ Public Module ProgramHelper
             domProgram.DoCallBack(objAction)
             Return arrNames.Select(Function(n) domProgram.GetData(n)).ToArray()
         Finally
-            domProgram.DoCallBack(AddressOf Application.Exit)
+            domProgram.DoCallBack(AddressOf QuitProgram)
             thrProgram.Join(10000)
             AppDomain.Unload(domProgram)
         End Try
     End Function
+
+    ''' <summary>Closes the program from its own thread, as its last window would.</summary>
+    Private Sub QuitProgram()
+        Application.OpenForms(0).BeginInvoke(New MethodInvoker(AddressOf Application.Exit))
+    End Sub
 
     Private Sub CountForms()
         AppDomain.CurrentDomain.SetData("forms", Application.OpenForms.Count)
