@@ -37,6 +37,7 @@ Module mdlOutlookDialogs
         {"Open Outlook Data File: open an Outlook data file (.pst).", "فتح ملف بيانات Outlook: فتح ملف بيانات Outlook (.pst)."},
         {"Import/Export: import or export files and settings.", "استيراد/تصدير: استيراد الملفات والإعدادات أو تصديرها."},
         {"Print the selected message in Memo Style.", "طباعة الرسالة المحددة بنمط المذكرة."}, {"Support", "الدعم"},
+        {"Print Options", "خيارات الطباعة"},
         {"Microsoft Office Help: get help using Microsoft Office.", "تعليمات Microsoft Office: الحصول على تعليمات حول استخدام Microsoft Office."},
         {"Contact Us: let us know if you need help, or how we can make Office better.", "اتصل بنا: أخبرنا إن كنت بحاجة إلى مساعدة أو كيف يمكننا تحسين Office."},
         {"About Microsoft Outlook: Microsoft Outlook 2013.", "حول Microsoft Outlook: Microsoft Outlook 2013."}}
