@@ -30,7 +30,7 @@ Module GlobalMethods
     ''' a .zip is extracted to C:\, and the folder is made if no file made it. The rows come back with "[Temp]"
     ''' replaced, so the parts open the files where they are.
     ''' </summary>
-    Private Function UnpackPartFiles(ByVal intPartID As Integer) As DataTable
+    Public Function UnpackPartFiles(ByVal intPartID As Integer) As DataTable
         Dim tblFiles As DataTable = New GetSDFData().GetPartFilesByPartID(intPartID)
         Dim objCompressor As New TextCompressor
         Dim strDest As String = If(objGlobalCandidate.CAN_Language = Language.Arabic, strArabicFolderPath, strEnglishFolderPath)
