@@ -33,8 +33,8 @@ Public Class BugReportTests
         For intWait As Integer = 1 To 50
             Threading.Thread.Sleep(100)
             Dim frmReport As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Name = "frmBugReport")
-            If frmReport IsNot Nothing Then
-                AppDomain.CurrentDomain.SetData("shown", frmReport.Controls("txtDetails").Text)
+            If frmReport IsNot Nothing AndAlso frmReport.IsHandleCreated AndAlso frmReport.Visible Then
+                AppDomain.CurrentDomain.SetData("shown", frmReport.Invoke(New Func(Of String)(Function() frmReport.Controls("txtDetails").Text)))
                 frmReport.BeginInvoke(New MethodInvoker(AddressOf frmReport.Close))
                 Exit For
             End If
