@@ -26,8 +26,8 @@ Partial Class FrmTo
         '
         'lstContacts
         '
-        Me.lstContacts.Columns.Add("الاسم", 170)
-        Me.lstContacts.Columns.Add("البريد الإلكتروني", 200)
+        Me.lstContacts.Columns.Add("Name", 170)
+        Me.lstContacts.Columns.Add("E-mail Address", 200)
         Me.lstContacts.FullRowSelect = True
         Me.lstContacts.Location = New System.Drawing.Point(12, 12)
         Me.lstContacts.Name = "lstContacts"
@@ -39,7 +39,7 @@ Partial Class FrmTo
         Me.btnOK.Location = New System.Drawing.Point(246, 272)
         Me.btnOK.Name = "btnOK"
         Me.btnOK.Size = New System.Drawing.Size(80, 25)
-        Me.btnOK.Text = "موافق"
+        Me.btnOK.Text = "OK"
         '
         'btnCancel
         '
@@ -47,7 +47,7 @@ Partial Class FrmTo
         Me.btnCancel.Location = New System.Drawing.Point(332, 272)
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.Size = New System.Drawing.Size(80, 25)
-        Me.btnCancel.Text = "إلغاء الأمر"
+        Me.btnCancel.Text = "Cancel"
         '
         'FrmTo
         '
@@ -59,9 +59,8 @@ Partial Class FrmTo
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "FrmTo"
-        Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "تحديد الأسماء: جهات الاتصال"
+        Me.Text = "Select Names: Contacts"
         Me.ResumeLayout(False)
 
     End Sub

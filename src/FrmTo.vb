@@ -1,8 +1,14 @@
 ''' <summary>
 ''' The address book of the message and meeting forms: lists the contacts' e-mail addresses; OK
-''' leaves the chosen ones in strMessageTo, joined with ";" (Nothing when none is chosen).
+''' leaves the chosen ones in strMessageTo, joined with ";" (Nothing when none is chosen). Laid out in English, it
+''' shows in the candidate's language (ShowInCandidateLanguage).
 ''' </summary>
 Public Class FrmTo
+
+    Public Sub New()
+        InitializeComponent()
+        ShowInCandidateLanguage(Me)
+    End Sub
 
     Private Sub FrmTo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim tblContacts As DataTable = OutlookDB.GetAllContacts()

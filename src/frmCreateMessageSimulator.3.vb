@@ -193,24 +193,12 @@ Partial Public Class frmCreateMessageSimulator
 
 #Region " Send, address book, attachments and font buttons "
 
-    ''' <summary>
-    ''' Stores the message in Sent Items (folder 6) with the attachments' paths; Cc follows To in
-    ''' msgTo. A reply or forward marks its original (intMessageID), and an edited draft is moved.
-    ''' </summary>
+    ''' <summary>Sends the message (SendOutlookMessage): into Sent Items, marking the original of a reply or forward.</summary>
     Private Sub btnSendEmail_Click(sender As Object, e As EventArgs) Handles btnSendEmail.Click
         Try
-            Dim strTo As String = txtTo.Text.Trim
-            If txtCc.Text.Trim <> "" Then strTo = strTo.TrimEnd(";"c) & ";" & txtCc.Text.Trim
-            If TempMessageState = eMessageState.Update Then
-                OutlookDB.UpdateMessage(intMessageID, strTo, strAttachment, OutlookFolders.SentItems, rtbMessageBody.Text, txtSubject.Text, True, strmsgTextColor)
-                ' Sent, so closing no longer asks to save the draft.
-                TempMessageState = eMessageState.New
-            Else
-                OutlookDB.ForwardMsg(If(TempMessageState = eMessageState.New, -1, intMessageID), strTo, strAttachment, OutlookFolders.SentItems, rtbMessageBody.Text, txtSubject.Text, True, strmsgTextColor)
-            End If
-            For Each frm As frmOutLookMainSimulator In Application.OpenForms.OfType(Of frmOutLookMainSimulator)().ToList
-                If frm.treeViewMailFolders.SelectedNode IsNot Nothing Then frm.FillMessages(frm.treeViewMailFolders.SelectedNode.Tag, 0)
-            Next
+            SendOutlookMessage(TempMessageState, txtTo.Text, txtCc.Text, strAttachment, rtbMessageBody.Text, txtSubject.Text, strmsgTextColor)
+            ' Sent, so closing no longer asks to save the draft.
+            TempMessageState = eMessageState.New
             Me.Close()
         Catch ex As Exception
             objEx.DoMyExceptionEvent("77:" & ex.Message)
@@ -221,18 +209,10 @@ Partial Public Class frmCreateMessageSimulator
         Me.Close()
     End Sub
 
-    ''' <summary>
-    ''' The address book (FrmTo) returns the chosen addresses in strMessageTo, which are added to To
-    ''' or Cc.
-    ''' </summary>
+    ''' <summary>The address book adds the chosen addresses to To or Cc.</summary>
     Private Sub btnTo_Click(sender As Object, e As EventArgs) Handles btnTo.Click, btnCc.Click
         Try
-            strMessageTo = Nothing
-            FrmTo.ShowDialog()
-            If Not strMessageTo = Nothing Then
-                If sender Is btnCc Then txtCc.Text &= strMessageTo & ";" Else txtTo.Text &= strMessageTo & ";"
-            End If
-            FrmTo.Dispose()
+            AddAddressesFromBook(If(sender Is btnCc, txtCc, txtTo))
         Catch ex As Exception
             objEx.DoMyExceptionEvent("78:" & ex.Message)
         End Try
@@ -240,34 +220,21 @@ Partial Public Class frmCreateMessageSimulator
 
     Private Sub btnAttachFile_Click(sender As Object, e As EventArgs) Handles btnAttachFile.Click
         Try
-            Using dlgOpen As New OpenFileDialog With {.Multiselect = True, .InitialDirectory = strArabicFolderPath}
-                If dlgOpen.ShowDialog(Me) = DialogResult.OK Then
-                    For Each strFile As String In dlgOpen.FileNames
-                        AddAttachment(strFile)
-                    Next
-                End If
-            End Using
+            ChooseAttachments(Me, strAttachment, lstViewAttach, strArabicFolderPath)
         Catch ex As Exception
             objEx.DoMyExceptionEvent("79:" & ex.Message)
         End Try
     End Sub
 
-    ''' <summary>Adds the file's full path to strAttachment and its name to the list, as FillMessage does.</summary>
+    ''' <summary>Attaches the file (AttachFile).</summary>
     Friend Sub AddAttachment(ByVal strFile As String)
-        strAttachment &= strFile & ";"
-        lstViewAttach.Items.Add(strFile.Split("\"c, "/"c).Last).ImageIndex = 0
+        AttachFile(strAttachment, lstViewAttach, strFile)
     End Sub
 
     ''' <summary>Delete removes the selected attachments; the list and strAttachment keep the same order.</summary>
     Private Sub lstViewAttach_KeyDown(sender As Object, e As KeyEventArgs) Handles lstViewAttach.KeyDown
         Try
-            If e.KeyCode <> Keys.Delete Then Exit Sub
-            Dim lstPaths As New List(Of String)(("" & strAttachment).Split(New Char() {";"c}, StringSplitOptions.RemoveEmptyEntries))
-            For Each objItem As ListViewItem In lstViewAttach.SelectedItems.Cast(Of ListViewItem).Reverse.ToList
-                If objItem.Index < lstPaths.Count Then lstPaths.RemoveAt(objItem.Index)
-                objItem.Remove()
-            Next
-            strAttachment = String.Concat(lstPaths.Select(Function(strPath) strPath & ";"))
+            If e.KeyCode = Keys.Delete Then RemoveSelectedAttachments(strAttachment, lstViewAttach)
         Catch ex As Exception
             objEx.DoMyExceptionEvent("80:" & ex.Message)
         End Try
@@ -322,29 +289,12 @@ Partial Public Class frmCreateMessageSimulator
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Numbers the selected lines "1. ", "2. "... (as ReflectSelectedTextToEditor detects them), or
-    ''' removes the numbers when the button is unchecked. Bullets are turned off.
-    ''' </summary>
+    ''' <summary>Numbers the selected lines, or removes the numbers when the button is unchecked (NumberSelectedLines).</summary>
     Private Sub btnNumbering_Click(sender As Object, e As EventArgs) Handles btnNumbering.Click
         Try
-            Dim bolNumber As Boolean = btnNumbering.Checked, intPos As Integer = 0, intNumber As Integer = 1
-            Dim intStart As Integer = rtbMessageBody.SelectionStart, intEnd As Integer = intStart + rtbMessageBody.SelectionLength
-            rtbMessageBody.SelectionBullet = False
+            Dim bolNumber As Boolean = btnNumbering.Checked
             btnBullets.Checked = False
-            For Each strLine As String In rtbMessageBody.Lines
-                If intPos + strLine.Length >= intStart AndAlso intPos <= intEnd Then
-                    Dim objMatch As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(strLine, "^[1-9][0-9]?\. ")
-                    rtbMessageBody.Select(intPos, objMatch.Length)
-                    rtbMessageBody.SelectedText = If(bolNumber, intNumber & ". ", "")
-                    ' The text after the line moves by the change in the number's length.
-                    Dim intShift As Integer = rtbMessageBody.SelectionStart - intPos - objMatch.Length
-                    intPos += intShift
-                    intEnd += intShift
-                    intNumber += 1
-                End If
-                intPos += strLine.Length + 1
-            Next
+            NumberSelectedLines(rtbMessageBody, bolNumber)
             btnNumbering.Checked = bolNumber
         Catch ex As Exception
             objEx.DoMyExceptionEvent("86:" & ex.Message)
@@ -362,11 +312,7 @@ Partial Public Class frmCreateMessageSimulator
 
     Private Sub ddlFont_Leave(sender As Object, e As EventArgs) Handles ddlFont.Leave, ddlTextFormatFont.Leave
         Try
-            Dim strFont As String = CType(sender, ComboBox).Text
-            If FontFamily.Families.Any(Function(objFamily) objFamily.Name.ToLower = strFont.ToLower) OrElse MessageBox.Show("The font '" & strFont & "' is not available on your system. Do You want to use it any way?", "Microsoft", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes Then
-                objEditor.ComplexFontName = strFont
-            End If
-            objEditor.isComplexFontName = True
+            TakeFontName(objEditor, CType(sender, ComboBox).Text)
             ReflectChangesOnDocument()
         Catch ex As Exception
             objEx.DoMyExceptionEvent("87:" & ex.Message)
@@ -383,18 +329,9 @@ Partial Public Class frmCreateMessageSimulator
         End Try
     End Sub
 
-    ''' <summary>Sizes above 0 and below 1639 are taken; other text is refused with a message.</summary>
     Private Sub ddlFontSize_Leave(sender As Object, e As EventArgs) Handles ddlFontSize.Leave, ddlTextFormatFontSize.Leave
         Try
-            Dim dblSize As Double
-            If Not Double.TryParse(CType(sender, ComboBox).Text, dblSize) Then
-                MessageBox.Show("This is not a valid number", "Microsoft", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            ElseIf dblSize > 0 And dblSize < 1639 Then
-                objEditor.ComplexFontSize = CInt(dblSize)
-            Else
-                MessageBox.Show("The number must be between 1 and 1638", "Microsoft", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            End If
-            objEditor.isComplexFontSize = True
+            TakeFontSize(objEditor, CType(sender, ComboBox).Text)
             ReflectChangesOnDocument()
         Catch ex As Exception
             objEx.DoMyExceptionEvent("89:" & ex.Message)

@@ -149,4 +149,195 @@ Partial Public Class frmCreateMessageSimulator_En
         End If
 
     End Sub
+
+#Region " Constructor, Load, Send, address book, attachments and font buttons "
+
+    ''' <summary>
+    ''' The mode is fixed at construction. A draft (Update) is filled and shown here, as its caller only creates the
+    ''' form; a reply or forward is filled in Load, after its caller has set To and Subject.
+    ''' </summary>
+    Public Sub New(ByVal MessageState As eMessageState)
+        InitializeComponent()
+        objEx = New UnhandledExceptionRegister.cls_Exception
+        objEditor = New clsSimFont(Nothing, Nothing)
+        TempMessageState = MessageState
+        If TempMessageState = eMessageState.Update Then
+            FillMessage()
+            Me.Show()
+        End If
+    End Sub
+
+    Private Sub frmCreateMessageSimulator_En_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            SetSizeOfMe()
+            If My.Computer.Clipboard.GetText = "" Then
+                btnPaste.Enabled = False
+                btnTextFormatClipboardPaste.Enabled = False
+            End If
+            If TempMessageState = eMessageState.Reply OrElse TempMessageState = eMessageState.Forwared Then FillMessage()
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("1:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub tmrClipboard_Tick(sender As Object, e As EventArgs) Handles tmrClipboard.Tick
+        Try
+            ' The buttons are disabled only when the clipboard is empty, the body has no focus and text is selected.
+            If My.Computer.Clipboard.GetText() = "" And (rtbMessageBody.Focused = False) And (rtbMessageBody.SelectedText <> "") Then
+                btnPaste.Enabled = False
+                btnTextFormatClipboardPaste.Enabled = False
+                btnCopy.Enabled = False
+                btnTextFormatClipboardCopy.Enabled = False
+                btnCut.Enabled = False
+                btnTextFormatClipboardCut.Enabled = False
+            End If
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("73:" & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>In copy-format mode, the stored format goes onto the selection the mouse made, then the toolbars show it.</summary>
+    Private Sub rtbMessageBody_MouseCaptureChanged(sender As Object, e As EventArgs) Handles rtbMessageBody.MouseCaptureChanged
+        Try
+            If objEditor.CopyFormat Then
+                ReflectChangesOnDocument()
+                ReflectSelectedTextToEditor()
+            End If
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("74:" & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>Sends the message (SendOutlookMessage): into Sent Items, marking the original of a reply or forward.</summary>
+    Private Sub btnSendEmail_Click(sender As Object, e As EventArgs) Handles btnSendEmail.Click
+        Try
+            SendOutlookMessage(TempMessageState, txtTo.Text, txtCc.Text, strAttachment, rtbMessageBody.Text, txtSubject.Text, "Black")
+            Me.Close()
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("77:" & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>The address book adds the chosen addresses to To or Cc.</summary>
+    Private Sub btnTo_Click(sender As Object, e As EventArgs) Handles btnTo.Click, btnCc.Click
+        Try
+            AddAddressesFromBook(If(sender Is btnCc, txtCc, txtTo))
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("78:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnAttachFile_Click(sender As Object, e As EventArgs) Handles btnAttachFile.Click
+        Try
+            ChooseAttachments(Me, strAttachment, lstViewAttach, strEnglishFolderPath)
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("79:" & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>Attaches the file (AttachFile).</summary>
+    Friend Sub AddAttachment(ByVal strFile As String)
+        AttachFile(strAttachment, lstViewAttach, strFile)
+    End Sub
+
+    ''' <summary>Delete removes the selected attachments.</summary>
+    Private Sub lstViewAttach_KeyDown(sender As Object, e As KeyEventArgs) Handles lstViewAttach.KeyDown
+        Try
+            If e.KeyCode = Keys.Delete Then RemoveSelectedAttachments(strAttachment, lstViewAttach)
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("80:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnFontColor_Click(sender As Object, e As EventArgs) Handles btnFontColor.Click, btnTextFormatFontColor.Click, btnFontColor.SelectedColorChanged, btnTextFormatFontColor.SelectedColorChanged
+        Try
+            objEditor.FontColor = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonColorButton).SelectedColor
+            objEditor.isFontColor = True
+            ReflectChangesOnDocument()
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("81:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnGrowFont_Click(sender As Object, e As EventArgs) Handles btnGrowFont.Click, btnTextFormatGrowFont.Click
+        Try
+            objEditor.ComplexFontSize += 1
+            ReflectChangesOnDocument()
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("83:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnShrinkFont_Click(sender As Object, e As EventArgs) Handles btnShrinkFont.Click, btnTextFormatShrinkFont.Click
+        Try
+            If objEditor.ComplexFontSize > 1 Then objEditor.ComplexFontSize -= 1
+            ReflectChangesOnDocument()
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("84:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnClearFormating_Click(sender As Object, e As EventArgs) Handles btnClearFormating.Click
+        Try
+            If rtbMessageBody.SelectionFont IsNot Nothing Then
+                objEditor.DefualtValues()
+                ReflectChangesOnDocument()
+            End If
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("85:" & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>Numbers the selected lines, or removes the numbers when the button is unchecked (NumberSelectedLines).</summary>
+    Private Sub btnNumbering_Click(sender As Object, e As EventArgs) Handles btnNumbering.Click
+        Try
+            Dim bolNumber As Boolean = btnNumbering.Checked
+            btnBullets.Checked = False
+            NumberSelectedLines(rtbMessageBody, bolNumber)
+            btnNumbering.Checked = bolNumber
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("86:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ddlFont_Leave(sender As Object, e As EventArgs) Handles ddlFont.Leave, ddlTextFormatFont.Leave
+        Try
+            TakeFontName(objEditor, CType(sender, ComboBox).Text)
+            ReflectChangesOnDocument()
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("87:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ddlFont_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ddlFont.SelectedIndexChanged, ddlTextFormatFont.SelectedIndexChanged
+        Try
+            objEditor.ComplexFontName = CType(sender, ComboBox).Text
+            objEditor.isComplexFontName = True
+            ReflectChangesOnDocument()
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("88:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ddlFontSize_Leave(sender As Object, e As EventArgs) Handles ddlFontSize.Leave, ddlTextFormatFontSize.Leave
+        Try
+            TakeFontSize(objEditor, CType(sender, ComboBox).Text)
+            ReflectChangesOnDocument()
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("89:" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ddlFontSize_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ddlFontSize.SelectedIndexChanged, ddlTextFormatFontSize.SelectedIndexChanged
+        Try
+            objEditor.ComplexFontSize = CInt(CType(sender, ComboBox).Text)
+            objEditor.isComplexFontSize = True
+            ReflectChangesOnDocument()
+        Catch ex As Exception
+            objEx.DoMyExceptionEvent("90:" & ex.Message)
+        End Try
+    End Sub
+
+#End Region
+
 End Class

@@ -342,7 +342,7 @@ Partial Public Class frmCreateMessageSimulator_En
 #End Region
 
 #Region "Format tag events"
-    Private Sub btnBold_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnBold_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnBold.Click
 
         Try
             objEditor.ComplexBold = btnBold.Checked
@@ -362,7 +362,7 @@ Partial Public Class frmCreateMessageSimulator_En
             objEx.DoMyExceptionEvent("13:" + ex.Message)
         End Try
     End Sub
-    Private Sub btnItalic_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnItalic_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnItalic.Click
 
         Try
             objEditor.ComplexItalic = btnItalic.Checked
@@ -402,7 +402,7 @@ Partial Public Class frmCreateMessageSimulator_En
             objEx.DoMyExceptionEvent("17:" + ex.Message)
         End Try
     End Sub
-    Private Sub btnAlignLeft_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnAlignLeft_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAlignLeft.Click
 
         Try
             rtbMessageBody.SelectionAlignment = HorizontalAlignment.Left
@@ -415,7 +415,7 @@ Partial Public Class frmCreateMessageSimulator_En
             objEx.DoMyExceptionEvent("18:" + ex.Message)
         End Try
     End Sub
-    Private Sub btnTextFormatAlignLeft_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnTextFormatAlignLeft_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnTextFormatAlignLeft.Click
 
         Try
             rtbMessageBody.SelectionAlignment = HorizontalAlignment.Left
@@ -426,7 +426,7 @@ Partial Public Class frmCreateMessageSimulator_En
             objEx.DoMyExceptionEvent("19:" + ex.Message)
         End Try
     End Sub
-    Private Sub btnAlignCenter_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnAlignCenter_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAlignCenter.Click
         Try
 
 
@@ -442,7 +442,7 @@ Partial Public Class frmCreateMessageSimulator_En
             objEx.DoMyExceptionEvent("20:" + ex.Message)
         End Try
     End Sub
-    Private Sub btnTextFormatAlignCenter_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnTextFormatAlignCenter_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnTextFormatAlignCenter.Click
         Try
 
 
@@ -458,7 +458,7 @@ Partial Public Class frmCreateMessageSimulator_En
             objEx.DoMyExceptionEvent("21:" + ex.Message)
         End Try
     End Sub
-    Private Sub btnAlignRight_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnAlignRight_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAlignRight.Click
         Try
 
 
@@ -474,7 +474,7 @@ Partial Public Class frmCreateMessageSimulator_En
             objEx.DoMyExceptionEvent("22:" + ex.Message)
         End Try
     End Sub
-    Private Sub btnTextFormatAlignRight_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnTextFormatAlignRight_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnTextFormatAlignRight.Click
         Try
 
 
@@ -501,7 +501,7 @@ Partial Public Class frmCreateMessageSimulator_En
             objEx.DoMyExceptionEvent("24:" + ex.Message)
         End Try
     End Sub
-    Private Sub btnTextFormatDecreaseIndent_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnTextFormatDecreaseIndent_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnTextFormatDecreaseIndent.Click
 
         Try
             btnDecreaseIndent_Click(sender, e)
@@ -520,7 +520,7 @@ Partial Public Class frmCreateMessageSimulator_En
             objEx.DoMyExceptionEvent("26:" + ex.Message)
         End Try
     End Sub
-    Private Sub btnTextFormatIncreaseIndent_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnTextFormatIncreaseIndent_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnTextFormatIncreaseIndent.Click
         Try
             btnIncreaseIndent_Click(sender, e)
 
@@ -528,7 +528,7 @@ Partial Public Class frmCreateMessageSimulator_En
             objEx.DoMyExceptionEvent("27:" + ex.Message)
         End Try
     End Sub
-    Private Sub btnRtlDirection_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnRtlDirection_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnRtlDirection.Click
 
         Try
             ' A direction is turned off only by choosing the other one. Clicking the active button
@@ -536,7 +536,7 @@ Partial Public Class frmCreateMessageSimulator_En
             If btnRtlDirection.Checked Then
                 rtbMessageBody.SelectionAlignment = HorizontalAlignment.Right
                 btnLtrDirection.Checked = False
-                btnTextFormatRtlDirection.Checked = False
+                btnTextFormatLtrDirection.Checked = False
             Else
                 btnRtlDirection.Checked = True
                 btnTextFormatRtlDirection.Checked = True
@@ -546,13 +546,13 @@ Partial Public Class frmCreateMessageSimulator_En
             objEx.DoMyExceptionEvent("28:" + ex.Message)
         End Try
     End Sub
-    Private Sub btnTextFormatRtlDirection_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnTextFormatRtlDirection_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnTextFormatRtlDirection.Click
 
         Try
             If btnTextFormatRtlDirection.Checked Then
                 rtbMessageBody.SelectionAlignment = HorizontalAlignment.Right
                 btnLtrDirection.Checked = False
-                btnTextFormatRtlDirection.Checked = False
+                btnTextFormatLtrDirection.Checked = False
             Else
                 btnRtlDirection.Checked = True
                 btnTextFormatRtlDirection.Checked = True
@@ -570,7 +570,7 @@ Partial Public Class frmCreateMessageSimulator_En
             If btnLtrDirection.Checked Then
                 rtbMessageBody.SelectionAlignment = HorizontalAlignment.Left
                 btnRtlDirection.Checked = False
-                btnTextFormatLtrDirection.Checked = False
+                btnTextFormatRtlDirection.Checked = False
             Else
                 btnLtrDirection.Checked = True
                 btnTextFormatLtrDirection.Checked = True
@@ -579,13 +579,13 @@ Partial Public Class frmCreateMessageSimulator_En
             objEx.DoMyExceptionEvent("30:" + ex.Message)
         End Try
     End Sub
-    Private Sub btnTextFormatLtrDirection_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnTextFormatLtrDirection_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnTextFormatLtrDirection.Click
 
         Try
             If btnTextFormatLtrDirection.Checked Then
                 rtbMessageBody.SelectionAlignment = HorizontalAlignment.Left
                 btnRtlDirection.Checked = False
-                btnTextFormatLtrDirection.Checked = False
+                btnTextFormatRtlDirection.Checked = False
             Else
                 btnLtrDirection.Checked = True
                 btnTextFormatLtrDirection.Checked = True
@@ -594,7 +594,7 @@ Partial Public Class frmCreateMessageSimulator_En
             objEx.DoMyExceptionEvent("31:" + ex.Message)
         End Try
     End Sub
-    Private Sub btnBullets_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnBullets_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnBullets.Click
 
         Try
             ' Bullets and numbering exclude each other on the toolbar. The resync afterwards can
@@ -612,7 +612,7 @@ Partial Public Class frmCreateMessageSimulator_En
             objEx.DoMyExceptionEvent("32:" + ex.Message)
         End Try
     End Sub
-    Private Sub btnTextFormatBullets_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnTextFormatBullets_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnTextFormatBullets.Click
 
         Try
             btnBullets_Click(sender, e)
@@ -623,7 +623,7 @@ Partial Public Class frmCreateMessageSimulator_En
 #End Region
 
 #Region "Clipboard events"
-    Private Sub btnCut_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnCut_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCut.Click
         Try
             rtbMessageBody.Cut()
             ' Paste is enabled on both toolbars once something has been cut here.
@@ -641,7 +641,7 @@ Partial Public Class frmCreateMessageSimulator_En
             objEx.DoMyExceptionEvent("35:" + ex.Message)
         End Try
     End Sub
-    Private Sub btnCopy_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnCopy_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCopy.Click
 
         Try
             rtbMessageBody.Copy()
@@ -661,7 +661,7 @@ Partial Public Class frmCreateMessageSimulator_En
             objEx.DoMyExceptionEvent("37:" + ex.Message)
         End Try
     End Sub
-    Private Sub btnPaste_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnPaste_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPaste.Click
 
         Try
             rtbMessageBody.Paste()
@@ -681,10 +681,10 @@ Partial Public Class frmCreateMessageSimulator_En
 #End Region
 #Region "Change Format Font Color"
 
-    Private Sub btnTextHighlightColor_SelectedColorChanged(ByVal sender As Object, ByVal e As ComponentFactory.Krypton.Toolkit.ColorEventArgs)
+    Private Sub btnTextHighlightColor_SelectedColorChanged(ByVal sender As Object, ByVal e As ComponentFactory.Krypton.Toolkit.ColorEventArgs) Handles btnTextHighlightColor.SelectedColorChanged, btnTextFormatTextHighlightColor.SelectedColorChanged
 
         Try
-            objEditor.HighlightColor = btnTextHighlightColor.SelectedColor
+            objEditor.HighlightColor = e.Color
 
             ' The flag makes ReflectChangesOnDocument write the colour into the selected text as
             ' well as onto the buttons.

@@ -28,7 +28,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
     ''' <summary>
     ''' 5. Change Name Click, to change the names' format
     ''' </summary>
-    Private Sub btnName_Click(sender As Object, e As EventArgs)
+    Private Sub btnName_Click(sender As Object, e As EventArgs) Handles btnName.Click
         Try
             frmCreateContactsName.ShowDialog()
         Catch ex As Exception
@@ -299,8 +299,8 @@ Partial Public Class frmCreateNewContactsSimulator_En
     ''' <summary>
     ''' Save enter value to Database
     ''' </summary>
-    ''' <remarks></remarks>
-    Private Sub SaveContact()
+    ''' <remarks>True when the contact was saved.</remarks>
+    Private Function SaveContact() As Boolean
         Try
             ' An empty classification blocks the save. "###" in the message text is replaced with
             ' a line break.
@@ -320,11 +320,12 @@ Partial Public Class frmCreateNewContactsSimulator_En
                     ' values.
                     ClearFields()
                 End If
+                Return True
             End If
         Catch ex As Exception
             objEx.DoMyExceptionEvent("22:" & ex.Message)
         End Try
-    End Sub
+    End Function
     ''' <summary>
     ''' this function will create contact's display name automatically
     ''' </summary>
@@ -676,7 +677,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
             objEx.DoMyExceptionEvent("32:" & ex.Message)
         End Try
     End Sub
-    Private Sub ToolStripcmsEmailAddress1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToolStripcmsEmailAddress1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripcmsEmailAddress1.Click
         Try
             btnEmailAddress.Text = ToolStripcmsEmailAddress1.Text
         Catch ex As Exception

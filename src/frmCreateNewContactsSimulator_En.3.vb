@@ -6,7 +6,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
   ''' <summary>
   ''' Shows the chosen menu item's label as the text of btnEmailAddress.
   ''' </summary>
-  Private Sub ToolStripcmsEmailAddress2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub ToolStripcmsEmailAddress2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripcmsEmailAddress2.Click
     Try
       btnEmailAddress.Text = ToolStripcmsEmailAddress2.Text
     Catch ex As Exception
@@ -18,7 +18,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
 #End Region
 
 #Region "Function For Email Address KryptonContextMenuItem"
-  Private Sub ToolStripcmsEmailAddress3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub ToolStripcmsEmailAddress3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripcmsEmailAddress3.Click
     Try
       btnEmailAddress.Text = ToolStripcmsEmailAddress3.Text
     Catch ex As Exception
@@ -32,7 +32,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
   ''' Runs every time the box loses focus, so leaving it again with text in it calls AddEmailAddress
   ''' again.
   ''' </summary>
-  Private Sub txtEmailAddress_LostFocus(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub txtEmailAddress_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txtEmailAddress.LostFocus
     Try
       AddEmailAddress()
     Catch ex As Exception
@@ -82,8 +82,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
 
 #Region "Function Add Email Address on the list"
   ''' <summary>
-  ''' With bolDefaultValue False no item is added. Item 0's text is replaced by strEmail with the
-  ''' default suffix, so the list keeps one entry.
+  ''' With bolDefaultValue False the address is added after the others, without the default suffix.
   ''' </summary>
   Public Sub AddEmailsList(ByVal strEmail As String, ByVal bolDefaultValue As Boolean)
     Try
@@ -99,8 +98,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
         ' Records where the default entry sits in lstEmails.
         intDefaultEmailIndex = objNew.Index()
       Else
-        objNew = lstEmails.Items(0)
-        lstEmails.Items(objNew.Index).Text = strEmail & " (Default E-Mail)"
+        objNew = lstEmails.Items.Add(strEmail)
       End If
 
       lstEmails.Columns(0).Width = 350
@@ -116,7 +114,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
 #End Region
 
 #Region "Function to Open the Address Book"
-  Private Sub btnAddressBook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub btnAddressBook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddressBook.Click
     Try
       frmAddressBook.Show()
     Catch ex As Exception
@@ -142,7 +140,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
 #End Region
 
 #Region "Function Detail Button Pressed"
-  Private Sub btnDetail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub btnDetail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDetail.Click
     Try
       grpFieldsHeaderMessage.Visible = False
       grpFieldsHeaderMessageDetail.Visible = True
@@ -189,7 +187,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
 #End Region
 
 #Region "Function Right Text Align Button Pressed"
-  Private Sub btnTextFormatAlignRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub btnTextFormatAlignRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTextFormatAlignRight.Click
     Try
       ' The alignment is applied first. If this click unchecked the button, alignment falls back
       ' to Left and btnTextFormatAlignLeft goes to CheckAlignButton.
@@ -207,7 +205,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
 #End Region
 
 #Region "Function Center Text Align Button Pressed"
-  Private Sub btnTextFormatAlignCenter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub btnTextFormatAlignCenter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTextFormatAlignCenter.Click
     Try
       Me.rtbNotes.SelectionAlignment = HorizontalAlignment.Center
       If btnTextFormatAlignCenter.Checked Then
@@ -223,7 +221,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
 #End Region
 
 #Region "Function Left Text Align Button Pressed"
-  Private Sub btnTextFormatAlignLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub btnTextFormatAlignLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTextFormatAlignLeft.Click
     Try
       ' Unchecking Left still leaves the text left-aligned. CheckAlignButton is called only when
       ' the button ends up checked.
@@ -260,7 +258,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
 #End Region
 
 #Region "Function Right To Left Direction Button Pressed"
-  Private Sub btnRtlDirection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub btnRtlDirection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRtlDirection.Click
     Try
       ' Clicking the checked button again unchecks it, and the Else branch checks it back. One of
       ' RTL/LTR always stays checked. Only the alignment changes here, not RightToLeft.
@@ -277,7 +275,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
 #End Region
 
 #Region "Function Left To Right Direction Button Pressed"
-  Private Sub btnLtrDirection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub btnLtrDirection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLtrDirection.Click
     Try
       If Me.btnLtrDirection.Checked Then
         Me.rtbNotes.SelectionAlignment = HorizontalAlignment.Left
@@ -457,7 +455,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
 #End Region
 
 #Region "Function Show or Hide Pargraph Mark"
-  Private Sub btnTextFormatParagraphMark_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub btnTextFormatParagraphMark_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTextFormatParagraphMark.Click
     Try
       ' Checked here is the state after the click.
       If btnTextFormatParagraphMark.Checked = True Then
@@ -472,7 +470,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
 #End Region
 
 #Region "Function  User changed his selection on the text box"
-  Private Sub rtbNotes_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+  Private Sub rtbNotes_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rtbNotes.SelectionChanged
     Try
       ' While CopyFormat is on, moving the selection applies the stored format instead of reading
       ' the selection into objEditor.
@@ -496,7 +494,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
 #End Region
 
 #Region "Function  User Changed Character format Using Format Copy"
-  Private Sub rtbNotes_MouseCaptureChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+  Private Sub rtbNotes_MouseCaptureChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rtbNotes.MouseCaptureChanged
     Try
       ' The stored format is applied to the new selection first. Reading the selection back
       ' afterwards leaves objEditor matching what the document now shows.
@@ -515,7 +513,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
   ''' Focus in the notes box enables the ribbon. Nothing disables it on focus loss;
   ''' TimerEnabeld_Tick does that by polling.
   ''' </summary>
-  Private Sub rtbNotes_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+  Private Sub rtbNotes_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles rtbNotes.GotFocus
     Try
       EnableDisableButtons(True)
     Catch ex As Exception
@@ -637,7 +635,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
   ''' Each tick rechecks focus. How soon the ribbon is disabled after leaving the notes box depends
   ''' on the timer interval.
   ''' </summary>
-  Private Sub TimerEnabeld_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub TimerEnabeld_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerEnabeld.Tick
     Try
       ObjectFocus()
     Catch ex As Exception

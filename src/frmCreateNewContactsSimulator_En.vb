@@ -30,7 +30,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
 
 #Region "Control"
 
-    Private Sub CreateNewContactsSimulator_Load(sender As Object, e As EventArgs)
+    Private Sub CreateNewContactsSimulator_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
 
             grpFieldsHeaderMessage.Visible = True
@@ -62,7 +62,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
     ''' These values are shared with the rest of the program. Resetting them here makes the next
     ''' opening of this window start as a new contact.
     ''' </summary>
-    Private Sub frmCreateNewContactsSimulator_En_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub frmCreateNewContactsSimulator_En_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Try
             strEditCase = ""
             intContactID = 0
@@ -87,7 +87,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
             objEx.DoMyExceptionEvent("3:" & ex.Message)
         End Try
     End Sub
-    Private Sub tabCtrlMainMenu_Selected(sender As Object, e As ComponentFactory.Krypton.Navigator.KryptonPageEventArgs)
+    Private Sub tabCtrlMainMenu_Selected(sender As Object, e As ComponentFactory.Krypton.Navigator.KryptonPageEventArgs) Handles tabCtrlMainMenu.Selected
         Try
 
 
@@ -222,7 +222,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
             objEx.DoMyExceptionEvent("6:" & ex.Message)
         End Try
     End Sub
-    Private Sub txtAllName_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtAllName_TextChanged(sender As Object, e As EventArgs) Handles txtAllName.TextChanged
         Try
             ' The full name is split on single spaces, so two spaces in a row yield an empty token
             ' that still counts as a name part. When Title holds text the first token is dropped,
@@ -286,7 +286,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
     ''' Rebuilds the display-name choices from getDisplayName and selects the first one. With no
     ''' choices, the box is left empty.
     ''' </summary>
-    Private Sub txtAllName_LostFocus(sender As Object, e As EventArgs)
+    Private Sub txtAllName_LostFocus(sender As Object, e As EventArgs) Handles txtAllName.LostFocus
         Try
             comCalsification.Items.Clear()
             Dim tmparrDisplayName As String() = getDisplayName()
@@ -303,28 +303,28 @@ Partial Public Class frmCreateNewContactsSimulator_En
             objEx.DoMyExceptionEvent("8:" & ex.Message)
         End Try
     End Sub
-    Private Sub txtCompany_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtCompany_TextChanged(sender As Object, e As EventArgs) Handles txtCompany.TextChanged
         Try
             usrCntl2.lblHome_Contacts_Details_Info2.Text = txtCompany.Text.Trim
         Catch ex As Exception
             objEx.DoMyExceptionEvent("9:" & ex.Message)
         End Try
     End Sub
-    Private Sub txtJob_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtJob_TextChanged(sender As Object, e As EventArgs) Handles txtJob.TextChanged
         Try
             usrCntl2.lblHome_Contacts_Details_Info3.Text = txtJob.Text.Trim
         Catch ex As Exception
             objEx.DoMyExceptionEvent("10:" & ex.Message)
         End Try
     End Sub
-    Private Sub txtEmailAddress_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtEmailAddress_TextChanged(sender As Object, e As EventArgs) Handles txtEmailAddress.TextChanged
         Try
             usrCntl2.lblHome_Contacts_Details_Info4.Text = txtEmailAddress.Text.Trim
         Catch ex As Exception
             objEx.DoMyExceptionEvent("11:" & ex.Message)
         End Try
     End Sub
-    Private Sub txtWorkPhone_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtWorkPhone_TextChanged(sender As Object, e As EventArgs) Handles txtWorkPhone.TextChanged
         Try
             usrCntl2.lblHome_Contacts_Details_Info5.Text = txtWorkPhone.Text.Trim
         Catch ex As Exception
@@ -333,8 +333,8 @@ Partial Public Class frmCreateNewContactsSimulator_En
     End Sub
     Private Sub btnSaveAndClose_Click(sender As Object, e As EventArgs) Handles btnSaveAndClose.Click
         Try
-            ' The contact is saved before this window and the new-entry chooser close.
-            SaveContact()
+            ' This window and the new-entry chooser close only when the contact was saved.
+            If Not SaveContact() Then Exit Sub
             Me.Close()
 
             ' The chooser window is closed only when this window was opened through it.
@@ -357,5 +357,12 @@ Partial Public Class frmCreateNewContactsSimulator_En
         End Try
     End Sub
 #End Region
+
+    Dim objEx As New UnhandledExceptionRegister.cls_Exception
+    Private objEditor As New clsSimFont(Nothing, Nothing)
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
 
 End Class

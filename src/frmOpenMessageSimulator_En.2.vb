@@ -1,7 +1,7 @@
 Partial Public Class frmOpenMessageSimulator_En
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Private Sub lstViewAttachments_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub lstViewAttachments_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles lstViewAttachments.SelectedIndexChanged
         ' Any exception from building the path or opening the file is ignored, with no message
         ' shown.
         Try

@@ -64,7 +64,7 @@ Partial Public Class frmOpenMessageSimulator_En
     Friend WithEvents txtFrom As System.Windows.Forms.TextBox
     Friend WithEvents lstViewAttachments As System.Windows.Forms.ListView
     Friend WithEvents cmsHomeTagsFollowUp As System.Windows.Forms.ContextMenuStrip
-    Private Sub tabCtrlMainMenu_Selected(ByVal sender As Object, ByVal e As ComponentFactory.Krypton.Navigator.KryptonPageEventArgs)
+    Private Sub tabCtrlMainMenu_Selected(ByVal sender As Object, ByVal e As ComponentFactory.Krypton.Navigator.KryptonPageEventArgs) Handles tabCtrlMainMenu.Selected
         Try
             Dim tabname As ComponentFactory.Krypton.Docking.KryptonDockableNavigator = CType(sender, ComponentFactory.Krypton.Docking.KryptonDockableNavigator)
             ' The File tab stretches the navigator to the form height less 40 pixels and opens the
@@ -167,7 +167,7 @@ Partial Public Class frmOpenMessageSimulator_En
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents btnMessage As System.Windows.Forms.Button
     Friend WithEvents tlpFileLeftMenu As System.Windows.Forms.TableLayoutPanel
-    Private Sub btnReply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnReply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReply.Click
         Try
             Dim frmMessage As New frmCreateMessageSimulator_En(eMessageState.Reply)
             With frmMessage
@@ -184,7 +184,7 @@ Partial Public Class frmOpenMessageSimulator_En
             objEx.DoMyExceptionEvent("5:" & ex.Message)
         End Try
     End Sub
-    Private Sub btnReplyAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnReplyAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReplyAll.Click
         Try
             Dim frmMessage As New frmCreateMessageSimulator_En(eMessageState.Reply)
             With frmMessage
@@ -200,7 +200,7 @@ Partial Public Class frmOpenMessageSimulator_En
         End Try
 
     End Sub
-    Private Sub btnForward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnForward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnForward.Click
         Try
             ' Forward sets only the subject. To is left empty.
             Dim frmMessage As New frmCreateMessageSimulator_En(eMessageState.Forwared)
@@ -214,7 +214,7 @@ Partial Public Class frmOpenMessageSimulator_En
             objEx.DoMyExceptionEvent("7:" & ex.Message)
         End Try
     End Sub
-    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
 
             If EVVENIXMessage.Show(objGlobalKeys.GetKey(41, EVVENIXLanguage.Nothing), MessageBoxButtons.YesNo, MessageBoxIcon.Question, FormStartPosition.CenterParent, False, "Message") = Windows.Forms.DialogResult.Yes Then
@@ -326,7 +326,7 @@ Partial Public Class frmOpenMessageSimulator_En
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
-    Private Sub cmsHomeTagsFollowUp_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmsHomeTagsFollowUp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmsHomeTagsFollowUp.Click
         Try
             ' Items 2 and 3 both send 8, and items 0, 4 and 5 all send 6. Only item 9 clears,
             ' sending 3. Items 6 to 8 change nothing here but still reach the button refresh
@@ -360,13 +360,13 @@ Partial Public Class frmOpenMessageSimulator_En
                 frmOutLookMainSimulator_En.FollowUpStatus(3, 0)
 
             End If
-            frmOutLookMainSimulator.CreateToolsCalendarEmailsButtons()
+            frmOutLookMainSimulator_En.CreateToolsCalendarEmailsButtons()
 
         Catch ex As Exception
             objEx.DoMyExceptionEvent("13:" & ex.Message)
         End Try
     End Sub
-    Private Sub cmsHomeTagsFollowUp_Opened(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmsHomeTagsFollowUp_Opened(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmsHomeTagsFollowUp.Opened
         Try
             ' With no message ID there is no row to read the stored flag from.
             If intCurrentMessageID = 0 Then Exit Sub
@@ -447,7 +447,7 @@ Partial Public Class frmOpenMessageSimulator_En
     End Sub
     Private WithEvents btnSaveAttachments As ComponentFactory.Krypton.Toolkit.KryptonButton
 
-    Private Sub lstViewAttachments_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lstViewAttachments_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstViewAttachments.DoubleClick
 
         Try
             ' The suggested file name is always that of the first attachment, whichever item was

@@ -25,7 +25,7 @@ Module mdlOutlookDialogs
         {"Unread mail", "البريد غير المقروء"}, {"Mail flagged for follow up", "البريد الموضوع عليه علامة متابعة"},
         {"Mail either unread or flagged for follow up", "البريد غير المقروء أو الموضوع عليه علامة متابعة"},
         {"Important mail", "البريد المهم"}, {"Mail with attachments", "البريد الذي يحتوي على مرفقات"},
-        {"Address Book: Contacts", "دفتر العناوين: جهات الاتصال"}, {"E-mail Address", "عنوان البريد الإلكتروني"},
+        {"Address Book: Contacts", "دفتر العناوين: جهات الاتصال"}, {"Select Names: Contacts", "تحديد الأسماء: جهات الاتصال"}, {"E-mail Address", "عنوان البريد الإلكتروني"},
         {"Contact Group", "مجموعة جهات اتصال"}, {"Members:", "الأعضاء:"}, {"Appointment", "موعد"}, {"Subject:", "الموضوع:"},
         {"Start time:", "وقت البدء:"}, {"End time:", "وقت الانتهاء:"}, {"Task", "مهمة"}, {"Start date:", "تاريخ البدء:"},
         {"Due date:", "تاريخ الاستحقاق:"}, {"Status:", "الحالة:"},
