@@ -325,6 +325,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
         Catch ex As Exception
             objEx.DoMyExceptionEvent("22:" & ex.Message)
         End Try
+        Return False
     End Function
     ''' <summary>
     ''' this function will create contact's display name automatically
