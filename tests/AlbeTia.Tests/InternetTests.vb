@@ -1,0 +1,91 @@
+Imports AlbeTia.TORVATEC.DataAccessLayer
+
+Public Class InternetTests
+
+    ''' <summary>Builds the Internet part's database from src/DB/Internet.sql where StartPart looks for it, an Arabic candidate's browser reads its options; then strWork runs on it.</summary>
+    Private Sub MakeDb(strWork As String)
+        Dim strPath As String = IO.Path.GetTempPath() & "04000101.accdb"
+        IO.File.Delete(strPath)
+        Dim strDir As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until IO.Directory.Exists(IO.Path.Combine(strDir, "src", "DB"))
+            strDir = IO.Path.GetDirectoryName(strDir.TrimEnd("/"c))
+        Loop
+        Dim p = Process.Start(New ProcessStartInfo("sqlite3", "-bail """ & strPath & """ "".read " & IO.Path.Combine(strDir, "src", "DB", "Internet.sql") & """") With {.UseShellExecute = False})
+        p.WaitForExit()
+        Assert.AreEqual(0, p.ExitCode)
+        strGlobalInternetDNS = strProvider & strPath
+        objGlobalCandidate = New Candidate() With {.CAN_Language = Language.Arabic}
+        Assert.IsTrue(InternetDB.GetOptions())
+        For Each s In strWork.Split({";" & vbLf}, StringSplitOptions.RemoveEmptyEntries)
+            Assert.IsTrue(DBClass.ExecuteNoneQuery(s, strGlobalInternetDNS))
+        Next
+        InternetDB.LastAction = eURLAction.NoAction
+    End Sub
+
+    Private Shared Function Row(strSQL As String) As Object()
+        Return DBClass.ExecuteSelect(strSQL, strGlobalInternetDNS).Rows(0).ItemArray
+    End Function
+
+    <Test>
+    Public Sub AnAddressShownIsRecordedInHistoryAndAgainAsARefresh()
+        MakeDb("")
+        Dim frm As New InternetMain11
+        frm.NavigateWeb("www.society.example/solneren")
+        Assert.AreEqual({"solneren_ar_true.htm", 1L, 0L}, Row("select hisHeader, hisVisited, hisRefresh from History where hisURL = 'http://www.society.example/solneren/default_ar_true'"))
+        Assert.AreEqual("http://www.society.example/solneren/default_ar_true", frm.cmbAddress.Text)
+        frm.NavigateWeb("www.society.example/solneren")
+        Assert.AreEqual({1L, 2L, 1L}, Row("select count(*), max(hisVisited), max(hisRefresh) from History"))
+        Assert.AreEqual({CLng(eURLAction.NoAction), CLng(eURLAction.Refresh)}, DBClass.ExecuteSelect("select pac_action from URLAction order by pac_id", strGlobalInternetDNS).Rows.Cast(Of DataRow).Select(Function(r) CLng(r(0))).ToArray())
+        frm.Dispose()
+    End Sub
+
+    <Test>
+    Public Sub TheAddFavoriteDialogStoresThePageAtTheTopOfFavorites()
+        MakeDb("")
+        strFavoriteName = "Society"
+        strFavoriteURL = "http://www.society.example/default_ar_true"
+        Dim frm As New frmAddFavorite
+        frm.Show()
+        frm.btnOK.PerformClick()
+        Assert.AreEqual({"Society", "http://www.society.example/default_ar_true", 0L}, Row("select favHeader, favURL, favParentFolder from favorites where favID = 3"))
+        Assert.IsFalse(frm.Visible)
+    End Sub
+
+    <Test>
+    Public Sub TheStatusBarItemHidesTheBarAndSavesTheOption()
+        MakeDb("")
+        Dim frm As New InternetMain11
+        frm.mnStatusBar.PerformClick()
+        Assert.AreEqual({False, False}, {frm.mnStatusBar.Checked, objOptions.ShowStatusBar})
+        Assert.AreEqual(False, Row("select optStatusBar from InternetOptions where optID = 1")(0))
+        frm.Dispose()
+    End Sub
+
+    <Test>
+    Public Sub Part42MarksTheBrowsingRecordedInItsDatabase()
+        MakeDb("INSERT INTO History(hisHeader, hisURL, hisLastDate, hisVisited) VALUES ('solneren_ar_true.htm', 'http://www.society.example/solneren/default_ar_true', '1/1/2025', 1), ('akms_ar_true.htm', 'http://www.akms.example/default_ar_true', '1/1/2025', 1);" & vbLf &
+            "INSERT INTO favorites(favHeader, favURL, favParentFolder) VALUES ('Society', 'http://www.society.example/default_ar_true', 0);" & vbLf &
+            "UPDATE InternetOptions SET optHomePage = 'http://www.society.example/', optStatusBar = 0;" & vbLf)
+        Assert.AreEqual({513L, 514L, 515L, 516L, 517L}, Correct())
+        Assert.AreEqual(100.0, objGlobalCandidate.Can_Mark)
+        MakeDb("")
+        Assert.AreEqual(Array.Empty(Of Long), Correct())
+    End Sub
+
+    ''' <summary>Corrects part 42 on the database made last; gives the ids marked right.</summary>
+    Private Function Correct() As Long()
+        objGlobalExam = New Exam() With {.EXAM_PARTS_NO = 1}
+        tblGlobalQuestionReport = New DataTable
+        tblGlobalQuestionReport.Columns.Add("rep_sub_ques_id", GetType(Long))
+        tblGlobalQuestionReport.Columns.Add("rep_answer", GetType(Boolean))
+        tblGlobalQuestionReport.Columns.Add("rep_ques_report", GetType(String))
+        tblGlobalQuestionReport.Columns.Add("rep_part_id", GetType(Integer))
+        tblGlobalQuestionReport.Columns.Add("rep_part_number", GetType(String))
+        tblGlobalQuestionReport.Columns.Add("rep_ques_id", GetType(String))
+        Dim objPart As New Part_42
+        objPart.CorrectPart(42)
+        Assert.AreEqual(5, tblGlobalQuestionReport.Rows.Count)
+        Return tblGlobalQuestionReport.Rows.Cast(Of DataRow).Where(Function(r) r("rep_answer")).Select(Function(r) CLng(r("rep_sub_ques_id"))).ToArray()
+    End Function
+
+End Class
