@@ -377,8 +377,8 @@ Partial Public Class InternetMain11
     End Sub
 
     Private Sub mnInternetOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnInternetOptions.Click
-        Dim frm As New frmTemporaryInternetFilesAndHistorySettings
-        frm.ShowDialog(Me)
+        Dim frm As New frmInternetOptions
+        If frm.ShowDialog(Me) = DialogResult.OK Then tsdHomeSub.Text = objOptions.HomePage
     End Sub
 
     Private Sub mnFavourites_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnFavourites.Click, mnHistory.Click, tsbtnView.Click, btnCloseView.Click

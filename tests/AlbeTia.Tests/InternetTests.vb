@@ -52,12 +52,18 @@ Public Class InternetTests
     End Sub
 
     <Test>
-    Public Sub TheStatusBarItemHidesTheBarAndSavesTheOption()
+    Public Sub TheStatusBarItemAndInternetOptionsSaveTheirOptions()
         MakeDb("")
         Dim frm As New InternetMain11
         frm.mnStatusBar.PerformClick()
         Assert.AreEqual({False, False}, {frm.mnStatusBar.Checked, objOptions.ShowStatusBar})
         Assert.AreEqual(False, Row("select optStatusBar from InternetOptions where optID = 1")(0))
+        Dim frmOptions As New frmInternetOptions
+        frmOptions.Show()
+        frmOptions.txtHomePage.Text = "http://www.society.example/"
+        frmOptions.btnOK.PerformClick()
+        Assert.AreEqual({"http://www.society.example/", False}, Row("select optHomePage, optStatusBar from InternetOptions where optID = 1"))
+        frmOptions.Dispose()
         frm.Dispose()
     End Sub
 
