@@ -463,6 +463,11 @@ Public Enum MessageImages
     imgFollowupNextWeek
 End Enum
 
+''' <summary>Columns of the message list.</summary>
+Public Enum OUTLOOKMESSAGE
+    followUp = 2
+End Enum
+
 ''' <summary>Mail folder IDs (fld_ID); IDs up to Contacts are the account roots.</summary>
 Public Enum OutlookFolders
     Contacts = 3

@@ -3,6 +3,12 @@ Imports System.Threading.Thread
 Partial Public Class frmOutLookMainSimulator_En
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
+    Private bolActiveSelectFolder As Boolean
+
+    Public intCurrentContactsFolder As Integer
+    Public intCurrentContactsGroup As String
+    Public bolSearhFolders As Boolean
+
     '[Outlook_Add_groups_to_Contact]
     Private Sub LoadGroups()
         Try
@@ -64,7 +70,7 @@ Partial Public Class frmOutLookMainSimulator_En
                     ' last character gives "12;-5", so Split returns {"12","-5"} with no empty
                     ' entry for CInt to fail on. Positive ids are contacts and negative ids are
                     ' groups.
-                    strSelectIDs = Left(strSelectIDs, Len(strSelectIDs) - 1)
+                    strSelectIDs = Microsoft.VisualBasic.Left(strSelectIDs, Len(strSelectIDs) - 1)
                     Dim strArraySelectIDs As String() = strSelectIDs.Split(";")
                     ' Dropping on a folder moves contacts into it and clears their group (0).
                     ' Dropped groups move with ChangeGroupFolder using their positive id.

@@ -286,9 +286,9 @@ Partial Public Class frmOutLookMainSimulator_En
                 If EVVENIXMessage.Show(GlobalDeclarations.objGlobalKeys.GetKey("key_deleted_items", EVVENIXLanguage.[Nothing]), MessageBoxButtons.YesNo, MessageBoxIcon.Question, FormStartPosition.CenterParent, False, "Message") = DialogResult.Yes Then
 
                     For Each Item As ListViewItem In lstViewMessages.Items
-                        intIndex = lstViewMessages.SelectedItems(0).Index
+                        intIndex = Item.Index
 
-                        Dim intOldMsgFolderID As Integer = CInt(lstViewMessages.SelectedItems(0).Tag)
+                        Dim intOldMsgFolderID As Integer = CInt(Item.Tag)
 
                         OutlookDB.DeleteMsg(CInt(Item.Tag), True)
 

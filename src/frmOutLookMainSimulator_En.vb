@@ -2,7 +2,7 @@ Partial Public Class frmOutLookMainSimulator_En
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
 #Region "Declare general variables"
-    Private objEx As UnhandledExceptionRegister.cls_Exception
+    Private objEx As New UnhandledExceptionRegister.cls_Exception
 #End Region
 
 #Region "Forms Controls Procedure"
@@ -53,6 +53,27 @@ Partial Public Class frmOutLookMainSimulator_En
     Friend WithEvents ListViewTasks As System.Windows.Forms.ListView
 
 #Region "Ribbon/ Navigator"
+
+    ''' <summary>
+    ''' In the order of the Arabic window's Load: the Home tab and the Mail page, the folders, the message list's
+    ''' columns and its sub-item images (LVS_EX_SUBITEMIMAGES, 2, for the follow-up icons), then the Inbox.
+    ''' </summary>
+    Private Sub frmOutLookMainSimulator_En_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Me.tabCtrlMainMenu.SelectedIndex = 1
+            Me.kryptonNavigatorMain.SelectedPage = Me.kryptonPageMail
+            Me.LoadFolders(False)
+            Me.lstViewMessages.Columns.Clear()
+            Me.lstViewMessages.Columns.AddRange({Me.colFrom, Me.colSubject, Me.colPriority})
+            SendMessage(Me.lstViewMessages.Handle, LVM_SETEXTENDEDLISTVIEWSTYLE, 2, 2)
+            intMessageFolder = 4
+            Me.FillMessages(intMessageFolder, 0)
+            Me.checkToOpen()
+            CreateToolsCalendarEmailsButtons()
+        Catch ex As Exception
+            Me.objEx.DoMyExceptionEvent("2:" & ex.Message)
+        End Try
+    End Sub
 
     Private SelectedNode As TreeNode
     ''' <summary>
@@ -390,10 +411,10 @@ Partial Public Class frmOutLookMainSimulator_En
                 ' typed text instead of writing the hint back.
                 bolGetAllContact = False
                 bolSetSearchContact = False
-                ' Selecting Tasks first makes the return to Contacts a real page change, so the
-                ' Contacts branch runs again. The Tasks branch, including its task loading, also
-                ' runs in between.
-                Me.kryptonNavigatorMain.SelectedPage = kryptonPageTasks
+                ' Selecting the view options page first makes the return to Contacts a real page
+                ' change, so the Contacts branch runs again. That page writes no prompt over the
+                ' typed text, which the Contacts branch then searches for.
+                Me.kryptonNavigatorMain.SelectedPage = btnNavagitionOptions
                 Me.kryptonNavigatorMain.SelectedPage = kryptonPageContacts
                 Exit Sub
 
