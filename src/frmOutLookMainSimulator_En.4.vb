@@ -148,11 +148,11 @@ Partial Public Class frmOutLookMainSimulator_En
                     ' The selected message was already removed above, so it is not matched again
                     ' here.
                     For intI = lstViewMessages.Items.Count - 1 To 0 Step -1
-                        ' Assumes column 0 holds the sender name and column 2 holds the message
+                        ' Assumes column 0 holds the sender name; the row's Tag is the message
                         ' code. Matching is by exact display text, so every listed message showing
                         ' the same sender name is moved too.
                         If lstViewMessages.Items.Item(intI).SubItems(0).Text = strSenderName Then
-                            OutlookDB.ChangeMsgFolder(9, lstViewMessages.Items.Item(intI).SubItems(2).Text)
+                            OutlookDB.ChangeMsgFolder(9, lstViewMessages.Items.Item(intI).Tag)
                             lstViewMessages.Items.RemoveAt(intI)
                         End If
                     Next
