@@ -1,0 +1,196 @@
+Public Class OutlookArabicTests
+
+    Private frmOutlook As frmOutLookMainSimulator
+    Private lstFormsBefore As List(Of Form)
+
+    ''' <summary>
+    ''' Builds the Arabic Outlook database from src/DB/outlook_schema.sql and outlook_ar.sql and points the
+    ''' simulator at it, as Part_45's StartPart does; then opens the main window for an Arabic candidate.
+    ''' </summary>
+    <SetUp>
+    Public Sub OpenOutlook()
+        Dim strPath As String = IO.Path.Combine(IO.Path.GetTempPath(), "outlook_ar_tests.accdb")
+        IO.File.Delete(strPath)
+        Dim strDir As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until IO.Directory.Exists(IO.Path.Combine(strDir, "src", "DB"))
+            strDir = IO.Path.GetDirectoryName(strDir.TrimEnd("/"c))
+        Loop
+        Dim strDB As String = IO.Path.Combine(strDir, "src", "DB")
+        Dim p = Process.Start(New ProcessStartInfo("sqlite3", "-bail """ & strPath & """ "".read " & IO.Path.Combine(strDB, "outlook_schema.sql") & """ "".read " & IO.Path.Combine(strDB, "outlook_ar.sql") & """") With {.UseShellExecute = False})
+        p.WaitForExit()
+        Assert.AreEqual(0, p.ExitCode)
+        strGlobalOutlookDNS = strProvider & strPath
+        objGlobalCandidate = New Candidate() With {.CAN_Language = Language.Arabic}
+        AnswerMessages(DialogResult.Yes)
+        lstFormsBefore = Application.OpenForms.Cast(Of Form).ToList
+        frmOutlook = Global.AlbeTia.My.MyProject.Forms.frmOutLookMainSimulator
+        frmOutlook.Show()
+    End Sub
+
+    <TearDown>
+    Public Sub CloseOutlook()
+        For Each frmOpen As Form In Application.OpenForms.Cast(Of Form).Except(lstFormsBefore).ToList
+            frmOpen.Dispose()
+        Next
+        frmOutlook.Dispose()
+        Global.AlbeTia.My.MyProject.Forms.frmFolder.Dispose()
+        Global.AlbeTia.My.MyProject.Forms.frmNewOutlookFolder.Dispose()
+    End Sub
+
+    ''' <summary>Once frmDialog shows (a modal dialog the next step opens), does what the candidate does in it.</summary>
+    Private Sub WhenShown(ByVal frmDialog As Form, ByVal actCandidate As Action)
+        Dim tmrWait As New Timer With {.Interval = 50, .Enabled = True}
+        AddHandler tmrWait.Tick, Sub()
+                                     If Not frmDialog.Visible Then Exit Sub
+                                     tmrWait.Dispose()
+                                     actCandidate()
+                                 End Sub
+    End Sub
+
+    Private Function Folder(ByVal strName As String) As DataRow
+        Return OutlookDB.GetOutFolders(0).Rows.Cast(Of DataRow).FirstOrDefault(Function(r) r("fld_Name") = strName)
+    End Function
+
+    Private Function SelectNode(ByVal intFolderID As Integer) As TreeNode
+        frmOutlook.treeViewMailFolders.SelectedNode = AllNodes(frmOutlook.treeViewMailFolders.Nodes).First(Function(n) n.Tag = intFolderID)
+        Return frmOutlook.treeViewMailFolders.SelectedNode
+    End Function
+
+    Private Function AllNodes(ByVal nodes As TreeNodeCollection) As IEnumerable(Of TreeNode)
+        Return nodes.Cast(Of TreeNode).SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes)))
+    End Function
+
+    Private Function AllControls(ByVal ctlParent As Control) As IEnumerable(Of Control)
+        Return ctlParent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    Private Sub SelectMessage(ByVal intMsgID As Integer)
+        frmOutlook.lstViewMessages.Items.Cast(Of ListViewItem).First(Function(i) i.Tag = intMsgID).Selected = True
+    End Sub
+
+    ''' <summary>Clicks one of the form's own (private) buttons.</summary>
+    Private Sub Click(ByVal frmOwner As Form, ByVal strButton As String)
+        CType(frmOwner.GetType().GetProperty(strButton, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frmOwner), Button).PerformClick()
+    End Sub
+
+    <Test>
+    Public Sub AFolderIsCreatedRenamedAndDeletedFromTheFolderMenus()
+        SelectNode(OutlookFolders.Inbox)
+        Dim frmNew As frmFolder = Global.AlbeTia.My.MyProject.Forms.frmFolder
+        WhenShown(frmNew, Sub()
+                              frmNew.txtName.Text = "Projects"
+                              frmNew.btnOK.PerformClick()
+                          End Sub)
+        frmOutlook.cmnuItemNewFolder.PerformClick()
+        Dim rowNew As DataRow = Folder("Projects")
+        Assert.AreEqual(CInt(OutlookFolders.Inbox), rowNew("fld_Parent"))
+        Assert.AreEqual("Projects", SelectNode(rowNew("fld_ID")).Text, "the tree shows the new folder")
+
+        Dim frmName As frmNewOutlookFolder = Global.AlbeTia.My.MyProject.Forms.frmNewOutlookFolder
+        WhenShown(frmName, Sub()
+                               frmName.txtFolderName.Text = "Work"
+                               frmName.btnOK.PerformClick()
+                           End Sub)
+        frmOutlook.cmnuItemRenameFolder.PerformClick()
+        Assert.AreEqual("Work", SelectNode(rowNew("fld_ID")).Text)
+
+        ' Deleting moves the folder to Deleted Items; deleting it there removes it for good.
+        frmOutlook.tsMailDeleteFolder.PerformClick()
+        Assert.AreEqual(CInt(OutlookFolders.DeletedItems), Folder("Work")("fld_Parent"))
+        SelectNode(rowNew("fld_ID"))
+        frmOutlook.tsMailDeleteFolder.PerformClick()
+        Assert.IsNull(Folder("Work"))
+        Assert.AreEqual(2, MessageTexts.Count)
+        StringAssert.Contains("العناصر المحذوفة", MessageTexts(0))
+        StringAssert.Contains("نهائيا", MessageTexts(1))
+    End Sub
+
+    <Test>
+    Public Sub AMessageIsMarkedReadThenUnreadAndDeletedFromTheMessageMenu()
+        SelectNode(OutlookFolders.Inbox)
+        SelectMessage(35)
+        frmOutlook.cmnuItemMarkAsRead.PerformClick()
+        Assert.IsTrue(OutlookDB.GetOneMessage(35).Rows(0)("msgRead"))
+        SelectMessage(35)
+        frmOutlook.cmnuItemMarkAsUnread.PerformClick()
+        Assert.IsFalse(OutlookDB.GetOneMessage(35).Rows(0)("msgRead"))
+
+        ' Deleting moves the message to Deleted Items; deleting it there removes it for good.
+        SelectMessage(34)
+        frmOutlook.cmnuItemDeleteMessage.PerformClick()
+        Assert.AreEqual(CInt(OutlookFolders.DeletedItems), OutlookDB.GetOneMessage(34).Rows(0)("msgFolder"))
+        Assert.IsFalse(frmOutlook.lstViewMessages.Items.Cast(Of ListViewItem).Any(Function(i) i.Tag = 34))
+        SelectNode(OutlookFolders.DeletedItems)
+        SelectMessage(34)
+        frmOutlook.cmnuItemDeleteMessage.PerformClick()
+        Assert.AreEqual(0, OutlookDB.GetOneMessage(34).Rows.Count)
+        Assert.AreEqual(2, MessageTexts.Count)
+    End Sub
+
+    <Test>
+    Public Sub ANewMessageIsSentToSentItemsWithItsAttachment()
+        Dim frmNew As New frmCreateMessageSimulator(eMessageState.New)
+        frmNew.Show()
+        frmNew.txtTo.Text = "assistant@org.example"
+        frmNew.txtSubject.Text = "Reminder"
+        frmNew.rtbMessageBody.Text = "Good morning"
+        frmNew.AddAttachment(IO.Path.Combine(strArabicFolderPath, "المجمع العربي.docx"))
+        Click(frmNew, "btnSendEmail")
+
+        Dim rowSent As DataRow = OutlookDB.GetOneMessageByTo("assistant@org.example").Rows(0)
+        Assert.AreEqual({CObj(CInt(OutlookFolders.SentItems)), "Reminder", "Good morning", IO.Path.Combine(strArabicFolderPath, "المجمع العربي.docx") & ";"},
+                        {rowSent("msgFolder"), rowSent("msgSubject"), rowSent("msgBody"), rowSent("msgAttachment")})
+        Assert.IsTrue(frmNew.IsDisposed, "the message window closes once sent")
+        Assert.AreEqual(0, MessageTexts.Count)
+    End Sub
+
+    <Test>
+    Public Sub ReplyingToAnOpenedMessageMarksItReplied()
+        ' As the list's double-click does: the message to answer, then its window.
+        intMessageID = 34
+        Dim frmOpen As New frmOpenMessageSimulator(OutlookFolders.Inbox, 34)
+        frmOpen.btnReply.PerformClick()
+        Dim frmReply As frmCreateMessageSimulator = Application.OpenForms.OfType(Of frmCreateMessageSimulator).Single
+        Click(frmReply, "btnSendEmail")
+
+        Assert.IsTrue(OutlookDB.GetOneMessage(34).Rows(0)("msgIsReplayed"))
+        Dim rowSent As DataRow = OutlookDB.GetOneMessageByTo("info@academy.example").Rows(0)
+        Assert.AreEqual({CObj(CInt(OutlookFolders.SentItems)), "Re: طلب السيرة الذاتية"}, {rowSent("msgFolder"), rowSent("msgSubject")})
+    End Sub
+
+    Private Function NewContact(ByVal intClassification As Integer) As frmCreateNewContactsSimulator
+        strEditCase = "New"
+        intFolderID = 1
+        intGroupID = 0
+        Dim frmContact As frmCreateNewContactsSimulator = Global.AlbeTia.My.MyProject.Forms.frmCreateNewContactsSimulator
+        frmContact.Show()
+        frmContact.txtFirst.Text = "Omar"
+        frmContact.txtLast.Text = "Saleh"
+        frmContact.AddEmailsList("omar@mail.example", True)
+        frmContact.comCalsification.SelectedIndex = intClassification
+        Return frmContact
+    End Function
+
+    <Test>
+    Public Sub ANewContactIsSavedWithItsEmailAndListed()
+        Click(NewContact(0), "btnSaveAndClose")
+
+        Dim rowSaved As DataRow = OutlookDB.GetAllContacts().Rows.Cast(Of DataRow).Single(Function(r) r("cnt_FirstName") = "Omar")
+        Assert.AreEqual("Saleh", rowSaved("cnt_LastName"))
+        Dim objContact As New OutlookContacts
+        OutlookDB.GetContact(rowSaved("cnt_id"), objContact)
+        Assert.AreEqual({"omar@mail.example"}, objContact.EmailAddress.Where(Function(m) m.Default).Select(Function(m) m.Email).ToArray())
+        Assert.AreEqual("kryptonPageContacts", frmOutlook.kryptonNavigatorMain.SelectedPage.Name, "the contacts are shown again")
+        Assert.IsTrue(AllControls(frmOutlook.pnlListViewMessages).Any(Function(c) c.Text.Contains("Omar")), "with the new contact's card")
+        Assert.AreEqual(0, MessageTexts.Count)
+    End Sub
+
+    <Test>
+    Public Sub AContactWithoutAClassificationIsNotSaved()
+        Dim intBefore As Integer = OutlookDB.GetAllContacts().Rows.Count
+        Click(NewContact(-1), "btnSaveAndClose")
+        Assert.AreEqual(intBefore, OutlookDB.GetAllContacts().Rows.Count)
+        Assert.AreEqual(1, MessageTexts.Count, "the candidate is told to pick a classification")
+    End Sub
+
+End Class
