@@ -10,7 +10,7 @@ Partial Public Class frmCreateNewContactsSimulator
 #Region "Button Fubction"
     Private Sub btnSaveAndClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveAndClose.Click
         Try
-            SaveContact()
+            If Not SaveContact() Then Exit Sub
             Me.Close()
             ' These flags are set before the page switch below, so anything the switch triggers
             ' sees them.
@@ -308,12 +308,12 @@ Partial Public Class frmCreateNewContactsSimulator
     End Sub
 
 
-    Private Sub SaveContact()
+    Private Function SaveContact() As Boolean
         Try
             ' An empty classification stops the save with a message, and nothing is written.
             If comCalsification.Text = vbNullString Then
                 System.Windows.Forms.MessageBox.Show(objGlobalKeys.GetKey(29, EVVENIXLanguage.[Nothing]).Replace("###", vbCr), "Contact Page", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                Exit Sub
+                Return False
             End If
             Dim objItem As New OutlookContacts
             Dim objOutlookDB As New OutlookDB
@@ -330,10 +330,11 @@ Partial Public Class frmCreateNewContactsSimulator
                 ClearFields()
 
             End If
+            Return True
         Catch ex As System.Exception
             objEx.DoMyExceptionEvent("22:" + ex.Message)
         End Try
-    End Sub
+    End Function
 
 
     ''' <summary>

@@ -188,8 +188,10 @@ Public Class OutlookArabicTests
     <Test>
     Public Sub AContactWithoutAClassificationIsNotSaved()
         Dim intBefore As Integer = OutlookDB.GetAllContacts().Rows.Count
-        Click(NewContact(-1), "btnSaveAndClose")
+        Dim frmContact = NewContact(-1)
+        Click(frmContact, "btnSaveAndClose")
         Assert.AreEqual(intBefore, OutlookDB.GetAllContacts().Rows.Count)
+        Assert.IsTrue(frmContact.Visible, "the form stays open with what was typed")
         Assert.AreEqual(1, MessageTexts.Count, "the candidate is told to pick a classification")
     End Sub
 
