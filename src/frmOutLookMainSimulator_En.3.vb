@@ -402,6 +402,8 @@ Partial Public Class frmOutLookMainSimulator_En
         Dim strMessageIds As String
         Dim objDop As System.Drawing.Point
         Try
+            ' A click focuses the list, as the open commands need; under Mono it stays unfocused once another window has closed.
+            lstViewMessages.Focus()
             If lstViewMessages.SelectedItems.Count > 0 Then
 
 

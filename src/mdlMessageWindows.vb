@@ -37,12 +37,15 @@ Module mdlMessageWindows
         lstAttach.Items.Add(strFile.Split("\"c, "/"c).Last).ImageIndex = 0
     End Sub
 
-    ''' <summary>Attaches the files the candidate chooses, from the candidate's folder.</summary>
+    ''' <summary>
+    ''' Attaches the files the candidate chooses, from the candidate's folder; a file of that folder is kept as the folder,
+    ''' "\" and its name, the path the parts compare (the dialog gives "/" paths under Mono).
+    ''' </summary>
     Public Sub ChooseAttachments(ByVal frmMessage As Form, ByRef strAttachment As String, ByVal lstAttach As ListView, ByVal strFolder As String)
         Using dlgOpen As New OpenFileDialog With {.Multiselect = True, .InitialDirectory = strFolder}
             If dlgOpen.ShowDialog(frmMessage) = DialogResult.OK Then
                 For Each strFile As String In dlgOpen.FileNames
-                    AttachFile(strAttachment, lstAttach, strFile)
+                    AttachFile(strAttachment, lstAttach, If(IO.Path.GetDirectoryName(strFile).ToLower = strFolder, strFolder & "\" & IO.Path.GetFileName(strFile), strFile))
                 Next
             End If
         End Using
