@@ -3,13 +3,18 @@ Public Class OutlookDataTests
     ''' <summary>Builds the seeded Arabic Outlook database where Part_45's StartPart looks for it and points strGlobalOutlookDNS at it.</summary>
     <SetUp>
     Public Sub MakeDb()
-        Dim strPath As String = IO.Path.GetTempPath() & "04010105.accdb"
+        MakeDb("04010105.accdb", "outlook_ar.sql")
+    End Sub
+
+    ''' <summary>Builds the Outlook database strFile in the temp folder from outlook_schema.sql and strSeed and points strGlobalOutlookDNS at it.</summary>
+    Private Shared Sub MakeDb(strFile As String, strSeed As String)
+        Dim strPath As String = IO.Path.GetTempPath() & strFile
         IO.File.Delete(strPath)
         Dim strDir As String = AppDomain.CurrentDomain.BaseDirectory
         Do Until IO.Directory.Exists(IO.Path.Combine(strDir, "src", "DB"))
             strDir = IO.Path.GetDirectoryName(strDir.TrimEnd("/"c))
         Loop
-        For Each strScript In {"outlook_schema.sql", "outlook_ar.sql"}
+        For Each strScript In {"outlook_schema.sql", strSeed}
             Dim p = Process.Start(New ProcessStartInfo("sqlite3", "-bail """ & strPath & """ "".read " & IO.Path.Combine(strDir, "src", "DB", strScript) & """") With {.UseShellExecute = False})
             p.WaitForExit()
             Assert.AreEqual(0, p.ExitCode)
@@ -59,16 +64,15 @@ Public Class OutlookDataTests
         Assert.AreEqual(New Object() {"Send the CV", #3/6/2015#, 3, False}, {rowTask("Task_Subject"), rowTask("Task_DueDate"), rowTask("Task_StatusID"), IsDBNull(rowTask("Task_CompletedDate"))})
     End Sub
 
-    ''' <summary>Corrects Part_45 on the database; gives the ids marked right and the part mark.</summary>
-    Private Function Correct() As Object()
+    ''' <summary>Corrects the part on the database; gives the ids marked right and the part mark.</summary>
+    Private Function Correct(objPart As PartsBase, intPartID As Integer) As Object()
         objGlobalCandidate = New Candidate() With {.CAN_Language = Language.Arabic}
         objGlobalExam = New Exam() With {.EXAM_PARTS_NO = 1}
         tblGlobalQuestionReport = New DataTable
         For Each strColumn In {"rep_sub_ques_id", "rep_answer", "rep_ques_report", "rep_part_id", "rep_part_number", "rep_ques_id"}
             tblGlobalQuestionReport.Columns.Add(strColumn)
         Next
-        Dim objPart As New Part_45
-        objPart.CorrectPart(45)
+        objPart.CorrectPart(intPartID)
         Assert.AreEqual(6, tblGlobalQuestionReport.Rows.Count)
         Dim arrRight = tblGlobalQuestionReport.Rows.Cast(Of DataRow).Where(Function(r) CBool(r("rep_answer"))).Select(Function(r) CInt(r("rep_sub_ques_id"))).ToArray()
         Return {arrRight, objGlobalCandidate.Can_Part_Mark}
@@ -76,7 +80,7 @@ Public Class OutlookDataTests
 
     <Test>
     Public Sub TheArabicOutlookPartMarksTheCandidatesWork()
-        Assert.AreEqual(New Object() {Array.Empty(Of Integer), 0}, Correct())
+        Assert.AreEqual(New Object() {Array.Empty(Of Integer), 0}, Correct(New Part_45, 45))
 
         OutlookDB.ReadMsg(33)
         OutlookDB.ReadMsg(35)
@@ -87,7 +91,24 @@ Public Class OutlookDataTests
         OutlookDB.GetContact(33, objContact)
         OutlookDB.ForwardMsg(-1, objContact.EmailAddress.Single(Function(m) m.Default).Email & ";", IO.Path.Combine(strArabicFolderPath, "المجمع العربي.docx") & ";", OutlookFolders.SentItems,
                              "صباح الخير، أرجو الرد على الأستاذ عاصم بالسرعة الممكنة.", "الأستاذ عاصم", True, "Black")
-        Assert.AreEqual(New Object() {New Integer() {544, 545, 546, 547, 548, 549}, 100}, Correct())
+        Assert.AreEqual(New Object() {New Integer() {544, 545, 546, 547, 548, 549}, 100}, Correct(New Part_45, 45))
+    End Sub
+
+    <Test>
+    Public Sub TheEnglishOutlookPartMarksTheCandidatesWork()
+        MakeDb("04000102.accdb", "outlook_en.sql")
+        Assert.AreEqual(New Object() {Array.Empty(Of Integer), 0}, Correct(New Part_120, 120))
+
+        OutlookDB.ReadMsg(33)
+        OutlookDB.ReadMsg(35)
+        OutlookDB.ForwardMsg(34, "info@academy.example;", "", OutlookFolders.SentItems, "Greetings, I received your message with gratitude. Enclosed therewith is the C.V. of Mr. Saeed. Thank you." & vbNewLine & "--Original Message --",
+                             "Re: C.V. request", True, "Black")
+        OutlookDB.ForwardMsg(34, "certificate@org.example;", "", OutlookFolders.SentItems, "--Original Message --", "Fw: C.V. request", True, "Black")
+        Dim objContact As New OutlookContacts
+        OutlookDB.GetContact(33, objContact)
+        OutlookDB.ForwardMsg(-1, objContact.EmailAddress.Single(Function(m) m.Default).Email & ";", strEnglishFolderPath & "\Arab Society.docx;", OutlookFolders.SentItems,
+                             "Good morning, please respond to Mr. Asem as soon as possible.", "Mr. Asem", True, "Black")
+        Assert.AreEqual(New Object() {New Integer() {1503, 1504, 1505, 1506, 1507, 1508}, 100}, Correct(New Part_120, 120))
     End Sub
 
 End Class
