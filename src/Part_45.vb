@@ -191,7 +191,7 @@ Public Class Part_45
         Try
 
             dtblTemp = GetOneMessageByTo("assistant@org.example")
-            Dim strAttachment As String = IO.Path.Combine(strArabicFolderPath, "المجمع العربي.docx")
+            Dim strAttachment As String = strArabicFolderPath & "\المجمع العربي.docx"
             If dtblTemp.Rows.Count <> 0 Then
                 ' The attachment path is matched case-insensitively as a substring. The message
                 ' must also be in folder 6.

@@ -348,6 +348,8 @@ Partial Public Class frmOutLookMainSimulator
     End Sub
     Private Sub lstViewMessages_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         Try
+            ' A click focuses the list, as the open commands need; under Mono it stays unfocused once another window has closed.
+            lstViewMessages.Focus()
             If lstViewMessages.SelectedItems.Count > 0 Then
                 If e.Button = MouseButtons.Right Then
                     Dim loc As New Point

@@ -89,7 +89,7 @@ Public Class OutlookDataTests
         OutlookDB.ForwardMsg(34, "certificate@org.example;", "", OutlookFolders.SentItems, "-- الرسالة الأصلية  --", "Fw: طلب السيرة الذاتية", True, "Black")
         Dim objContact As New OutlookContacts
         OutlookDB.GetContact(33, objContact)
-        OutlookDB.ForwardMsg(-1, objContact.EmailAddress.Single(Function(m) m.Default).Email & ";", IO.Path.Combine(strArabicFolderPath, "المجمع العربي.docx") & ";", OutlookFolders.SentItems,
+        OutlookDB.ForwardMsg(-1, objContact.EmailAddress.Single(Function(m) m.Default).Email & ";", strArabicFolderPath & "\المجمع العربي.docx;", OutlookFolders.SentItems,
                              "صباح الخير، أرجو الرد على الأستاذ عاصم بالسرعة الممكنة.", "الأستاذ عاصم", True, "Black")
         Assert.AreEqual(New Object() {New Integer() {544, 545, 546, 547, 548, 549}, 100}, Correct(New Part_45, 45))
     End Sub
