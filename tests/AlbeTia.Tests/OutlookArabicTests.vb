@@ -195,4 +195,75 @@ Public Class OutlookArabicTests
         Assert.AreEqual(1, MessageTexts.Count, "the candidate is told to pick a classification")
     End Sub
 
+    <Test>
+    Public Sub AFlaggedMessageKeepsItsFlagAndBlockingItsSenderMovesHisMessagesToJunk()
+        OutlookDB.CopyMsg("asem@academy.example", "trainee@mail.example", Nothing, OutlookFolders.Inbox, "", "متابعة")
+        SelectNode(OutlookFolders.SentItems)
+        SelectNode(OutlookFolders.Inbox)
+        SelectMessage(34)
+        frmOutlook.cmsHomeTagsFollowUp.Items(1).Select()
+        frmOutlook.cmsHomeTagsFollowUp.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frmOutlook.cmsHomeTagsFollowUp, {EventArgs.Empty})
+        Assert.AreEqual(CInt(FollowUpMessage.FollowUpTomorow), OutlookDB.GetOneMessage(34).Rows(0)("msgfollowup_ID"))
+
+        SelectMessage(35)
+        frmOutlook.ToolStripcmsHomeCleanJunk1.PerformClick()
+        Dim arrAsem = OutlookDB.getMessages(9).Rows.Cast(Of DataRow).Where(Function(r) r("msgFrom") = "asem@academy.example")
+        Assert.AreEqual(2, arrAsem.Count, "both of the sender's messages are in Junk")
+        Assert.AreEqual(CInt(OutlookFolders.Inbox), OutlookDB.GetOneMessage(34).Rows(0)("msgFolder"), "another sender's stays")
+        Assert.IsFalse(frmOutlook.lstViewMessages.Items.Cast(Of ListViewItem).Any(Function(i) i.Text = "asem@academy.example"))
+        Assert.AreEqual(1, MessageTexts.Count)
+        StringAssert.Contains("asem@academy.example", MessageTexts(0))
+    End Sub
+
+    <Test>
+    Public Sub AMeetingIsSentAndAnAppointmentSavedFromTheCalendarButtons()
+        frmOutlook.kryptonNavigatorMain.SelectedPage = frmOutlook.kryptonNavigatorMain.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "kryptonPageCalendar")
+        Click(frmOutlook, "btnNewMeeting")
+        Dim frmMeeting As frmCreateNewMeeting = Application.OpenForms.OfType(Of frmCreateNewMeeting).Single
+        frmMeeting.txtTo.Text = "asem@academy.example"
+        frmMeeting.txtSubject.Text = "Plan"
+        frmMeeting.txtLocation.Text = "Hall"
+        frmMeeting.rtbMeetingDetail.Text = "Next term"
+        Click(frmMeeting, "btnSendEmail")
+        Dim rowMeeting As DataRow = OutlookDB.getMeeting(Nothing, frmMeeting.dtpStart.Value).Rows.Cast(Of DataRow).Single(Function(r) r("meet_Subject") = "Plan")
+        Assert.AreEqual({"asem@academy.example", "Hall", "Next term"}, {rowMeeting("meet_To"), rowMeeting("meet_Location"), rowMeeting("meet_Message")})
+        Dim rowSent As DataRow = OutlookDB.GetOneMessageByTo("asem@academy.example").Rows(0)
+        Assert.AreEqual({CObj(CInt(OutlookFolders.SentItems)), "Plan"}, {rowSent("msgFolder"), rowSent("msgSubject")})
+        Assert.IsTrue(frmMeeting.IsDisposed, "the meeting window closes once sent")
+
+        Click(frmOutlook, "btnNewAppointment")
+        Dim frmAppointment As frmCreateNewAppointment = Application.OpenForms.OfType(Of frmCreateNewAppointment).Single
+        frmAppointment.txtSubject.Text = "Visit"
+        frmAppointment.txtLocation.Text = "Library"
+        frmAppointment.btnSave.PerformClick()
+        Dim rowAppointment As DataRow = OutlookDB.getAppointments(Nothing, frmAppointment.dtpStart.Value).Rows.Cast(Of DataRow).Single(Function(r) r("app_Subject") = "Visit")
+        Assert.AreEqual({"Library", "8:00 ص", "9:00 ص"}, {rowAppointment("app_Location"), rowAppointment("app_StartTime"), rowAppointment("app_EndTime")})
+        Assert.AreEqual(0, MessageTexts.Count)
+    End Sub
+
+    <Test>
+    Public Sub ANoteIsSavedWhenItsWindowClosesAndShownAmongTheNotes()
+        frmOutlook.tsmNotes.PerformClick()
+        Click(frmOutlook, "btnNewNote")
+        Dim frmNote As frmNotes = Global.AlbeTia.My.MyProject.Forms.frmNotes
+        frmNote.txtNoteText.Text = "Call the trainer"
+        frmNote.Close()
+        Assert.AreEqual("Call the trainer", OutlookDB.GetAllNotes().Rows.Cast(Of DataRow).Last()("Note_Text"))
+        Assert.IsTrue(AllControls(frmOutlook.pnlListViewMessages).Any(Function(c) c.Text = "Call the trainer"), "with the new note's tile")
+    End Sub
+
+    <Test>
+    Public Sub ATaskIsSavedWithItsStatusFromTheNewTaskButton()
+        frmOutlook.kryptonNavigatorMain.SelectedPage = frmOutlook.kryptonNavigatorMain.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "kryptonPageTasks")
+        Click(frmOutlook, "btnNewTask")
+        Dim frmTask As frmCreateNewTasks = Application.OpenForms.OfType(Of frmCreateNewTasks).Single
+        frmTask.txtSubject.Text = "Prepare slides"
+        frmTask.dtpDue.Value = frmTask.dtpStart.Value.AddDays(3)
+        frmTask.cmbStatus.SelectedIndex = 1
+        frmTask.btnSave.PerformClick()
+        Dim rowTask As DataRow = OutlookDB.getAllTaks().Rows.Cast(Of DataRow).Last()
+        Assert.AreEqual({"Prepare slides", CObj(2), frmTask.dtpStart.Value.Date.AddDays(3)}, {rowTask("Task_Subject"), rowTask("Task_StatusID"), rowTask("Task_DueDate")})
+        Assert.IsTrue(frmTask.IsDisposed, "the task window closes once saved")
+    End Sub
+
 End Class
