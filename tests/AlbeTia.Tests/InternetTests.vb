@@ -78,6 +78,52 @@ Public Class InternetTests
         Assert.AreEqual(Array.Empty(Of Long), Correct())
     End Sub
 
+    <Test>
+    Public Sub TheHistoryPaneExpandsAFolderAndDeletesItWithItsPagesThenAPage()
+        MakeDb("")
+        Dim frm As New InternetMain11
+        frm.Show()
+        frm.mnHistory.PerformClick()
+        Assert.AreEqual({False, True}, {frm.SplitContainer1.Panel1Collapsed, frm.tabExplBar.SelectedTab Is frm.tabHistory})
+        Dim nodLastWeek As TreeNode = frm.trHistory.Nodes(0)
+        nodLastWeek.Collapse()
+        frm.trHistory.SelectedNode = nodLastWeek
+        frm.cmnuItemExpandArchive.PerformClick()
+        Assert.IsTrue(nodLastWeek.IsExpanded)
+        frm.cmnuItemDeleteArchive.PerformClick()
+        Assert.AreEqual({1L, 2L}, Row("select count(*), max(fldID) from ArchFolders"))
+        frm.trHistory.SelectedNode = frm.trHistory.Nodes(0).Nodes(0)
+        frm.cmnuItemDeleteArchive.PerformClick()
+        Assert.AreEqual({1L, 4L}, Row("select count(*), max(archID) from Archives"))
+        Assert.AreEqual({"Today", "أكمس"}, {frm.trHistory.Nodes.Cast(Of TreeNode).Single().Text, frm.trHistory.Nodes(0).Nodes.Cast(Of TreeNode).Single().Text})
+        frm.Dispose()
+    End Sub
+
+    <Test>
+    Public Sub CopyOnAnEmptyPageLeavesTheClipboardEmpty()
+        MakeDb("")
+        Dim frm As New InternetMain11
+        frm.Show()
+        Clipboard.SetText("old")
+        frm.mnCopy.PerformClick()
+        Assert.IsFalse(Clipboard.ContainsText())
+        frm.Dispose()
+    End Sub
+
+    <Test>
+    Public Sub OpenInNewTabRecordsTheFavoriteAndShowsItAndClosingTheTabGoesHome()
+        MakeDb("INSERT INTO favorites(favHeader, favURL, favParentFolder) VALUES ('Society', 'http://www.society.example/default_ar_true', 0);" & vbLf)
+        Dim frm As New InternetMain11
+        frm.Show()
+        frm.trFavorites.SelectedNode = frm.trFavorites.Nodes(1)
+        frm.cmnItemOpenInNewTab.PerformClick()
+        Assert.AreEqual({"Society", "http://www.society.example/default_ar_true", 1L, 1L}, Row("select NewTabHeader, NewTabUrl, OpNewTab, OpNewOpenTab from NewTabs"))
+        Assert.AreEqual("http://www.society.example/default_ar_true", frm.cmbAddress.Text)
+        frm.ToolStripMenuItemClose.PerformClick()
+        Assert.AreEqual("http://www.home.example/default_ar_true", frm.cmbAddress.Text)
+        frm.Dispose()
+    End Sub
+
     ''' <summary>Corrects part 42 on the database made last; gives the ids marked right.</summary>
     Private Function Correct() As Long()
         objGlobalExam = New Exam() With {.EXAM_PARTS_NO = 1}
