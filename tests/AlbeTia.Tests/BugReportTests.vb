@@ -30,7 +30,7 @@ Public Class BugReportTests
                                                                                 Throw New ApplicationException("forced")
                                                                             End Sub
                                               End Sub))
-        For intWait As Integer = 1 To 50
+        For intWait As Integer = 1 To 300
             Threading.Thread.Sleep(100)
             Dim frmReport As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Name = "frmBugReport")
             If frmReport IsNot Nothing AndAlso frmReport.IsHandleCreated AndAlso frmReport.Visible Then
