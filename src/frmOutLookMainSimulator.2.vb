@@ -559,11 +559,10 @@ Partial Public Class frmOutLookMainSimulator
                 ' both flags back to True.
                 bolGetAllContact = False
                 bolSetSearchContact = False
-                ' Switching to Tasks and back to Contacts makes the Selected handler run its
-                ' contacts branch again, now with both flags cleared. The detour also runs the
-                ' whole tasks branch, including its task list load and the disposal of user
-                ' controls in pnlListViewMessages.
-                kryptonNavigatorMain.SelectedPage = kryptonPageTasks
+                ' Switching to the navigation options page and back to Contacts makes the Selected
+                ' handler run its contacts branch again, now with both flags cleared. (A detour
+                ' through Tasks would put the notes prompt in the box in place of the typed text.)
+                kryptonNavigatorMain.SelectedPage = KryptonPageNavigationOptions
                 kryptonNavigatorMain.SelectedPage = kryptonPageContacts
             End If
         Catch ex As Exception

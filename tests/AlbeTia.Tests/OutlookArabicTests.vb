@@ -35,6 +35,9 @@ Public Class OutlookArabicTests
         frmOutlook.Dispose()
         Global.AlbeTia.My.MyProject.Forms.frmFolder.Dispose()
         Global.AlbeTia.My.MyProject.Forms.frmNewOutlookFolder.Dispose()
+        Global.AlbeTia.My.MyProject.Forms.frmEditProperties.Dispose()
+        bolGetAllContact = True
+        bolSetSearchContact = True
     End Sub
 
     ''' <summary>Once frmDialog shows (a modal dialog the next step opens), does what the candidate does in it.</summary>
@@ -264,6 +267,56 @@ Public Class OutlookArabicTests
         Dim rowTask As DataRow = OutlookDB.getAllTaks().Rows.Cast(Of DataRow).Last()
         Assert.AreEqual({"Prepare slides", CObj(2), frmTask.dtpStart.Value.Date.AddDays(3)}, {rowTask("Task_Subject"), rowTask("Task_StatusID"), rowTask("Task_DueDate")})
         Assert.IsTrue(frmTask.IsDisposed, "the task window closes once saved")
+    End Sub
+
+    <Test>
+    Public Sub TheMoveFolderMenuMovesTheSelectedMessageToTheFolderPickedInItsDialog()
+        SelectNode(OutlookFolders.Inbox)
+        SelectMessage(35)
+        frmOutlook.tsMailMoveFolder.PerformClick()
+        Dim frmMove As frmEdit = Global.AlbeTia.My.MyProject.Forms.frmEdit
+        frmMove.treeFolders.SelectedNode = AllNodes(frmMove.treeFolders.Nodes).First(Function(n) n.Tag = CInt(OutlookFolders.Drafts))
+        frmMove.btnOK.PerformClick()
+        Assert.AreEqual(CInt(OutlookFolders.Drafts), OutlookDB.GetOneMessage(35).Rows(0)("msgFolder"))
+        Assert.IsTrue(frmMove.IsDisposed, "the dialog closes")
+    End Sub
+
+    <Test>
+    Public Sub TheFolderPropertiesShowWhereTheFolderIsAndItsItemCounts()
+        SelectNode(OutlookFolders.Inbox)
+        Dim frmProperties As frmEditProperties = Global.AlbeTia.My.MyProject.Forms.frmEditProperties
+        Dim arrShown As String() = Nothing
+        WhenShown(frmProperties, Sub()
+                                     arrShown = {frmProperties.lblLocationValue.Text, frmProperties.lblItemsValue.Text}
+                                     frmProperties.btnOK.PerformClick()
+                                 End Sub)
+        frmOutlook.tsMailProperties.PerformClick()
+        Assert.AreEqual("Outlook", arrShown(0))
+        StringAssert.IsMatch("^4 \(.*: 3\)$", arrShown(1), "four messages, three unread")
+    End Sub
+
+    Private Function ContactCards() As IEnumerable(Of UserControlHomeContactDetailButtons2)
+        Return AllControls(frmOutlook.pnlListViewMessages).OfType(Of UserControlHomeContactDetailButtons2)()
+    End Function
+
+    <Test>
+    Public Sub TheContactsSearchBoxListsOnlyTheMatchingContact()
+        frmOutlook.kryptonNavigatorMain.SelectedPage = frmOutlook.kryptonNavigatorMain.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "kryptonPageContacts")
+        frmOutlook.txtSearch.Text = "النجار"
+        Assert.AreEqual({"32"}, ContactCards().Select(Function(c) c.lblHome_Contacts_Details_Info6.Text).ToArray())
+    End Sub
+
+    <Test>
+    Public Sub AContactIsDeletedOnceTheCandidateConfirms()
+        frmOutlook.kryptonNavigatorMain.SelectedPage = frmOutlook.kryptonNavigatorMain.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "kryptonPageContacts")
+        Dim lblName As Label = ContactCards().First(Function(c) c.lblHome_Contacts_Details_Info6.Text = "31").lblHome_Contacts_Details_Info_Header
+        lblName.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lblName, {EventArgs.Empty})
+        Click(frmOutlook, "btnHomeContactDelete")
+        Dim objContact As New OutlookContacts
+        OutlookDB.GetContact(31, objContact)
+        Assert.IsNull(objContact)
+        Assert.AreEqual({"32", "33"}, ContactCards().Select(Function(c) c.lblHome_Contacts_Details_Info6.Text).ToArray())
+        Assert.AreEqual(1, MessageTexts.Count, "the candidate was asked to confirm")
     End Sub
 
 End Class
