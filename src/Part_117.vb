@@ -3,6 +3,7 @@ Public Class Part_117
     Public Sub New()
     End Sub
     Public Overrides Sub StartPart(ByVal intPartID As Integer)
+        UnpackPartFiles(intPartID)
         Dim strLanguague As String = objGlobalCandidate.CAN_Language
         ' The browser data file lives in the temp folder. The connection string is the provider
         ' followed by this path.

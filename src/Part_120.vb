@@ -8,6 +8,7 @@ Public Class Part_120
     End Sub
 
     Public Overrides Sub StartPart(ByVal intPartID As Integer)
+        UnpackPartFiles(intPartID)
         strInternetFilePath = System.IO.Path.GetTempPath + "04000102.accdb"
         strGlobalOutlookDNS = strProvider & strInternetFilePath
 

@@ -8,6 +8,7 @@ Public Class Part_42
     End Sub
 
     Public Overrides Sub StartPart(ByVal intPartID As Integer)
+        UnpackPartFiles(intPartID)
 
         Dim strLanguage = objGlobalCandidate.CAN_Language
 

@@ -8,6 +8,7 @@ Public Class Part_45
     End Sub
 
     Public Overrides Sub StartPart(ByVal intPartID As Integer)
+        UnpackPartFiles(intPartID)
         strInternetFilePath = System.IO.Path.GetTempPath + "04010105.accdb"
         strGlobalOutlookDNS = strProvider & strInternetFilePath
         frmOutLookMainSimulator.Show()

@@ -29,8 +29,6 @@ Public Class frmExams
         lblPartNumber.Text = intPartNumber & " / " & objGlobalExam.EXAM_PARTS_NO
         btnNext.Text = objGlobalKeys.GetKey(If(arrParts.Count > 1, 10, 11), EVVENIXLanguage.[Nothing])
         objPart = ObjectFinder.CreateObject("Part_" & arrParts(0))
-        ' The Internet and Outlook parts open their files without unpacking them, so the bar unpacks every part's.
-        UnpackPartFiles(arrParts(0))
         objPart.StartPart(arrParts(0))
     End Sub
 
