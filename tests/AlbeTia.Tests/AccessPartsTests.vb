@@ -33,15 +33,7 @@ Public Class AccessPartsTests
 
     ''' <summary>Opens the database in the Access stand-in as StartPart does, corrects the part; gives the ids marked right.</summary>
     Private Function Correct(intPart As Integer, strPath As String, enmLanguage As Language, Optional bolOpen As Boolean = True) As Long()
-        objGlobalCandidate = New Candidate() With {.CAN_Language = enmLanguage}
-        objGlobalExam = New Exam() With {.EXAM_PARTS_NO = 1}
-        tblGlobalQuestionReport = New DataTable
-        tblGlobalQuestionReport.Columns.Add("rep_sub_ques_id", GetType(Long))
-        tblGlobalQuestionReport.Columns.Add("rep_answer", GetType(Boolean))
-        tblGlobalQuestionReport.Columns.Add("rep_ques_report", GetType(String))
-        tblGlobalQuestionReport.Columns.Add("rep_part_id", GetType(Integer))
-        tblGlobalQuestionReport.Columns.Add("rep_part_number", GetType(String))
-        tblGlobalQuestionReport.Columns.Add("rep_ques_id", GetType(String))
+        NewCandidateInOnePartExam(enmLanguage)
         objAccessApplication = CreateObject("Access.Application")
         strDBPath = strPath
         If bolOpen Then objAccessApplication.OpenCurrentDatabase(strPath, False, "")

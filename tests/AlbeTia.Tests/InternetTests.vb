@@ -126,14 +126,7 @@ Public Class InternetTests
 
     ''' <summary>Corrects part 42 on the database made last; gives the ids marked right.</summary>
     Private Function Correct() As Long()
-        objGlobalExam = New Exam() With {.EXAM_PARTS_NO = 1}
-        tblGlobalQuestionReport = New DataTable
-        tblGlobalQuestionReport.Columns.Add("rep_sub_ques_id", GetType(Long))
-        tblGlobalQuestionReport.Columns.Add("rep_answer", GetType(Boolean))
-        tblGlobalQuestionReport.Columns.Add("rep_ques_report", GetType(String))
-        tblGlobalQuestionReport.Columns.Add("rep_part_id", GetType(Integer))
-        tblGlobalQuestionReport.Columns.Add("rep_part_number", GetType(String))
-        tblGlobalQuestionReport.Columns.Add("rep_ques_id", GetType(String))
+        NewCandidateInOnePartExam(Language.Arabic)
         Dim objPart As New Part_42
         objPart.CorrectPart(42)
         Assert.AreEqual(5, tblGlobalQuestionReport.Rows.Count)

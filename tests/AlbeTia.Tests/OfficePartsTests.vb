@@ -10,14 +10,7 @@ Public Class OfficePartsTests
 
     ''' <summary>Starts the part for a new candidate of this language, in an exam of one part.</summary>
     Private Shared Function Start(intPart As Integer, enmLanguage As Language) As PartsBase
-        objGlobalCandidate = New Candidate() With {.CAN_Language = enmLanguage}
-        objGlobalExam = New Exam() With {.EXAM_PARTS_NO = 1}
-        tblGlobalQuestionReport = New DataTable
-        tblGlobalQuestionReport.Columns.Add("rep_sub_ques_id", GetType(Long))
-        tblGlobalQuestionReport.Columns.Add("rep_answer", GetType(Boolean))
-        For Each strColumn In {"rep_ques_report", "rep_part_id", "rep_part_number", "rep_ques_id"}
-            tblGlobalQuestionReport.Columns.Add(strColumn)
-        Next
+        NewCandidateInOnePartExam(enmLanguage)
         Dim objPart As PartsBase = GetType(PartsBase).Assembly.CreateInstance("AlbeTia.Part_" & intPart)
         objPart.StartPart(intPart)
         Return objPart

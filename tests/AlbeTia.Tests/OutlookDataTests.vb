@@ -66,12 +66,7 @@ Public Class OutlookDataTests
 
     ''' <summary>Corrects the part on the database; gives the ids marked right and the part mark.</summary>
     Private Function Correct(objPart As PartsBase, intPartID As Integer) As Object()
-        objGlobalCandidate = New Candidate() With {.CAN_Language = Language.Arabic}
-        objGlobalExam = New Exam() With {.EXAM_PARTS_NO = 1}
-        tblGlobalQuestionReport = New DataTable
-        For Each strColumn In {"rep_sub_ques_id", "rep_answer", "rep_ques_report", "rep_part_id", "rep_part_number", "rep_ques_id"}
-            tblGlobalQuestionReport.Columns.Add(strColumn)
-        Next
+        NewCandidateInOnePartExam(Language.Arabic)
         objPart.CorrectPart(intPartID)
         Assert.AreEqual(6, tblGlobalQuestionReport.Rows.Count)
         Dim arrRight = tblGlobalQuestionReport.Rows.Cast(Of DataRow).Where(Function(r) CBool(r("rep_answer"))).Select(Function(r) CInt(r("rep_sub_ques_id"))).ToArray()

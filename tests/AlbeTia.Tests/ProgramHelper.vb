@@ -27,6 +27,19 @@ Public Module ProgramHelper
         Next
     End Sub
 
+    ''' <summary>A new candidate of this language in an exam of one part, with an empty question report as frmLogin makes it.</summary>
+    Public Sub NewCandidateInOnePartExam(ByVal enmLanguage As Language)
+        objGlobalCandidate = New Candidate() With {.CAN_Language = enmLanguage}
+        objGlobalExam = New Exam() With {.EXAM_PARTS_NO = 1}
+        tblGlobalQuestionReport = New DataTable
+        tblGlobalQuestionReport.Columns.Add("rep_sub_ques_id", GetType(Long))
+        tblGlobalQuestionReport.Columns.Add("rep_answer", GetType(Boolean))
+        tblGlobalQuestionReport.Columns.Add("rep_ques_report", GetType(String))
+        tblGlobalQuestionReport.Columns.Add("rep_part_id", GetType(Integer))
+        tblGlobalQuestionReport.Columns.Add("rep_part_number", GetType(String))
+        tblGlobalQuestionReport.Columns.Add("rep_ques_id", GetType(String))
+    End Sub
+
     ''' <summary>
     ''' Starts the program (AlbeTia.exe) in its own domain, runs objAction there once the login is up,
     ''' then closes the program. objAction passes its results back with AppDomain.SetData; they are
