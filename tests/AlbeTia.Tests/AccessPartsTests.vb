@@ -12,14 +12,7 @@ Public Class AccessPartsTests
         Dim strPath As String = IO.Path.GetTempPath() & strFolder & "\" & strFile
         Dim strReal As String = strPath.Replace("\", "/")
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(strReal))
-        IO.File.Delete(strReal)
-        Dim strDir As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until IO.Directory.Exists(IO.Path.Combine(strDir, "src", "DB"))
-            strDir = IO.Path.GetDirectoryName(strDir.TrimEnd("/"c))
-        Loop
-        Dim p = Process.Start(New ProcessStartInfo("sqlite3", "-bail """ & strReal & """ "".read " & IO.Path.Combine(strDir, "src", "DB", "access_" & intPart & ".sql") & """") With {.UseShellExecute = False})
-        p.WaitForExit()
-        Assert.AreEqual(0, p.ExitCode)
+        MakeDbFromScripts(strReal, "access_" & intPart & ".sql")
         If strWork <> "" Then
             Dim cn = Ole("OleDbConnection", strProvider & strPath)
             cn.Open()

@@ -5,14 +5,7 @@ Public Class InternetTests
     ''' <summary>Builds the Internet part's database from src/DB/Internet.sql where StartPart looks for it, an Arabic candidate's browser reads its options; then strWork runs on it.</summary>
     Private Sub MakeDb(strWork As String)
         Dim strPath As String = IO.Path.GetTempPath() & "04000101.accdb"
-        IO.File.Delete(strPath)
-        Dim strDir As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until IO.Directory.Exists(IO.Path.Combine(strDir, "src", "DB"))
-            strDir = IO.Path.GetDirectoryName(strDir.TrimEnd("/"c))
-        Loop
-        Dim p = Process.Start(New ProcessStartInfo("sqlite3", "-bail """ & strPath & """ "".read " & IO.Path.Combine(strDir, "src", "DB", "Internet.sql") & """") With {.UseShellExecute = False})
-        p.WaitForExit()
-        Assert.AreEqual(0, p.ExitCode)
+        MakeDbFromScripts(strPath, "Internet.sql")
         strGlobalInternetDNS = strProvider & strPath
         objGlobalCandidate = New Candidate() With {.CAN_Language = Language.Arabic}
         Assert.IsTrue(InternetDB.GetOptions())

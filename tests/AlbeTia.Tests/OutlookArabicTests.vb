@@ -10,15 +10,7 @@ Public Class OutlookArabicTests
     <SetUp>
     Public Sub OpenOutlook()
         Dim strPath As String = IO.Path.Combine(IO.Path.GetTempPath(), "outlook_ar_tests.accdb")
-        IO.File.Delete(strPath)
-        Dim strDir As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until IO.Directory.Exists(IO.Path.Combine(strDir, "src", "DB"))
-            strDir = IO.Path.GetDirectoryName(strDir.TrimEnd("/"c))
-        Loop
-        Dim strDB As String = IO.Path.Combine(strDir, "src", "DB")
-        Dim p = Process.Start(New ProcessStartInfo("sqlite3", "-bail """ & strPath & """ "".read " & IO.Path.Combine(strDB, "outlook_schema.sql") & """ "".read " & IO.Path.Combine(strDB, "outlook_ar.sql") & """") With {.UseShellExecute = False})
-        p.WaitForExit()
-        Assert.AreEqual(0, p.ExitCode)
+        MakeDbFromScripts(strPath, "outlook_schema.sql", "outlook_ar.sql")
         strGlobalOutlookDNS = strProvider & strPath
         objGlobalCandidate = New Candidate() With {.CAN_Language = Language.Arabic}
         AnswerMessages(DialogResult.Yes)

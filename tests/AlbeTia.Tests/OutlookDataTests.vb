@@ -9,16 +9,7 @@ Public Class OutlookDataTests
     ''' <summary>Builds the Outlook database strFile in the temp folder from outlook_schema.sql and strSeed and points strGlobalOutlookDNS at it.</summary>
     Private Shared Sub MakeDb(strFile As String, strSeed As String)
         Dim strPath As String = IO.Path.GetTempPath() & strFile
-        IO.File.Delete(strPath)
-        Dim strDir As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until IO.Directory.Exists(IO.Path.Combine(strDir, "src", "DB"))
-            strDir = IO.Path.GetDirectoryName(strDir.TrimEnd("/"c))
-        Loop
-        For Each strScript In {"outlook_schema.sql", strSeed}
-            Dim p = Process.Start(New ProcessStartInfo("sqlite3", "-bail """ & strPath & """ "".read " & IO.Path.Combine(strDir, "src", "DB", strScript) & """") With {.UseShellExecute = False})
-            p.WaitForExit()
-            Assert.AreEqual(0, p.ExitCode)
-        Next
+        MakeDbFromScripts(strPath, "outlook_schema.sql", strSeed)
         strGlobalOutlookDNS = strProvider & strPath
     End Sub
 

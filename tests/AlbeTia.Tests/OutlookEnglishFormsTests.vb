@@ -6,15 +6,7 @@ Public Class OutlookEnglishFormsTests
     <SetUp>
     Public Sub MakeDb()
         Dim strPath As String = IO.Path.Combine(IO.Path.GetTempPath(), "OutlookEnglishFormsTests.accdb")
-        IO.File.Delete(strPath)
-        Dim strDir As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until IO.Directory.Exists(IO.Path.Combine(strDir, "src", "DB"))
-            strDir = IO.Path.GetDirectoryName(strDir.TrimEnd("/"c))
-        Loop
-        strDir = IO.Path.Combine(strDir, "src", "DB")
-        Dim p = Process.Start(New ProcessStartInfo("sqlite3", "-bail """ & strPath & """ "".read " & strDir & "/outlook_schema.sql"" "".read " & strDir & "/outlook_en.sql""") With {.UseShellExecute = False})
-        p.WaitForExit()
-        Assert.AreEqual(0, p.ExitCode)
+        MakeDbFromScripts(strPath, "outlook_schema.sql", "outlook_en.sql")
         strGlobalOutlookDNS = strProvider & strPath
         objGlobalCandidate = New Candidate("O1", "", Language.English, Level.Beginner)
     End Sub

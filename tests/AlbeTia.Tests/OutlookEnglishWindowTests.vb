@@ -11,19 +11,8 @@ Public Class OutlookEnglishWindowTests
     ''' <summary>Builds the database from src/DB/outlook_schema.sql and outlook_en.sql, points the window at it as Part_120 does and opens the window.</summary>
     <SetUp>
     Public Sub OpenTheWindowOnTheSeededDatabase()
-        Dim strDir As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until Directory.Exists(Path.Combine(strDir, "src", "DB"))
-            strDir = Path.GetDirectoryName(strDir.TrimEnd("/"c))
-        Loop
         Dim strPath As String = Path.Combine(Path.GetTempPath(), "outlook_en_tests.accdb")
-        File.Delete(strPath)
-        Dim p = Process.Start(New ProcessStartInfo("sqlite3", "-bail """ & strPath & """") With {.UseShellExecute = False, .RedirectStandardInput = True})
-        For Each strScript In {"outlook_schema.sql", "outlook_en.sql"}
-            p.StandardInput.Write(File.ReadAllText(Path.Combine(strDir, "src", "DB", strScript)))
-        Next
-        p.StandardInput.Close()
-        p.WaitForExit()
-        Assert.AreEqual(0, p.ExitCode)
+        MakeDbFromScripts(strPath, "outlook_schema.sql", "outlook_en.sql")
         strGlobalOutlookDNS = strProvider & strPath
         objGlobalCandidate = New Candidate("K1", "", Language.English, Level.Beginner)
         AnswerMessages(DialogResult.Yes)

@@ -27,6 +27,19 @@ Public Module ProgramHelper
         Next
     End Sub
 
+    ''' <summary>Makes the SQLite file strPath anew from these scripts of src/DB (the exam databases' own scripts).</summary>
+    Public Sub MakeDbFromScripts(ByVal strPath As String, ParamArray arrScripts() As String)
+        IO.File.Delete(strPath)
+        Dim strDir As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until IO.Directory.Exists(IO.Path.Combine(strDir, "src", "DB"))
+            strDir = IO.Path.GetDirectoryName(strDir.TrimEnd("/"c))
+        Loop
+        Dim strReads As String = String.Concat(arrScripts.Select(Function(s) " "".read " & IO.Path.Combine(strDir, "src", "DB", s) & """"))
+        Dim p = Process.Start(New ProcessStartInfo("sqlite3", "-bail """ & strPath & """" & strReads) With {.UseShellExecute = False})
+        p.WaitForExit()
+        Assert.AreEqual(0, p.ExitCode)
+    End Sub
+
     ''' <summary>A new candidate of this language in an exam of one part, with an empty question report as frmLogin makes it.</summary>
     Public Sub NewCandidateInOnePartExam(ByVal enmLanguage As Language)
         objGlobalCandidate = New Candidate() With {.CAN_Language = enmLanguage}
