@@ -63,11 +63,6 @@ Public Class OutlookArabicTests
         frmOutlook.lstViewMessages.Items.Cast(Of ListViewItem).First(Function(i) i.Tag = intMsgID).Selected = True
     End Sub
 
-    ''' <summary>Clicks one of the form's own (private) buttons.</summary>
-    Private Sub Click(ByVal frmOwner As Form, ByVal strButton As String)
-        CType(frmOwner.GetType().GetProperty(strButton, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frmOwner), Button).PerformClick()
-    End Sub
-
     <Test>
     Public Sub AFolderIsCreatedRenamedAndDeletedFromTheFolderMenus()
         SelectNode(OutlookFolders.Inbox)

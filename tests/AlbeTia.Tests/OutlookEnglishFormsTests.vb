@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class OutlookEnglishFormsTests
 
     ''' <summary>The English Outlook database from src/DB in a temp file, opened as Part_120 opens its own.</summary>
@@ -9,11 +7,6 @@ Public Class OutlookEnglishFormsTests
         MakeDbFromScripts(strPath, "outlook_schema.sql", "outlook_en.sql")
         strGlobalOutlookDNS = strProvider & strPath
         objGlobalCandidate = New Candidate("O1", "", Language.English, Level.Beginner)
-    End Sub
-
-    ''' <summary>Clicks a button of the form (its own field, private ones too) as the candidate does.</summary>
-    Private Shared Sub Click(frm As Form, strButton As String)
-        CType(frm.GetType().GetProperty(strButton, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), Button).PerformClick()
     End Sub
 
     ''' <summary>Types into a box and leaves it, as the candidate does.</summary>

@@ -27,6 +27,11 @@ Public Module ProgramHelper
         Next
     End Sub
 
+    ''' <summary>Clicks a button of the form (its own field, private ones too) as the candidate does.</summary>
+    Public Sub Click(ByVal frm As Form, ByVal strButton As String)
+        CType(frm.GetType().GetProperty(strButton, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), Button).PerformClick()
+    End Sub
+
     ''' <summary>Makes the SQLite file strPath anew from these scripts of src/DB (the exam databases' own scripts).</summary>
     Public Sub MakeDbFromScripts(ByVal strPath As String, ParamArray arrScripts() As String)
         IO.File.Delete(strPath)
