@@ -8,7 +8,8 @@ cd "$(dirname "$0")"
 dotnet build tests/AlbeTia.Tests/AlbeTia.Tests.vbproj -nologo -v q
 export MONO_IOMAP=all
 X=""
-[ -z "$DISPLAY" ] && X="xvfb-run -a -s -screen\ 0\ 1280x1024x24"
+# -noreset: without it Xvfb resets when its first client leaves, and a window opened at that moment finds no display.
+[ -z "$DISPLAY" ] && X="xvfb-run -a -s -screen\ 0\ 1280x1024x24\ -noreset"
 case "$1" in
   test)
     # In-process from the tests' folder, so Application.StartupPath is the folder of the program's data.
