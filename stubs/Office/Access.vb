@@ -7,13 +7,22 @@
 ' Forms: SQLite has no forms, so a database's forms are the rows of its table MSysForms(Name, RecordSource,
 ' IsLoaded): one row a form, IsLoaded 1 while the form is open in Access; closing the database closes its forms
 ' (IsLoaded 0). Like Access's own MSys tables and SQLite's sqlite_ tables, it is a system table (Attributes
-' dbSystemObject), so the parts' Attributes = 0 filter leaves it out.
+' dbSystemObject), so the parts' Attributes = 0 filter leaves it out. Made visible, Access is the host's window
+' (Office.HostWindow), whose Open… opens the current database.
 Imports Mono.Data.Sqlite
 
 Namespace Global.Office.Access
     <Runtime.InteropServices.ProgId("Access.Application")>
     Public Class Application
-        Public Visible As Boolean
+        Private Win As Office.HostWindow
+        Public Property Visible As Boolean
+            Get
+                Return Win IsNot Nothing
+            End Get
+            Set(value As Boolean)
+                If value AndAlso Win Is Nothing Then Win = New Office.HostWindow("Access", Function() DBEngine.Workspaces(0).Databases.L.Select(Function(d) d.Name), Sub(f) OpenCurrentDatabase(f))
+            End Set
+        End Property
         Public ReadOnly DBEngine As New DAO.DBEngine, CurrentProject As New CurrentProject With {.App = Me}
         ''' <summary>The open database, or Nothing.</summary>
         Public Function CurrentDb() As DAO.Database

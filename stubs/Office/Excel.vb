@@ -1,13 +1,21 @@
 ' Stands in for Microsoft Excel as the project drives it late bound (CreateObject("Excel.Application")): only
 ' the members the project calls. A workbook's sheets, cell values, formulas (a shared formula spelled out for
-' each of its cells), number formats and fonts are read from the real .xlsx. A range of several cells reads as
-' its first cell.
+' each of its cells), number formats and fonts are read from the real .xlsx, again once the candidate saved it. A
+' range of several cells reads as its first cell. Made visible, Excel is the host's window (Office.HostWindow).
 Namespace Global.Office.Excel
     <Runtime.InteropServices.ProgId("Excel.Application")>
     Public Class Application
-        Public Visible As Boolean, WindowState, Left, Top, Width, Height As Integer
+        Public WindowState, Left, Top, Width, Height As Integer
         Public ReadOnly Workbooks As New Workbooks With {.App = Me}
-        Friend Active As Workbook
+        Friend Active As Workbook, Win As HostWindow
+        Public Property Visible As Boolean
+            Get
+                Return Win IsNot Nothing
+            End Get
+            Set(value As Boolean)
+                If value AndAlso Win Is Nothing Then Win = New HostWindow("Excel", Function() Workbooks.L.Select(Function(b) b.FullName), Sub(f) Workbooks.Open(f), Sub(i, f) Workbooks.L(i).SaveAs(f))
+            End Set
+        End Property
         Public ReadOnly Property ActiveWorkbook As Workbook
             Get
                 Return Active
@@ -21,6 +29,8 @@ Namespace Global.Office.Excel
         Public Sub Quit()
             Workbooks.L.Clear()
             Active = Nothing
+            Win?.Close()
+            Win = Nothing
         End Sub
     End Class
 
@@ -47,20 +57,30 @@ Namespace Global.Office.Excel
         Const PAL = "000000FFFFFFFF000000FF000000FFFFFF00FF00FF00FFFF800000008000000080808000800080008080C0C0C08080809999FF993366FFFFCCCCFFFF660066FF80800066CCCCCCFF000080FF00FFFFFF0000FFFF800080800000008080" &
             "0000FF00CCFFCCFFFFCCFFCCFFFF9999CCFFFF99CCCC99FFFFCC993366FF33CCCC99CC00FFCC00FF9900FF6600666699969696003366339966003300333300993300993366333399333333"
         Friend Books As Workbooks, Win As New Window, SS As List(Of String), Xfs, Fonts As List(Of XElement), Fmts, Theme As XElement
-        Public ReadOnly Worksheets As New Items(Of Worksheet)
+        Private ReadOnly Sheets As New Items(Of Worksheet)
         Sub New(o As Workbooks, strPath As String)
             MyBase.New(strPath)
-            Const B = "xl/workbook.xml"
             Books = o
+            Loaded()
+            o.L.Add(Me)
+        End Sub
+        ''' <summary>Reads the workbook's parts; a sheet the program already holds (by its sheetId) is read again in place.</summary>
+        Protected Overrides Sub Loaded()
+            Const B = "xl/workbook.xml"
             SS = RelRoot(B, "sharedStrings").Kids("si").Select(Function(x) String.Concat(x.Desc("t").Where(Function(t) t.Parent.Name.LocalName <> "rPh").Select(Function(t) t.Value))).ToList()
             Dim st = RelRoot(B, "styles")
             Xfs = st.Kid("cellXfs").Kids("xf").ToList()
             Fonts = st.Kid("fonts").Kids("font").ToList()
             Fmts = st.Kid("numFmts")
             Theme = RelRoot(B, "theme")
-            Worksheets.L.AddRange(Root(B).Kid("sheets").Kids("sheet").Select(Function(s) New Worksheet(Me, s.Att("name"), RelRoot(B, RId(s)))))
-            o.L.Add(Me)
+            Sheets.L = Root(B).Kid("sheets").Kids("sheet").Select(Function(s) If(Sheets.L.FirstOrDefault(Function(w) w.Id = s.Att("sheetId")), New Worksheet With {.Book = Me, .Id = s.Att("sheetId")}).Read(s.Att("name"), RelRoot(B, RId(s)))).ToList()
         End Sub
+        Public ReadOnly Property Worksheets As Items(Of Worksheet)
+            Get
+                Fresh()
+                Return Sheets
+            End Get
+        End Property
         Public Function Windows(Index As Object) As Window
             Return {Win}(CInt(Index) - 1)
         End Function
@@ -91,17 +111,20 @@ Namespace Global.Office.Excel
     End Class
 
     Public Class Worksheet
-        Public ReadOnly Name As String
-        Friend Book As Workbook, Cells As New Dictionary(Of String, XElement), Masters As New Dictionary(Of String, XElement)
-        Sub New(b As Workbook, strName As String, x As XElement)
-            Book = b
+        Public Name As String
+        Friend Book As Workbook, Id As String, Cells As New Dictionary(Of String, XElement), Masters As New Dictionary(Of String, XElement)
+        Friend Function Read(strName As String, x As XElement) As Worksheet
             Name = strName
+            Cells.Clear()
+            Masters.Clear()
             For Each c In x.Desc("c")
                 Cells(c.Att("r")) = c
                 If c.Kid("f").Att("ref") IsNot Nothing AndAlso c.Kid("f").Att("si") IsNot Nothing Then Masters(c.Kid("f").Att("si")) = c
             Next
-        End Sub
+            Return Me
+        End Function
         Public Function Range(Cell1 As Object) As Range
+            Book.Fresh()
             Dim c As XElement = Nothing
             Cells.TryGetValue(CStr(Cell1).Split(":"c)(0).Replace("$", "").ToUpper(), c)
             Return New Range With {.S = Me, .C = c}

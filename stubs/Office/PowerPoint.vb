@@ -1,16 +1,28 @@
 ' Stands in for Microsoft PowerPoint as the project drives it late bound (PowerPoint.Application): only the
 ' members the project calls. A presentation's slides (IDs, layouts, footers, slide numbers), shapes with their
 ' texts and fonts (as inherited from layout, master and presentation), theme name and slide size are read from
-' the real .pptx. Nothing here changes it, so Saved stays msoTrue.
+' the real .pptx, again once the candidate saved it. Nothing here changes it, so Saved stays msoTrue. Made visible,
+' PowerPoint is the host's window (Office.HostWindow).
 Namespace Global.Office.PowerPoint
     <Runtime.InteropServices.ProgId("PowerPoint.Application")>
     Public Class Application
-        Public Visible, WindowState, Left, Top, Width, Height As Integer
+        Public WindowState, Left, Top, Width, Height As Integer
         Public ReadOnly Presentations As New Presentations
+        Friend Win As HostWindow
+        Public Property Visible As Integer
+            Get
+                Return If(Win Is Nothing, 0, -1)
+            End Get
+            Set(value As Integer)
+                If value <> 0 AndAlso Win Is Nothing Then Win = New HostWindow("PowerPoint", Function() Presentations.L.Select(Function(p) p.FullName), Sub(f) Presentations.Open(f), Sub(i, f) Presentations.L(i).SaveAs(f))
+            End Set
+        End Property
         Public Sub Activate()
         End Sub
         Public Sub Quit()
             Presentations.L.Clear()
+            Win?.Close()
+            Win = Nothing
         End Sub
     End Class
 
@@ -26,16 +38,20 @@ Namespace Global.Office.PowerPoint
 
     Public Class Presentation
         Inherits Pkg
-        Public ReadOnly Saved As Integer = -1, TemplateName As String, PageSetup As New PageSetup, Slides As New Items(Of Slide)
+        Public ReadOnly Saved As Integer = -1, PageSetup As New PageSetup, Slides As New Items(Of Slide)
+        Public TemplateName As String
         Friend TextStyle As XElement
         Sub New(strPath As String)
             MyBase.New(strPath)
+            Loaded()
+        End Sub
+        Protected Overrides Sub Loaded()
             Const P = "ppt/presentation.xml"
             Dim x = Root(P), z = x.Kid("sldSz")
             PageSetup.SlideOrientation = If(Val(z.Att("cy")) > Val(z.Att("cx")), 2, 1)
             TemplateName = RelRoot(Rel(P, RId(x.Kid("sldMasterIdLst").Kid("sldMasterId"))), "theme").Att("name")
             TextStyle = x.Kid("defaultTextStyle")
-            Slides.L.AddRange(x.Kid("sldIdLst").Kids("sldId").Select(Function(s) New Slide(Me, Rel(P, RId(s)), CInt(s.@id))))
+            Slides.L = New List(Of Slide)(x.Kid("sldIdLst").Kids("sldId").Select(Function(s) New Slide(Me, Rel(P, RId(s)), CInt(s.@id))))
         End Sub
     End Class
 

@@ -1,13 +1,21 @@
 ' Stands in for Microsoft Word as the project drives it late bound (CreateObject("Word.Application")): only the
 ' members the project calls. A document's paragraphs, fonts, text boxes and background are read from the real
-' .docx; Close(SaveChanges:=True) writes a text set through Content back into it. CheckSpelling has no speller
-' here and changes nothing.
+' .docx, again once the candidate saved it; Close(SaveChanges:=True) writes a text set through Content back into it.
+' CheckSpelling has no speller here and changes nothing. Made visible, Word is the host's window (Office.HostWindow).
 Namespace Global.Office.Word
     <Runtime.InteropServices.ProgId("Word.Application")>
     Public Class Application
-        Public Visible As Boolean, WindowState, Left, Top, Width, Height As Integer
+        Public WindowState, Left, Top, Width, Height As Integer
         Public ReadOnly Documents As New Documents With {.App = Me}
-        Friend Active As Document
+        Friend Active As Document, Win As HostWindow
+        Public Property Visible As Boolean
+            Get
+                Return Win IsNot Nothing
+            End Get
+            Set(value As Boolean)
+                If value AndAlso Win Is Nothing Then Win = New HostWindow("Word", Function() Documents.L.Select(Function(d) d.FullName), Sub(f) Documents.Open(f), Sub(i, f) Documents.L(i).SaveAs(f))
+            End Set
+        End Property
         Public ReadOnly Property ActiveDocument As Document
             Get
                 If Active Is Nothing Then Throw New Runtime.InteropServices.COMException("This command is not available because no document is open.")
@@ -19,6 +27,8 @@ Namespace Global.Office.Word
         Public Sub Quit()
             Documents.L.Clear()
             Active = Nothing
+            Win?.Close()
+            Win = Nothing
         End Sub
     End Class
 
@@ -44,13 +54,18 @@ Namespace Global.Office.Word
         Sub New(o As Documents, strPath As String)
             MyBase.New(If(strPath, "Document" & (o.Count + 1)), strPath IsNot Nothing)
             Docs = o
+            Loaded()
+            o.L.Add(Me)
+        End Sub
+        Protected Overrides Sub Loaded()
             X = If(Root("word/document.xml"), XElement.Parse("<w:document xmlns:w='http://schemas.openxmlformats.org/wordprocessingml/2006/main'><w:body/></w:document>"))
             Styles = RelRoot("word/document.xml", "styles")
             Theme = RelRoot("word/document.xml", "theme")
-            o.L.Add(Me)
+            WordList = Nothing
         End Sub
         ''' <summary>The body's paragraphs (tables' too), not those inside text boxes.</summary>
         Friend Function Paras() As IEnumerable(Of XElement)
+            Fresh()
             Return X.Kid("body").Desc("p").Where(Function(p) Not p.Ancestors().Any(Function(a) a.Name.LocalName = "txbxContent"))
         End Function
         Public ReadOnly Property Paragraphs As Items(Of Paragraph)
@@ -69,6 +84,7 @@ Namespace Global.Office.Word
         ''' <summary>Word's words: a run of letters or of marks with the spaces after it; a paragraph mark alone.</summary>
         Public ReadOnly Property Words As Items(Of Range)
             Get
+                Fresh()
                 If WordList Is Nothing Then WordList = New Items(Of Range)(Text.RegularExpressions.Regex.Matches(Content.Text, "\r|(?:\d+[.,])*[\w']+[ \xA0]*|[^\w\s]+[ \xA0]*|[^\S\r]+").Cast(Of Text.RegularExpressions.Match).Select(Function(m) New Range With {.T = m.Value}))
                 Return WordList
             End Get
@@ -76,6 +92,7 @@ Namespace Global.Office.Word
         ''' <summary>The floating shapes; text boxes are those DrawingML marks txBox.</summary>
         Public ReadOnly Property Shapes As Items(Of Shape)
             Get
+                Fresh()
                 Return New Items(Of Shape)(X.Desc("anchor").Select(Function(a) New Shape With {.Name = a.Desc("docPr").FirstOrDefault().Att("name"),
                     .Type = If(a.Desc("cNvSpPr").Any(Function(c) c.Att("txBox") = "1"), 17, If(a.Desc("pic").Any(), 13, 1)),
                     .TextFrame = New Frame With {.TextRange = New Range With {.T = String.Concat(a.Desc("txbxContent").FirstOrDefault().Desc("p").Select(Function(p) PText(p) & vbCr))}}}))
@@ -83,6 +100,7 @@ Namespace Global.Office.Word
         End Property
         Public ReadOnly Property Background As Shape
             Get
+                Fresh()
                 Dim b = X.Kid("background"), t = b.Kid("background").Kid("fill").Att("type"), c = b.Att("color")
                 Dim f As New Fill With {.Visible = If(b Is Nothing, 0, -1), .Type = If(t Like "gradient*", 3, If(t = "tile", 4, If(t = "pattern", 2, If(t = "frame", 6, 1))))}
                 f.ForeColor.ObjectThemeColor = Array.IndexOf(Split("dark1 light1 dark2 light2 accent1 accent2 accent3 accent4 accent5 accent6 hyperlink followedHyperlink background1 text1 background2 text2"), b.Att("themeColor"))

@@ -57,6 +57,14 @@ Public Class OfficePartsTests
     End Sub
 
     <Test>
+    Public Sub AWordPartMarksTheDocumentAsSavedAfterThePartOpenedIt()
+        Dim objPart = Start(1, Language.Arabic)
+        ' The part opened the exam file; the candidate retitles its heading and saves it in place.
+        Edit(strArabicFolderPath & "\اعتماد الشهادة الدولية.docx", "word/document.xml", Function(x) x.Replace(">النجار لتقنية المعلومات<", ">شهادة سامر النجار في مهارات تقنية المعلومات<"))
+        Assert.AreEqual({2L, 3L, 4L, 5L, 6L, 7L, 8L}, Correct(objPart, 1, 1, 8))
+    End Sub
+
+    <Test>
     Public Sub AnExcelPartMarksTheCandidatesWorkbook()
         For Each bolFault In {False, True}
             Dim objPart = Start(91, Language.English)
@@ -71,7 +79,7 @@ Public Class OfficePartsTests
             Edit(strBook, "xl/worksheets/sheet1.xml", Function(x) Regex.Replace(x, "<c r=""C(\d)""><v>\d+</v></c>", "$0<c r=""D$1"" s=""6""><f>B$1*C$1</f></c>") _
                 .Replace("<c r=""A1"" t=""s""><v>0</v></c>", "<c r=""A1"" s=""4"" t=""s""><v>0</v></c><c r=""E1"" s=""4"" t=""inlineStr""><is><t>reviewed</t></is></c>") _
                 .Replace("r=""A9""", "r=""A9"" s=""5""").Replace("r=""A10""", "r=""A10"" s=""5""").Replace("<c r=""A16"" t=""s""><v>13</v></c>", ""))
-            ' Saved under the new name, the workbook is Excel's only one (the stand-in saves nothing).
+            ' Saved under the new name, the workbook is Excel's only one.
             objExcelApplication.Quit()
             objExcelApplication.Workbooks.Open(strBook)
             Assert.AreEqual(If(bolFault, {1140L}, {}), Correct(objPart, 91, 1135, 1144))
@@ -94,7 +102,7 @@ Public Class OfficePartsTests
             Next
             If Not bolFault Then Edit(strShow, "ppt/slides/_rels/slide4.xml.rels", Function(x) x.Replace("slideLayout2", "slideLayout1"))
             Edit(strShow, "ppt/presentation.xml", Function(x) x.Replace("<p:sldSz cx=""6858000"" cy=""9144000""/>", "<p:sldSz cx=""9144000"" cy=""6858000""/>"))
-            ' Saved under the new name, the show is PowerPoint's only presentation (the stand-in saves nothing).
+            ' Saved under the new name, the show is PowerPoint's only presentation.
             objPowerApplication.Quit()
             objPowerApplication.Presentations.Open(strShow)
             Assert.AreEqual(If(bolFault, {1329L}, {}), Correct(objPart, 107, 1326, 1330))
