@@ -10,6 +10,10 @@ export MONO_IOMAP=all
 X=""
 # -noreset: without it Xvfb resets when its first client leaves, and a window opened at that moment finds no display.
 [ -z "$DISPLAY" ] && X="xvfb-run -a -s -screen\ 0\ 1280x1024x24\ -noreset"
+# The host as Windows has it: the task manager's policy key in Mono's registry.
+if [ -n "$1" ]; then
+  mkdir -p ~/.mono/registry/CurrentUser/software/microsoft/windows/currentversion/policies/system
+fi
 case "$1" in
   test)
     # In-process from the tests' folder, so Application.StartupPath is the folder of the program's data.

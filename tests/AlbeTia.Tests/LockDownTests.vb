@@ -4,8 +4,8 @@ Public Class LockDownTests
 
     <Test>
     Public Sub TheTaskManagerIsLockedForTheExamAndGivenBack()
-        Dim keyPolicies As RegistryKey = Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System")
         Operations.DisableTskMngr()
+        Dim keyPolicies As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System")
         Assert.AreEqual(1, keyPolicies.GetValue("DisableTaskMgr"))
         Operations.EnableTskMngr()
         Assert.AreEqual(0, keyPolicies.GetValue("DisableTaskMgr"))
