@@ -104,6 +104,19 @@ Public Class InternetTests
     End Sub
 
     <Test>
+    Public Sub PrintOnThePrinterRecordsThePageInPrintedPages()
+        MakeDb("")
+        Dim frm As New InternetMain11
+        frm.Show()
+        Dim tmrOK As New Timer With {.Interval = 200, .Enabled = True}
+        AddHandler tmrOK.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList().ForEach(Sub(f) f.DialogResult = DialogResult.OK)
+        frm.mnPrint.PerformClick()
+        tmrOK.Dispose()
+        Assert.AreEqual({"http://www.home.example/default_ar_true", 1L}, Row("select prtHeader, hisID from PrintedPages"))
+        frm.Dispose()
+    End Sub
+
+    <Test>
     Public Sub OpenInNewTabRecordsTheFavoriteAndShowsItAndClosingTheTabGoesHome()
         MakeDb("INSERT INTO favorites(favHeader, favURL, favParentFolder) VALUES ('Society', 'http://www.society.example/default_ar_true', 0);" & vbLf)
         Dim frm As New InternetMain11
