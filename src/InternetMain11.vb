@@ -392,6 +392,12 @@ Partial Public Class InternetMain11
         sender.SelectedNode = e.Node
     End Sub
 
+    Private Sub trFavorites_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles trFavorites.MouseDown
+        ' Mono opens the link menu before NodeMouseClick; a right click selects its node here first, as Windows does.
+        Dim N As TreeNode = trFavorites.GetNodeAt(e.Location)
+        If e.Button = MouseButtons.Right AndAlso N IsNot Nothing Then trFavorites.SelectedNode = N
+    End Sub
+
     Private Sub cmnuItemExpandArchive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuItemExpandArchive.Click
         If trHistory.SelectedNode IsNot Nothing Then trHistory.SelectedNode.ExpandAll()
     End Sub

@@ -130,6 +130,22 @@ Public Class InternetTests
         frm.Dispose()
     End Sub
 
+    <Test>
+    Public Sub ARightClickOnTheLinksFolderSelectsItBeforeTheLinkMenuWhichStaysShut()
+        MakeDb("INSERT INTO favorites(favHeader, favURL, favParentFolder) VALUES ('Society', 'http://www.society.example/default_ar_true', 0);" & vbLf)
+        Dim frm As New InternetMain11
+        frm.Show()
+        frm.mnFavourites.PerformClick()
+        frm.trFavorites.SelectedNode = frm.trFavorites.Nodes(1)
+        Dim ptLinks As Point = frm.trFavorites.Nodes(0).Bounds.Location + New Size(2, 2)
+        For Each intMsg As Integer In {&H204, &H205}  ' WM_RBUTTONDOWN, WM_RBUTTONUP, as the mouse sends them
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.trFavorites, {Message.Create(frm.trFavorites.Handle, intMsg, New IntPtr(2), New IntPtr(ptLinks.Y << 16 Or ptLinks.X))})
+        Next
+        Assert.AreEqual({"Links", False}, {frm.trFavorites.SelectedNode.Text, frm.cmnTabsOptions.Visible})
+        frm.cmnTabsOptions.Close()
+        frm.Dispose()
+    End Sub
+
     ''' <summary>Corrects part 42 on the database made last; gives the ids marked right.</summary>
     Private Function Correct() As Long()
         NewCandidateInOnePartExam(Language.Arabic)
