@@ -33,11 +33,9 @@ Public Class frmTemporaryInternetFilesAndHistorySettings
 
     Private Sub frmTemporaryInternetFilesAndHistorySettings_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            Dim dir As New IO.DirectoryInfo(System.Environment.GetFolderPath(System.Environment.SpecialFolder.InternetCache))
-            If Not dir.Exists Then
-                dir.Create()
-            End If
             lblInfo6.Text = System.Environment.GetFolderPath(System.Environment.SpecialFolder.InternetCache)
+            ' Mono has no such folder (""): the label stays empty and nothing is made.
+            If lblInfo6.Text <> "" Then IO.Directory.CreateDirectory(lblInfo6.Text)
             ' Defaults go in first, so any field SetFields fails to set keeps its default. A
             ' stored value outside a spinner's range makes the assignment throw, and the Catch
             ' above swallows it.

@@ -61,6 +61,17 @@ Public Class InternetTests
     End Sub
 
     <Test>
+    Public Sub TheHistorySettingsShowTheStoredOptionsAndKeepTheDiskSpace()
+        MakeDb("")
+        Dim frm As New frmTemporaryInternetFilesAndHistorySettings
+        frm.Show()
+        Assert.AreEqual({20D, 250D}, {frm.nudHistPagDays.Value, frm.nudDiskSpace.Value})
+        frm.nudHistPagDays.Value = 30
+        frm.btnOk.PerformClick()
+        Assert.AreEqual({30L, 250L}, Row("select nudHistoryPageDays, nudHistoryDiskSpace from InternetOptions where optID = 1"))
+    End Sub
+
+    <Test>
     Public Sub Part42MarksTheBrowsingRecordedInItsDatabase()
         MakeDb("INSERT INTO History(hisHeader, hisURL, hisLastDate, hisVisited) VALUES ('solneren_ar_true.htm', 'http://www.society.example/solneren/default_ar_true', '1/1/2025', 1), ('akms_ar_true.htm', 'http://www.akms.example/default_ar_true', '1/1/2025', 1);" & vbLf &
             "INSERT INTO favorites(favHeader, favURL, favParentFolder) VALUES ('Society', 'http://www.society.example/default_ar_true', 0);" & vbLf &
