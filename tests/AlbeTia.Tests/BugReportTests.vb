@@ -17,8 +17,9 @@ Public Class BugReportTests
 
     <Test>
     Public Sub AnExceptionNoFormHandlesIsReportedInTheBugReportForm()
-        Dim arrResults() As Object = RunInProgram(AddressOf ForceUnhandledException, "shown")
+        Dim arrResults() As Object = RunInProgram(AddressOf ForceUnhandledException, "shown", "open")
         StringAssert.StartsWith("forced" & vbNewLine, arrResults(0))
+        Assert.AreEqual(1, arrResults(1), "the program goes on after the report's OK")
     End Sub
 
     Private Shared Sub ForceUnhandledException()
@@ -36,6 +37,8 @@ Public Class BugReportTests
             If frmReport IsNot Nothing AndAlso frmReport.IsHandleCreated AndAlso frmReport.Visible Then
                 AppDomain.CurrentDomain.SetData("shown", frmReport.Invoke(New Func(Of String)(Function() frmReport.Controls("txtDetails").Text)))
                 frmReport.BeginInvoke(New MethodInvoker(AddressOf frmReport.Close))
+                Threading.Thread.Sleep(2000)
+                AppDomain.CurrentDomain.SetData("open", Application.OpenForms.Count)
                 Exit For
             End If
         Next
