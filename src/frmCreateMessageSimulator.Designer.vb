@@ -229,6 +229,7 @@ Partial Class frmCreateMessageSimulator
         '
         Me.rtbMessageBody.Dock = System.Windows.Forms.DockStyle.Fill
         Me.rtbMessageBody.Font = New System.Drawing.Font("Calibri", 11.0!)
+        Me.tmrClipboard.Enabled = True
         '
         'frmCreateMessageSimulator
         '

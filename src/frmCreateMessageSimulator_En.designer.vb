@@ -189,6 +189,7 @@ Partial Class frmCreateMessageSimulator_En
         '
         Me.rtbMessageBody.Dock = System.Windows.Forms.DockStyle.Fill
         Me.rtbMessageBody.Font = New System.Drawing.Font("Calibri", 11.0!)
+        Me.tmrClipboard.Enabled = True
         '
         'frmCreateMessageSimulator_En
         '

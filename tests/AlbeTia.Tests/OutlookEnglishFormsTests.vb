@@ -90,4 +90,21 @@ Public Class OutlookEnglishFormsTests
         frmContact.Close()
     End Sub
 
+    <Test>
+    Public Sub WithAnEmptyClipboardAndTextSelectedOutsideTheFocusTheClipboardButtonsGoDisabled()
+        Clipboard.Clear()
+        Dim frmMessage As New frmCreateMessageSimulator_En(eMessageState.New)
+        frmMessage.Show()
+        frmMessage.rtbMessageBody.Text = "Dear Saeed"
+        frmMessage.rtbMessageBody.SelectAll()
+        frmMessage.txtSubject.Focus()
+        Dim arrButtons As Control() = {"btnPaste", "btnCopy", "btnCut"}.Select(Function(s) CType(GetType(frmCreateMessageSimulator_En).GetProperty(s, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frmMessage), Control)).ToArray
+        Dim dtWait As Date = Now.AddSeconds(2)
+        Do While arrButtons.Any(Function(b) b.Enabled) AndAlso Now < dtWait
+            Application.DoEvents()
+        Loop
+        Assert.AreEqual({False, False, False}, arrButtons.Select(Function(b) b.Enabled).ToArray)
+        frmMessage.Close()
+    End Sub
+
 End Class
