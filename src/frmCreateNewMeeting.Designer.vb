@@ -55,24 +55,24 @@ Partial Class frmCreateNewMeeting
         Me.tabCtrlMainMenu.Height = 90
         Me.tabCtrlMainMenu.Pages.AddRange(New ComponentFactory.Krypton.Navigator.KryptonPage() {Me.tabFile, Me.tabMeeting})
         Me.tabFile.Name = "tabFile"
-        Me.tabFile.Text = "ملف"
+        Me.tabFile.Text = "File"
         Me.tabMeeting.Controls.Add(Me.flpMeeting)
         Me.tabMeeting.Name = "tabMeeting"
-        Me.tabMeeting.Text = "اجتماع"
+        Me.tabMeeting.Text = "Meeting"
         Me.flpMeeting.Controls.AddRange(New System.Windows.Forms.Control() {Me.btnDelete, Me.btnForward, Me.chkbtnHighImportance, Me.chkbtnLowImportance})
         Me.flpMeeting.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnDelete.Size = New System.Drawing.Size(90, 50)
-        Me.btnDelete.Text = "حذف"
+        Me.btnDelete.Text = "Delete"
         Me.btnForward.ContextMenuStrip = Me.cmsMeetingForward
         Me.btnForward.Size = New System.Drawing.Size(90, 50)
-        Me.btnForward.Text = "إعادة توجيه"
+        Me.btnForward.Text = "Forward"
         Me.cmsMeetingForward.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem33, Me.ToolStripMenuItem34})
-        Me.ToolStripMenuItem33.Text = "إعادة توجيه"
-        Me.ToolStripMenuItem34.Text = "إعادة توجيه كـ iCalendar"
+        Me.ToolStripMenuItem33.Text = "Forward"
+        Me.ToolStripMenuItem34.Text = "Forward as iCalendar"
         Me.chkbtnHighImportance.Size = New System.Drawing.Size(90, 50)
-        Me.chkbtnHighImportance.Text = "أهمية عالية"
+        Me.chkbtnHighImportance.Text = "High Importance"
         Me.chkbtnLowImportance.Size = New System.Drawing.Size(90, 50)
-        Me.chkbtnLowImportance.Text = "أهمية منخفضة"
+        Me.chkbtnLowImportance.Text = "Low Importance"
         '
         'pnlHeader
         '
@@ -82,35 +82,33 @@ Partial Class frmCreateNewMeeting
         Me.btnSendEmail.Location = New System.Drawing.Point(720, 8)
         Me.btnSendEmail.Size = New System.Drawing.Size(70, 80)
         Me.btnTo.Location = New System.Drawing.Point(630, 8)
-        Me.btnTo.Text = "إلى..."
+        Me.btnTo.Text = "To..."
         Me.txtTo.Location = New System.Drawing.Point(10, 9)
         Me.txtTo.Size = New System.Drawing.Size(610, 20)
         Me.lblSubject.Location = New System.Drawing.Point(630, 38)
-        Me.lblSubject.Text = "الموضوع:"
+        Me.lblSubject.Text = "Subject:"
         Me.txtSubject.Location = New System.Drawing.Point(10, 36)
         Me.txtSubject.Size = New System.Drawing.Size(610, 20)
         Me.lblLocation.Location = New System.Drawing.Point(630, 65)
-        Me.lblLocation.Text = "الموقع:"
+        Me.lblLocation.Text = "Location:"
         Me.txtLocation.Location = New System.Drawing.Point(10, 63)
         Me.txtLocation.Size = New System.Drawing.Size(610, 20)
         Me.lblStart.Location = New System.Drawing.Point(630, 95)
-        Me.lblStart.Text = "وقت البدء:"
+        Me.lblStart.Text = "Start time:"
         Me.txtStartDate.Location = New System.Drawing.Point(400, 93)
         Me.txtStartDate.ReadOnly = True
         Me.txtStartDate.Size = New System.Drawing.Size(220, 20)
         Me.dtpStart.Location = New System.Drawing.Point(230, 93)
         Me.dtpStart.Size = New System.Drawing.Size(160, 20)
-        Me.cmbStartTime.Items.AddRange(New Object() {"12:00 ص", "12:30 ص", "1:00 ص", "1:30 ص", "2:00 ص", "2:30 ص", "3:00 ص", "3:30 ص", "4:00 ص", "4:30 ص", "5:00 ص", "5:30 ص", "6:00 ص", "6:30 ص", "7:00 ص", "7:30 ص", "8:00 ص", "8:30 ص", "9:00 ص", "9:30 ص", "10:00 ص", "10:30 ص", "11:00 ص", "11:30 ص", "12:00 م", "12:30 م", "1:00 م", "1:30 م", "2:00 م", "2:30 م", "3:00 م", "3:30 م", "4:00 م", "4:30 م", "5:00 م", "5:30 م", "6:00 م", "6:30 م", "7:00 م", "7:30 م", "8:00 م", "8:30 م", "9:00 م", "9:30 م", "10:00 م", "10:30 م", "11:00 م", "11:30 م"})
         Me.cmbStartTime.Location = New System.Drawing.Point(130, 93)
         Me.cmbStartTime.Size = New System.Drawing.Size(90, 21)
         Me.lblEnd.Location = New System.Drawing.Point(630, 122)
-        Me.lblEnd.Text = "وقت الانتهاء:"
+        Me.lblEnd.Text = "End time:"
         Me.txtEndDate.Location = New System.Drawing.Point(400, 120)
         Me.txtEndDate.ReadOnly = True
         Me.txtEndDate.Size = New System.Drawing.Size(220, 20)
         Me.dtpEnd.Location = New System.Drawing.Point(230, 120)
         Me.dtpEnd.Size = New System.Drawing.Size(160, 20)
-        Me.cmbEndTime.Items.AddRange(New Object() {"12:00 ص", "12:30 ص", "1:00 ص", "1:30 ص", "2:00 ص", "2:30 ص", "3:00 ص", "3:30 ص", "4:00 ص", "4:30 ص", "5:00 ص", "5:30 ص", "6:00 ص", "6:30 ص", "7:00 ص", "7:30 ص", "8:00 ص", "8:30 ص", "9:00 ص", "9:30 ص", "10:00 ص", "10:30 ص", "11:00 ص", "11:30 ص", "12:00 م", "12:30 م", "1:00 م", "1:30 م", "2:00 م", "2:30 م", "3:00 م", "3:30 م", "4:00 م", "4:30 م", "5:00 م", "5:30 م", "6:00 م", "6:30 م", "7:00 م", "7:30 م", "8:00 م", "8:30 م", "9:00 م", "9:30 م", "10:00 م", "10:30 م", "11:00 م", "11:30 م"})
         Me.cmbEndTime.Location = New System.Drawing.Point(130, 120)
         Me.cmbEndTime.Size = New System.Drawing.Size(90, 21)
         '
@@ -123,9 +121,8 @@ Partial Class frmCreateNewMeeting
         Me.ClientSize = New System.Drawing.Size(800, 600)
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.rtbMeetingDetail, Me.pnlHeader, Me.tabCtrlMainMenu})
         Me.Name = "frmCreateNewMeeting"
-        Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
-        Me.Text = "اجتماع"
+        Me.Text = "Meeting"
         Me.ResumeLayout(False)
 
     End Sub

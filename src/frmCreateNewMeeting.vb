@@ -62,6 +62,15 @@ Partial Public Class frmCreateNewMeeting
         Try
             ' This call is required by the Windows Form Designer.
             InitializeComponent()
+            ShowInCandidateLanguage(Me)
+            ToolStripMenuItem33.Text = ArabicOf(ToolStripMenuItem33.Text)
+            ToolStripMenuItem34.Text = ArabicOf(ToolStripMenuItem34.Text)
+            Dim arrSuffixes() As String = If(IsArabicCandidate(), {"ص", "م"}, {"AM", "PM"})
+            For intHalfHour As Integer = 0 To 47
+                Dim strTime As String = ((intHalfHour \ 2 + 11) Mod 12 + 1) & ":" & If(intHalfHour Mod 2 = 0, "00", "30") & " " & arrSuffixes(intHalfHour \ 24)
+                cmbStartTime.Items.Add(strTime)
+                cmbEndTime.Items.Add(strTime)
+            Next
 
             ' Add any initialization after the InitializeComponent() call.
             intCurrentMeetingID = MeetingID
@@ -71,7 +80,7 @@ Partial Public Class frmCreateNewMeeting
             ' or a delete, so the next form opens as a new meeting.
             If strEditCase = "Edit" Then
                 FillMessage()
-                btnSendEmail.Text = "إعادة إرسال"
+                btnSendEmail.Text = ArabicOf("Resend")
             Else
                 Me.txtStartDate.Text = nextDate
                 Me.txtEndDate.Text = nextDate
@@ -80,7 +89,7 @@ Partial Public Class frmCreateNewMeeting
                 ' list, two entries after the start.
                 Me.cmbStartTime.Text = cmbStartTime.Items.Item(17)
                 Me.cmbEndTime.Text = cmbStartTime.Items.Item(19)
-                btnSendEmail.Text = "إرسال"
+                btnSendEmail.Text = ArabicOf("Send")
             End If
             ' Building the form also displays it, so callers must not call Show again.
             Show()

@@ -29,6 +29,8 @@ Module mdlOutlookDialogs
         {"Contact Group", "مجموعة جهات اتصال"}, {"Members:", "الأعضاء:"}, {"Appointment", "موعد"}, {"Subject:", "الموضوع:"},
         {"Start time:", "وقت البدء:"}, {"End time:", "وقت الانتهاء:"}, {"Task", "مهمة"}, {"Start date:", "تاريخ البدء:"},
         {"Due date:", "تاريخ الاستحقاق:"}, {"Status:", "الحالة:"},
+        {"Meeting", "اجتماع"}, {"File", "ملف"}, {"Forward", "إعادة توجيه"}, {"Forward as iCalendar", "إعادة توجيه كـ iCalendar"},
+        {"High Importance", "أهمية عالية"}, {"Low Importance", "أهمية منخفضة"}, {"To...", "إلى..."}, {"Send", "إرسال"}, {"Resend", "إعادة إرسال"},
         {"Account Information", "معلومات الحساب"},
         {"Account Settings: change the settings of this account or set up more connections.", "إعدادات الحساب: تغيير إعدادات هذا الحساب أو إعداد اتصالات أخرى."},
         {"Mailbox Cleanup: manage the size of your mailbox by emptying Deleted Items and archiving.", "تنظيف علبة البريد: إدارة حجم علبة البريد بإفراغ العناصر المحذوفة والأرشفة."},
