@@ -19,7 +19,7 @@ Partial Public Class frmCreateNewMeeting
     Private WithEvents btnReviewTranslation As ComponentFactory.Krypton.Toolkit.KryptonDropButton
     Private WithEvents btnTo As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents txtTo As System.Windows.Forms.TextBox
-    Private WithEvents btnSendEmail As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnSendEmail As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents tlpAppoActionsSub As System.Windows.Forms.TableLayoutPanel
     Private WithEvents btnForward As ComponentFactory.Krypton.Toolkit.KryptonDropButton
     Private WithEvents btnCalendar As ComponentFactory.Krypton.Toolkit.KryptonButton

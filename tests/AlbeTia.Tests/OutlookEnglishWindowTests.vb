@@ -125,4 +125,19 @@ Public Class OutlookEnglishWindowTests
         Assert.AreEqual(0, frmOutlook.lstViewMessages.Items.Count)
     End Sub
 
+    <Test>
+    Public Sub AMeetingSentAtTenAMShowsInTheDayGrid()
+        frmOutlook.kryptonNavigatorMain.SelectedPage = frmOutlook.kryptonNavigatorMain.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "kryptonPageCalendar")
+        Click(frmOutlook, "btnNewMeeting")
+        Dim frmMeeting As frmCreateNewMeeting_En = Application.OpenForms.OfType(Of frmCreateNewMeeting_En).Single
+        frmMeeting.txtTo.Text = "saeed@academy.example"
+        frmMeeting.txtSubject.Text = "Plan"
+        frmMeeting.txtLocation.Text = "Hall"
+        frmMeeting.cmbStartTime.SelectedItem = "10:00 AM"
+        Click(frmMeeting, "btnSendEmail")
+        ' In the day grid row 22 is labelled 10 AM; a meeting at that hour takes the row under it.
+        Dim grdDay As DataGridView = frmOutlook.pnlListViewMessages.Controls.OfType(Of UserControlCalendar).Single.kryDGVCalendar
+        Assert.AreEqual({"10", "Plan Hall"}, {"" & grdDay.Rows(22).Cells(0).Value, "" & grdDay.Rows(23).Cells(1).Value})
+    End Sub
+
 End Class
