@@ -11,12 +11,7 @@ Public Class frmCreateNewAppointment
         InitializeComponent()
         ShowInCandidateLanguage(Me)
         Me.intAppointmentID = intAppointmentID
-        Dim arrSuffixes() As String = If(IsArabicCandidate(), {"ص", "م"}, {"AM", "PM"})
-        For intHalfHour As Integer = 0 To 47
-            Dim strTime As String = ((intHalfHour \ 2 + 11) Mod 12 + 1) & ":" & If(intHalfHour Mod 2 = 0, "00", "30") & " " & arrSuffixes(intHalfHour \ 24)
-            cmbStartTime.Items.Add(strTime)
-            cmbEndTime.Items.Add(strTime)
-        Next
+        AddHalfHourTimes(cmbStartTime, cmbEndTime)
         Dim tblAppointment As DataTable = OutlookDB.getOneAppointment(intAppointmentID)
         If tblAppointment IsNot Nothing AndAlso tblAppointment.Rows.Count = 1 Then
             With tblAppointment.Rows(0)

@@ -65,12 +65,7 @@ Partial Public Class frmCreateNewMeeting
             ShowInCandidateLanguage(Me)
             ToolStripMenuItem33.Text = ArabicOf(ToolStripMenuItem33.Text)
             ToolStripMenuItem34.Text = ArabicOf(ToolStripMenuItem34.Text)
-            Dim arrSuffixes() As String = If(IsArabicCandidate(), {"ص", "م"}, {"AM", "PM"})
-            For intHalfHour As Integer = 0 To 47
-                Dim strTime As String = ((intHalfHour \ 2 + 11) Mod 12 + 1) & ":" & If(intHalfHour Mod 2 = 0, "00", "30") & " " & arrSuffixes(intHalfHour \ 24)
-                cmbStartTime.Items.Add(strTime)
-                cmbEndTime.Items.Add(strTime)
-            Next
+            AddHalfHourTimes(cmbStartTime, cmbEndTime)
 
             ' Add any initialization after the InitializeComponent() call.
             intCurrentMeetingID = MeetingID

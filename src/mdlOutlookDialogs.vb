@@ -48,6 +48,17 @@ Module mdlOutlookDialogs
         Return objGlobalCandidate IsNot Nothing AndAlso objGlobalCandidate.CAN_Language = Language.Arabic
     End Function
 
+    ''' <summary>Fills the time lists with the day's half hours, "h:mm AM" ("h:mm ص" for an Arabic candidate), as the calendar places them.</summary>
+    Public Sub AddHalfHourTimes(ByVal ParamArray arrLists() As ComboBox)
+        Dim arrSuffixes() As String = If(IsArabicCandidate(), {"ص", "م"}, {"AM", "PM"})
+        For intHalfHour As Integer = 0 To 47
+            Dim strTime As String = ((intHalfHour \ 2 + 11) Mod 12 + 1) & ":" & If(intHalfHour Mod 2 = 0, "00", "30") & " " & arrSuffixes(intHalfHour \ 24)
+            For Each cmbTime As ComboBox In arrLists
+                cmbTime.Items.Add(strTime)
+            Next
+        Next
+    End Sub
+
     ''' <summary>For an Arabic candidate the Arabic of an English text; otherwise, or when it has none, the text.</summary>
     Public Function ArabicOf(ByVal strText As String) As String
         Dim strArabic As String = Nothing
