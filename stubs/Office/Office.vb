@@ -100,9 +100,9 @@ Namespace Global.Office
         ''' <summary>Takes from the parts what the host reads of the file; after each reading.</summary>
         Protected Overridable Sub Loaded()
         End Sub
-        ''' <summary>Save As: the file is copied to strPath and is that file from now on.</summary>
+        ''' <summary>Save As: the file is copied to strPath (kept as it is when strPath is the file itself) and is that file from now on.</summary>
         Friend Sub SaveAs(strPath As String)
-            IO.File.Copy(FullName, strPath, True)
+            If IO.Path.GetFullPath(strPath.Replace("\"c, "/"c)) <> IO.Path.GetFullPath(FullName.Replace("\"c, "/"c)) Then IO.File.Copy(FullName, strPath, True)
             SetPath(strPath)
         End Sub
         Friend Function Root(strPart As String) As XElement
