@@ -15,6 +15,13 @@ Public Class frmLogin
         objGlobalCandidate = New Candidate(txtCode.Text.Trim, txtPassword.Text, enmLanguage, If(cmbLevel.SelectedIndex = 1, Level.Advanced, Level.Beginner))
         ' A new session starts with none of the parts an earlier, unfinished session left.
         Call New GetSDFData().ClearTestedParts(objGlobalCandidate.CAN_ID)
+        NewQuestionReport()
+        frmExamList.Show()
+        Me.Hide()
+    End Sub
+
+    ''' <summary>An empty question report for a new session.</summary>
+    Friend Shared Sub NewQuestionReport()
         tblGlobalQuestionReport = New DataTable
         tblGlobalQuestionReport.Columns.Add("rep_sub_ques_id", GetType(Long))
         tblGlobalQuestionReport.Columns.Add("rep_answer", GetType(Boolean))
@@ -22,8 +29,6 @@ Public Class frmLogin
         tblGlobalQuestionReport.Columns.Add("rep_part_id", GetType(Integer))
         tblGlobalQuestionReport.Columns.Add("rep_part_number", GetType(String))
         tblGlobalQuestionReport.Columns.Add("rep_ques_id", GetType(String))
-        frmExamList.Show()
-        Me.Hide()
     End Sub
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click

@@ -49,13 +49,7 @@ Public Module ProgramHelper
     Public Sub NewCandidateInOnePartExam(ByVal enmLanguage As Language)
         objGlobalCandidate = New Candidate() With {.CAN_Language = enmLanguage}
         objGlobalExam = New Exam() With {.EXAM_PARTS_NO = 1}
-        tblGlobalQuestionReport = New DataTable
-        tblGlobalQuestionReport.Columns.Add("rep_sub_ques_id", GetType(Long))
-        tblGlobalQuestionReport.Columns.Add("rep_answer", GetType(Boolean))
-        tblGlobalQuestionReport.Columns.Add("rep_ques_report", GetType(String))
-        tblGlobalQuestionReport.Columns.Add("rep_part_id", GetType(Integer))
-        tblGlobalQuestionReport.Columns.Add("rep_part_number", GetType(String))
-        tblGlobalQuestionReport.Columns.Add("rep_ques_id", GetType(String))
+        frmLogin.NewQuestionReport()
     End Sub
 
     ''' <summary>
