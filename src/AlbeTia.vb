@@ -37,11 +37,12 @@ Public Class PartsBase
             row("rep_sub_ques_id") = rowSubQuestion(0)("tesq_id")
             row("rep_answer") = QuestionValue
             If QuestionValue = False Then
-                Dim objRichTextLanguageAnswer As New RichTextBox
+                Using objRichTextLanguageAnswer As New RichTextBox
                 ' The stored error description is decompressed to RTF, and the RichTextBox turns
                 ' it into plain text for the report.
                 objRichTextLanguageAnswer.Rtf = objNewTextCompressor.DecompressText(CType(rowSubQuestion(0)("tesq_errorDescription"), String), CType(rowSubQuestion(0)("tesq_MetaData"), String))
                 row("rep_ques_report") = objRichTextLanguageAnswer.Text
+                End Using
             Else
                 row("rep_ques_report") = " "
             End If
@@ -135,6 +136,10 @@ Public Class Part_18
                     Question3()
                     Question4()
                     Question5()
+                Else
+                    For intCurrentSubQues As Integer = 159 To 165
+                        ReportQuestion(intCurrentSubQues)
+                    Next
                 End If
 
             Else
@@ -187,13 +192,11 @@ Public Class Part_18
             ElseIf ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Or ex.Message = "Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
                 ' The flag makes CheckOpen wait 5 seconds before trying again.
+                If bolErr Then Return False
                 bolErr = True
-                CheckOpen()
+                Return CheckOpen()
             Else
-                ' Any other error fails every sub-question of this part.
-                For intCurrentSubQues As Integer = 159 To 165
-                    ReportQuestion(intCurrentSubQues)
-                Next
+                ' Any other error is logged, and CorrectPart fails every sub-question of this part.
                 objUnhandledExceptionRegister.UnhandledExceptionWrite(ex)
                 Return False
             End If
