@@ -292,7 +292,8 @@ Public Class ExamForms
                     Dim objLogo As Bitmap
 
                     objLogo = Bitmap.FromFile(System.AppDomain.CurrentDomain.BaseDirectory & "images\logo.jpg", True)
-                    Clipboard.SetDataObject(objLogo)
+                    Clipboard.SetDataObject(objLogo, True)
+                    objLogo.Dispose()
 
                 End If
                 Exit For
