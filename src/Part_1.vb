@@ -28,14 +28,6 @@ Public Class Part_1
                 Question3()
                 Question4()
                 Question5()
-            ElseIf bolErr Then
-                If CheckOpen() Then
-                    Question1()
-                    Question2()
-                    Question3()
-                    Question4()
-                    Question5()
-                End If
             End If
             ' The part mark is averaged over the exam's parts; a part mark of 8 with 4 parts adds
             ' 2.
@@ -88,7 +80,7 @@ Public Class Part_1
                 ' The retry waits until the candidate dismisses the busy message.
                 If EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message") = DialogResult.OK Then
                     bolErr = True
-                    Call CheckOpen()
+                    Return CheckOpen()
                 End If
             Else
                 For intIndex As Integer = 1 To 8
@@ -99,6 +91,7 @@ Public Class Part_1
             End If
         End Try
         Try
+            bFindDoc = False
             If Count > 0 Then
 
                 ' Search order: a document whose full name is one of the two expected files, then
@@ -145,7 +138,7 @@ Public Class Part_1
             If (ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Or ex.Message = "Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))") Then
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
                 bolErr = True
-                Call CheckOpen()
+                Return CheckOpen()
             Else
                 For intIndex As Integer = 1 To 8
                     Me.ReportQuestion(intIndex, False)
