@@ -68,7 +68,20 @@ Public Class Part_10
                 ' Stays set for later checks, so each later CheckOpen also waits five seconds
                 ' first.
                 bolErr = True
-                CheckOpen()
+                If CheckOpen() Then
+                    'Q1
+                    Question1()
+                    'Q2
+                    Question2()
+                    'Q3
+                    Question3()
+                    'Q4
+                    Question4()
+                    'Q5
+                    Question5()
+                End If
+                objGlobalCandidate.Can_Mark += objGlobalCandidate.Can_Part_Mark / objGlobalExam.EXAM_PARTS_NO
+                Dispose()
             ElseIf ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Or ex.Message = "The RPC server is unavailable. (استثناء من HRESULT: 0x800706BA)" Then
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(81, EVVENIXLanguage.Nothing).Replace("@@@", intPartNumber), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Warning, Windows.Forms.FormStartPosition.CenterScreen, False, "Message")
                 ' PowerPoint is gone, so all seven sub-questions fail and the error is logged.
@@ -101,8 +114,13 @@ Public Class Part_10
         Catch ex As Exception
             If ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Or ex.Message = "Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.Nothing), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Warning, Windows.Forms.FormStartPosition.CenterScreen, False, "Message")
+                If bolErr = True Then
+                    For i As Integer = 91 To 97
+                        MyBase.ReportQuestion(i, False)
+                    Next
+                End If
                 bolErr = True
-                CheckOpen()
+                Return False
             ElseIf ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Or ex.Message = "The RPC server is unavailable. (استثناء من HRESULT: 0x800706BA)" Then
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(81, EVVENIXLanguage.Nothing).Replace("@@@", intPartNumber), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Warning, Windows.Forms.FormStartPosition.CenterScreen, False, "Message")
                 For i As Integer = 91 To 97
@@ -230,7 +248,7 @@ Public Class Part_10
             Dim check As Boolean = False
             If objSlide IsNot Nothing Then
                 For Each oshape In objSlide.Shapes
-                    If oshape.TextFrame.TextRange.Text.Trim.StartsWith("بماذا نتميز عن غيرنا") Then
+                    If oshape.HasTextFrame = MsoTriState.msoTrue AndAlso oshape.TextFrame.TextRange.Text.Trim.StartsWith("بماذا نتميز عن غيرنا") Then
                         check = True
                         ' These are the font settings of the whole text range. If bold or italic
                         ' is applied to only part of the text, the value is mixed, not msoTrue, so
