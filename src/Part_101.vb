@@ -52,6 +52,11 @@ Partial Public Class Part_101
                 ' case-sensitive.
                 If objAccessApplication.CurrentDb.Name.ToLower = LCase(strDBPath) Then
                     CheckOpen = True
+                Else
+                    For i = 1262 To 1272
+                        ReportQuestion(i)
+                    Next
+                    CheckOpen = False
                 End If
             Else
                 For i = 1262 To 1272
@@ -82,11 +87,13 @@ Partial Public Class Part_101
                 ' names are compared.
                 If dtInProgress.Columns.Count = dtEnglish.Columns.Count AndAlso dtInProgress.Rows.Count = dtEnglish.Rows.Count Then
                     For col = 0 To dtEnglish.Columns.Count - 1
-                        If dtInProgress.Columns(col).ColumnName = dtEnglish.Columns(col).ColumnName Then
-                            objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(1263))
+                        If dtInProgress.Columns(col).ColumnName <> dtEnglish.Columns(col).ColumnName Then
+                            ReportQuestion(1263)
                             Exit Sub
                         End If
                     Next
+                    objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(1263))
+                    Exit Sub
                 End If
             End If
             ' Reached when either query returned Nothing or the counts differ. A failed query that
