@@ -58,30 +58,6 @@ Public Class Part_110
                 'The name of system document must be "International Diploma in Business"
                 Question5()
 
-            ElseIf bolErr = True Then
-                ' Reached only when the first CheckOpen failed after a rejected call. This second
-                ' call waits 5 seconds before probing again.
-                If CheckOpen() Then
-
-                    'File is open
-                    objGlobalCandidate.Can_Part_Mark += CInt(MyBase.GetSubQuestionMark(1349))
-
-                    'Question 1:  Slide 1 must contain "professional qualifications"
-                    Question1()
-
-                    'Question 2:  User presentation template name must be "Ion"
-                    Question2()
-
-                    'Question 3:  Slide 2 must contain "International diploma for teachers and trainees"
-                    Question3()
-
-                    'Question 4:  All user slides must show the footer "Relationship"
-                    Question4()
-
-                    'Question5:  Check system document name:
-                    'The name of system document must be "International Diploma in Business"
-                    Question5()
-                End If
             End If
 
             ' Each part has an equal share of the exam mark. For example, a part mark of 10 with 5
@@ -147,9 +123,8 @@ Public Class Part_110
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, _
                                                                FormStartPosition.CenterScreen, False, "Message")
                 bolErr = True
-                ' After the wait the probe is retried. Execution then continues to the scan below
-                ' whatever the retry returns.
-                CheckOpen()
+                ' After the wait the probe is retried, and its result is returned.
+                Return CheckOpen()
 
             ElseIf ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" _
                     Or ex.Message = "The RPC server is unavailable. (استثناء من HRESULT: 0x800706BA)" Then
