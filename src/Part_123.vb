@@ -45,18 +45,6 @@ Public Class Part_123
 
                 Question5()
 
-            ElseIf bolErr Then
-                If CheckOpen() Then
-                    Question1()
-
-                    Question2()
-
-                    Question3()
-
-                    Question4()
-
-                    Question5()
-                End If
             End If
 
             ' The part mark is spread over all exam parts. For example, a part mark of 8 in a
@@ -121,7 +109,7 @@ Public Class Part_123
                 If (EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message") = Windows.Forms.DialogResult.OK) Then
                     bolErr = True
 
-                    CheckOpen()
+                    Return CheckOpen()
                 End If
             Else
                 For k = 1536 To 1543
@@ -135,6 +123,7 @@ Public Class Part_123
         End Try
 
         Try
+            bFindDoc = False
             ' With no open documents, nothing can be graded, so all sub-questions are reported
             ' missed.
             If j > 0 Then
@@ -194,7 +183,7 @@ Public Class Part_123
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
                 bolErr = True
 
-                CheckOpen()
+                Return CheckOpen()
             Else
                 For k = 1536 To 1543
                     ReportQuestion(k, False)
