@@ -31,21 +31,6 @@ Public Class Part_126
                 Question3()
                 Question4()
                 Question5()
-            Else
-                ' bolErr is set when Word rejected a call. The second CheckOpen then waits 5
-                ' seconds before asking Word again.
-                If bolErr = True Then
-                    If CheckOpen() = True Then
-                        If bFindDoc = True Then
-                            GlobalDeclarations.objGlobalCandidate.Can_Part_Mark += CInt(Me.GetSubQuestionMark(1567))
-                        End If
-                        Question1()
-                        Question2()
-                        Question3()
-                        Question4()
-                        Question5()
-                    End If
-                End If
             End If
             ' The part mark is spread evenly over the exam's parts. For example, a part mark of 30
             ' with EXAM_PARTS_NO = 6 adds 5 to Can_Mark.
@@ -97,7 +82,7 @@ Public Class Part_126
                 ' first.
                 If EVVENIXMessage.Show(GlobalDeclarations.objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False, "Message") = Windows.Forms.DialogResult.OK Then
                     bolErr = True
-                    CheckOpen()
+                    Return CheckOpen()
                 End If
             Else
                 For i As Integer = 1567 To 1572
@@ -109,11 +94,11 @@ Public Class Part_126
         End Try
 
         Try
+            bFindDoc = False
             If iCount > 0 Then
                 For i2 = 1 To objWordApplication.Documents.Count
-                    ' FullName is lowercased but strEnglishFolderPath is not, so it only matches
-                    ' if the folder path is already lowercase. Both the starting name and the
-                    ' saved-as name are accepted.
+                    ' FullName is lowercased, as strEnglishFolderPath already is. Both the starting
+                    ' name and the saved-as name are accepted.
                     If objWordApplication.Documents.Item(i2).FullName.ToLower = strEnglishFolderPath & "\technology world.docx" Or objWordApplication.Documents.Item(i2).FullName.ToLower = strEnglishFolderPath & "\importance of technology.docx" Then
                         objWordDocument = objWordApplication.Documents.Item(i2)
                         bFindDoc = True
@@ -159,7 +144,7 @@ Public Class Part_126
             If objErr.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Or objErr.Message = "Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
                 EVVENIXMessage.Show(GlobalDeclarations.objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False, "Message")
                 bolErr = True
-                CheckOpen()
+                Return CheckOpen()
             Else
                 For i As Integer = 1567 To 1572
                     Me.ReportQuestion(i, False)
