@@ -41,17 +41,6 @@ Public Class Part_129
                 Question3()
                 Question4()
                 Question5()
-            ElseIf bolErr Then
-                If CheckOpen() Then
-                    If bFindDoc Then
-                        objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(1598))
-                    End If
-                    Question1()
-                    Question2()
-                    Question3()
-                    Question4()
-                    Question5()
-                End If
             End If
 
             ' The part mark is spread over the number of exam parts. For example, a part mark of
@@ -109,11 +98,10 @@ Public Class Part_129
                 objUnhandledExceptionRegister.UnhandledExceptionWrite(E)
                 Return False
             ElseIf E.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Or E.Message = "Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
-                ' The result of the retry is not returned. Execution continues below with
-                ' intDocCount still 0.
+                ' The result of the retry is returned to the caller.
                 If EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.Nothing), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False, "Message") = Windows.Forms.DialogResult.OK Then
                     bolErr = True
-                    CheckOpen()
+                    Return CheckOpen()
                 End If
             Else
                 For i As Integer = 1598 To 1603
@@ -125,6 +113,7 @@ Public Class Part_129
         End Try
 
         Try
+            bFindDoc = False
             If intDocCount > 0 Then
                 For docCount = 1 To objWordApplication.Documents.Count
                     ' The document is matched by its full path in the English folder, ignoring
@@ -177,7 +166,7 @@ Public Class Part_129
             If E.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Or E.Message = "Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.Nothing), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False, "Message")
                 bolErr = True
-                CheckOpen()
+                Return CheckOpen()
             Else
                 For i As Integer = 1598 To 1603
                     ReportQuestion(i)
