@@ -62,6 +62,11 @@ Public Class Part_21
                     Question4()
 
                     Question5()
+                Else
+                    For i As Integer = 198 To 212
+
+                        Me.ReportQuestion(i, False)
+                    Next
                 End If
             Else
                 ' CheckOpen failed without a rejected call, so every sub-question of this part,
@@ -134,17 +139,12 @@ Public Class Part_21
             ElseIf ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Or
                     ex.Message = "Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
                 EVVENIXMessage.Show(GlobalDeclarations.objGlobalKeys.GetKey(82, EVVENIXLanguage.Nothing), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
+                If bolErr Then Return False
                 bolErr = True
-                ' The result of this retry is discarded, so this path ends without a Return and
-                ' CheckOpen yields False. Because bolErr is now True, CorrectPart then makes its
-                ' own second attempt.
-                CheckOpen()
+                Return CheckOpen()
 
             Else
-                For i As Integer = 198 To 212
-
-                    Me.ReportQuestion(i, False)
-                Next
+                ' CorrectPart reports every sub-question of this part.
                 objUnhandledExceptionRegister.UnhandledExceptionWrite(ex)
                 Return False
             End If
