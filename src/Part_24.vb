@@ -61,6 +61,10 @@ Public Class Part_24
                 Question3()
                 Question4()
                 Question5()
+            Else
+                For i = 244 To 253
+                    ReportQuestion(i)
+                Next
             End If
         Else
             'report all part questions as wrong
@@ -114,12 +118,10 @@ Public Class Part_24
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False, "Message")
                 ' Setting this flag makes every later CheckOpen wait five seconds first, so Excel
                 ' has time to stop being busy.
+                If bolErr Then Return False
                 bolErr = True
-                CheckOpen()
+                Return CheckOpen()
             Else
-                For i = 244 To 253
-                    ReportQuestion(i)
-                Next
                 objUnhandledExceptionRegister.UnhandledExceptionWrite(ex)
                 Return False
             End If
