@@ -41,6 +41,12 @@ Partial Public Class Part_27
             If objAccessApplication.DBEngine.Workspaces(0).Databases.Count > 0 Then
                 If objAccessApplication.CurrentDb.Name.ToLower = LCase(strDBPath) Then
                     CheckOpen = True
+                Else
+                    For i = 282 To 291
+                        ReportQuestion(i)
+                    Next
+                    ReportQuestion(294)
+                    CheckOpen = False
                 End If
             Else
                 For i = 282 To 291
