@@ -34,12 +34,13 @@ Partial Public Class Part_31
                         If objAccessApplication.DBEngine.Workspaces(0).Databases.Count = 0 Then Exit Do
                     Loop
                     ' This repeats until DAO reports an open database. If either loop throws, the
-                    ' catch only waits two seconds and grading continues with whatever is open.
+                    ' catch logs the error, waits two seconds and grading continues with whatever is open.
                     Do While objAccessApplication.DBEngine.Workspaces(0).Databases.Count = 0
                         objAccessApplication.OpenCurrentDatabase(strDBPath, False, "")
                         System.Threading.Thread.Sleep(1000)
                     Loop
                 Catch ex As Exception
+                    objUnhandledExceptionRegister.UnhandledExceptionWrite(ex)
                     System.Threading.Thread.Sleep(2000)
 
                 End Try
@@ -79,12 +80,17 @@ Partial Public Class Part_31
 
     ''' <summary>
     ''' Returns True only when a database is open and its name equals strDBPath, ignoring case. When
-    ''' a different file is open, Exit Try leaves with the default False and reports nothing.
+    ''' a different file is open, sub-questions 332 to 342 are reported wrong and False is returned.
     ''' </summary>
     Private Function CheckOpen() As Boolean
         Try
             If objAccessApplication.DBEngine.Workspaces(0).Databases.Count > 0 Then
-                If objAccessApplication.CurrentDb.Name.ToLower <> LCase(strDBPath) Then Exit Try
+                If objAccessApplication.CurrentDb.Name.ToLower <> LCase(strDBPath) Then
+                    For N As Integer = 332 To 342
+                        Call MyBase.ReportQuestion(N, False)
+                    Next
+                    Return False
+                End If
                 Return True
             Else
                 For N As Integer = 332 To 342
@@ -155,7 +161,7 @@ Partial Public Class Part_31
                                 Dim strCourse As String = "002;003;"
                                 For Each dr As DataRow In dt.Rows
                                     If Not IsDBNull(dr(0)) Then
-                                        If InStr(strCourse, dr(0)) > 0 Then
+                                        If InStr(";" & strCourse, ";" & dr(0) & ";") > 0 Then
                                             bRightCourse = False
                                             Exit For
                                         End If
