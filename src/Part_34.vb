@@ -63,8 +63,8 @@ Public Class Part_34
 
     ''' <summary>
     ''' Returns True only when the open database's path equals strDBPath, ignoring case. If no
-    ''' database is open, questions 371 to 381 are reported first. If a different database is open,
-    ''' the function returns the default False without reporting anything.
+    ''' database is open, or a different database is open, questions 371 to 381 are reported
+    ''' and the function returns False.
     ''' </summary>
     Private Function CheckOpen() As Boolean
         Dim i As Integer
@@ -73,6 +73,11 @@ Public Class Part_34
                 If objAccessApplication.CurrentDb.Name.ToLower = LCase(strDBPath) Then
                     Return True
                 End If
+                For i = 371 To 381
+                    'Report all questions as incorrect
+                    Me.ReportQuestion(i)
+                Next
+                Return False
             Else
                 For i = 371 To 381
                     'Report all questions as incorrect
@@ -105,13 +110,14 @@ Public Class Part_34
             ' compared.
             If dtblCurrent IsNot Nothing And dtblNew IsNot Nothing AndAlso dtblCurrent.Columns.Count = dtblNew.Columns.Count AndAlso dtblCurrent.Rows.Count = dtblNew.Rows.Count Then
                 For i As Integer = 0 To dtblNew.Columns.Count - 1
-                    ' The mark is given as soon as any one column name matches at the same
-                    ' position. The remaining columns are not checked.
-                    If dtblCurrent.Columns(i).ColumnName = dtblNew.Columns(i).ColumnName Then
-                        objGlobalCandidate.Can_Part_Mark += CInt(Me.GetSubQuestionMark(372))
+                    ' Every column name must match at the same position before the mark is given.
+                    If dtblCurrent.Columns(i).ColumnName <> dtblNew.Columns(i).ColumnName Then
+                        Me.ReportQuestion(372)
                         Exit Sub
                     End If
                 Next
+                objGlobalCandidate.Can_Part_Mark += CInt(Me.GetSubQuestionMark(372))
+                Exit Sub
             End If
             Me.ReportQuestion(372)
         Catch ex As Exception
