@@ -172,7 +172,7 @@ Public Class Part_45
                     ' The recipient must start with the contact's default address and the body
                     ' must contain strMsg. And evaluates both sides, which is why both fields are
                     ' checked for DBNull first.
-                    If InStr("" & dtblTemp.Rows(0).Item("msgTo"), strDefaultEmail) = 1 And InStr(dtblTemp.Rows(0).Item("msgbody"), strMsg) <> 0 Then
+                    If strDefaultEmail <> "" And InStr("" & dtblTemp.Rows(0).Item("msgTo"), strDefaultEmail) = 1 And InStr(dtblTemp.Rows(0).Item("msgbody"), strMsg) <> 0 Then
                         objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(548))
                     Else
                         ReportQuestion(548)
