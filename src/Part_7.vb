@@ -26,18 +26,6 @@ Public Class Part_7
                 Question3()
                 Question4()
                 Question5()
-            ElseIf bolErr = True Then
-                If CheckOpen() Then
-                    If bFindDoc Then
-                        objGlobalCandidate.Can_Part_Mark += CInt(MyBase.GetSubQuestionMark(63))
-                    End If
-
-                    Question1()
-                    Question2()
-                    Question3()
-                    Question4()
-                    Question5()
-                End If
             End If
             ' "/" is floating division, so a part mark of 10 with 4 exam parts adds 2.5 before it
             ' is stored in Can_Mark.
@@ -86,11 +74,9 @@ Public Class Part_7
             ElseIf ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Or
               ex.Message = "Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
                 ' After the user confirms, bolErr is set, so the retry waits 5 seconds first.
-                ' bolErr also makes CorrectPart run a second CheckOpen pass when the first one
-                ' returns False.
                 If EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message") = Windows.Forms.DialogResult.OK Then
                     bolErr = True
-                    CheckOpen()
+                    Return CheckOpen()
                 End If
             Else
                 For i As Integer = 63 To 68
@@ -101,6 +87,7 @@ Public Class Part_7
             End If
         End Try
         Try
+            bFindDoc = False
             If intCount > 0 Then
                 For i = 1 To objWordApplication.Documents.Count
                     ' FullName is lower-cased but the right-hand side is not, so the Latin parts
@@ -154,7 +141,7 @@ Public Class Part_7
                   ex.Message = "Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
                 bolErr = True
-                CheckOpen()
+                Return CheckOpen()
             Else
                 For i As Integer = 63 To 68
                     MyBase.ReportQuestion(i, False)
@@ -231,11 +218,11 @@ Public Class Part_7
                 ' Only the last paragraph is checked. In an empty list, Count - 1 is -1, which
                 ' throws and is caught below as a failure.
                 Dim pargraph = arrParagraphs.Item(arrParagraphs.Count - 1)
-                ' The parts are matched as substrings in any order, so on 5 March 2024 the text
-                ' needs to contain "2024", "3" and "5".
+                ' The parts are matched in any order, with month and day as separate numbers
+                ' (optionally zero-padded), so on 5 March 2024 the text needs "2024", "3" and "5".
                 If (InStr(pargraph.Range.Text.Trim, Now.Year) > 0) _
-                    And (InStr(pargraph.Range.Text.Trim, Now.Month) > 0) _
-                    And (InStr(pargraph.Range.Text.Trim, Now.Day) > 0) Then
+                    And System.Text.RegularExpressions.Regex.IsMatch(CStr(pargraph.Range.Text.Trim), "(?<!\d)0?" & Now.Month & "(?!\d)") _
+                    And System.Text.RegularExpressions.Regex.IsMatch(CStr(pargraph.Range.Text.Trim), "(?<!\d)0?" & Now.Day & "(?!\d)") Then
                     objGlobalCandidate.Can_Part_Mark += CInt(MyBase.GetSubQuestionMark(67)) 'التاريخ 
                 Else
                     MyBase.ReportQuestion(67, False)
