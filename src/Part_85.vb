@@ -42,6 +42,10 @@ Public Class Part_85
                 Question3()
                 Question4()
                 Question5()
+            Else
+                For Qst = 1050 To 1056
+                    ReportQuestion(Qst, False)
+                Next
             End If
         Else
             ' 1050 to 1056 are all the sub-questions of this part, so every one is reported wrong
@@ -90,12 +94,10 @@ Public Class Part_85
                 Return False
             ElseIf ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Or ex.Message = "Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
+                If bolErr = True Then Return False
                 bolErr = True
-                CheckOpen()
+                Return CheckOpen()
             Else
-                For Qst = 1050 To 1056
-                    ReportQuestion(Qst, False)
-                Next
                 objUnhandledExceptionRegister.UnhandledExceptionWrite(ex)
                 Return False
             End If
