@@ -60,7 +60,7 @@ Public Class Part_88
         Else
 
             ' Reached only after Excel rejected a call. If this second try also returns False,
-            ' nothing is reported in this branch.
+            ' every sub-question id is reported as not awarded.
             If bolErr = True Then
                 '' Trying to open the file once more
                 If CheckOpen() = True Then
@@ -69,6 +69,10 @@ Public Class Part_88
                     Question3()
                     Question4()
                     Question5()
+                Else
+                    For j As Integer = 1089 To 1103
+                        ReportQuestion(j, False)
+                    Next
                 End If
 
             Else
@@ -153,14 +157,10 @@ Public Class Part_88
             ElseIf ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Or
                 ex.Message = "Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(82, Nothing), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
-                ' The retry's result is discarded, so this call still returns False. The outcome
-                ' rests on the bolErr branch in CorrectPart.
+                If bolErr = True Then Exit Function
                 bolErr = True
-                CheckOpen()
+                Return CheckOpen()
             Else
-                For j As Integer = 1089 To 1103
-                    ReportQuestion(j, False)
-                Next
                 objUnhandledExceptionRegister.UnhandledExceptionWrite(ex)
                 CheckOpen = False
             End If
