@@ -52,6 +52,10 @@ Public Class Part_91
                     Question3()
                     Question4()
                     Question5()
+                Else
+                    For j As Integer = 1135 To 1144
+                        ReportQuestion(j)
+                    Next
                 End If
             Else
 
@@ -95,12 +99,10 @@ Public Class Part_91
                 Return False
             ElseIf (ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Or ex.Message = "Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))") Then
                 Call EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
+                If bolErr = True Then Return False
                 bolErr = True
-                CheckOpen()
+                Return CheckOpen()
             Else
-                For j As Integer = 1135 To 1144
-                    ReportQuestion(j)
-                Next
                 objUnhandledExceptionRegister.UnhandledExceptionWrite(ex)
                 Return False
             End If
