@@ -54,14 +54,13 @@ Public Class Part_94
                 If objAccessApplication.CurrentDb.Name.ToLower = LCase(strDBPath) Then
                     Return True
                 End If
-            Else
-                For i = 1173 To 1183
-                    'Report all questions as incorrect
-                    Me.ReportQuestion(i)
-                Next
-
-                Return False
             End If
+            For i = 1173 To 1183
+                'Report all questions as incorrect
+                Me.ReportQuestion(i)
+            Next
+
+            Return False
         Catch ex As Exception
             If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Or _
            ex.Message = "The RPC server is unavailable. (استثناء من HRESULT: 0x800706BA)" Then
