@@ -37,6 +37,7 @@ Partial Public Class Part_98
                         Threading.Thread.Sleep(1000)
                     End While
                 Catch ex As Exception
+                    objUnhandledExceptionRegister.UnhandledExceptionWrite(ex)
                     Threading.Thread.Sleep(2000)
                 End Try
                 Question1()
@@ -77,8 +78,6 @@ Partial Public Class Part_98
         '1. Check if Database is Open or not.
         '2. if open make sure it is the correct database or not.
         Try
-            ' If a different database is open, neither branch returns, so the function returns
-            ' False without reporting any sub-question.
             If objAccessApplication.DBEngine.Workspaces(0).Databases.Count > 0 Then
                 'database is open
                 'make sure is correct database
@@ -86,12 +85,11 @@ Partial Public Class Part_98
                     'if open and it is the correct database, then it is ok
                     Return True
                 End If
-            Else
-                For intQuestion As Integer = 1223 To 1233
-                    MyBase.ReportQuestion(intQuestion)
-                Next
-                Return False
             End If
+            For intQuestion As Integer = 1223 To 1233
+                MyBase.ReportQuestion(intQuestion)
+            Next
+            Return False
         Catch ex As Exception
             If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Or ex.Message = "The RPC server is unavailable. (استثناء من HRESULT: 0x800706BA)" Then
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(81).Replace("@@@", intPartNumber),
@@ -156,9 +154,7 @@ Partial Public Class Part_98
                             Dim strAll As String = "002;003;"
                             For Each drwAccessRecord As DataRow In dtAccessTable.Rows
                                 If Not IsDBNull(drwAccessRecord(0)) Then
-                                    ' InStr is a substring test, so any part of "002;003;" counts
-                                    ' as a hit, for example "03" or "2".
-                                    If InStr(strAll, drwAccessRecord(0)) > 0 Then
+                                    If InStr(";" & strAll, ";" & drwAccessRecord(0) & ";") > 0 Then
                                         bQueAllDist = False
                                         Exit For
                                     End If
