@@ -29,6 +29,10 @@ Public Class Shell32
                                           ByVal uFlags As UInteger) _
                                       As IntPtr
     End Function
+    ' Releases a native icon handle returned by the shell
+    <DllImport("User32.dll")>
+    Private Shared Function DestroyIcon(ByVal hIcon As IntPtr) As Boolean
+    End Function
     ' This function provides access to the icon file with specific extension
     ' In order to access the icon of specific file, specify a file path that already exists
     ' For example, "C:\TextFile.txt"
@@ -46,6 +50,11 @@ Public Class Shell32
                       System.Convert.ToUInt32(System.Runtime.InteropServices.Marshal.SizeOf(info)),
                       System.Convert.ToUInt32(&H100 Or &H10 Or &H1))
         ' If the lookup fails, hIcon stays IntPtr.Zero.
-        Return System.Drawing.Icon.FromHandle(info.hIcon)
+        If info.hIcon = IntPtr.Zero Then
+            Return Nothing
+        End If
+        Dim result As System.Drawing.Icon = CType(System.Drawing.Icon.FromHandle(info.hIcon).Clone(), System.Drawing.Icon)
+        DestroyIcon(info.hIcon)
+        Return result
     End Function
 End Class
