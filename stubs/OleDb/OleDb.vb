@@ -14,6 +14,7 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Class OleDbConnection
+        Implements IDisposable
         Friend Db As SqliteConnection
 
         ' Only Data Source is kept; Provider, passwords and the rest mean nothing to SQLite.
@@ -38,6 +39,10 @@ Namespace Global.System.Data.OleDb
 
         Public Sub Close()
             Db.Close()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Db.Dispose()
         End Sub
     End Class
 

@@ -11,12 +11,13 @@ Namespace TORVATEC.DataAccessLayer
       ' ran without an exception, not that any row changed.
       Try
 
-        Dim objConnection As New OleDbConnection(DSN)
-        Dim objCommand As New OleDbCommand(strSQL, objConnection)
+        Using objConnection As New OleDbConnection(DSN)
+          Dim objCommand As New OleDbCommand(strSQL, objConnection)
 
-        objConnection.Open()
-        objCommand.ExecuteNonQuery()
-        objConnection.Close()
+          objConnection.Open()
+          objCommand.ExecuteNonQuery()
+          objConnection.Close()
+        End Using
 
       Catch ex As Exception
         Return False
