@@ -95,7 +95,8 @@ Public Class UserControlHomeNotesListNotes_Ar
             ' each call.
             OrderedByDate = False
         Catch ex As Exception
-
+            OrderedByDate = False
+            objEx.DoMyExceptionEvent("fillNotes:" + ex.Message)
         End Try
     End Sub
     Private Sub properties()
