@@ -54,7 +54,7 @@ Public Class UserControlHomeNotesListNotes_En
                 ' This only checks whether any note falls after today minus 7 days and up to
                 ' today. The rows shown come from getNotesByOneWeek, and with no match the list
                 ' stays empty.
-                aAll = dt.Select("Note_Date > #" & DateOneWeekBefore & "# and Note_Date <= #" & Date.Today & "#")
+                aAll = dt.Select("Note_Date > #" & DateOneWeekBefore.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and Note_Date <= #" & Date.Today.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#")
                 If (aAll.Length = 0) Then
                     dtNotes = Nothing
                 Else
@@ -89,6 +89,7 @@ Public Class UserControlHomeNotesListNotes_En
             ' caller sets it again.
             OrderedByDate = False
         Catch ex As Exception
+            objEx.DoMyExceptionEvent(ex.Message)
         End Try
     End Sub
     Private Sub properties()
