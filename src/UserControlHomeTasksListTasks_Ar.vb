@@ -62,7 +62,7 @@ Public Class UserControlHomeTasksListTasks_Ar
                     Dim Rows() As DataRow
                     ' This check only decides whether anything falls in the week. The rows shown
                     ' come from getTasksByOneWeek.
-                    Rows = dtWhereDate.Select("Task_StartDate > #" & dtFromView & "# and Task_StartDate <= #" & Date.Today & "#")
+                    Rows = dtWhereDate.Select("Task_StartDate > #" & dtFromView.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# and Task_StartDate <= #" & Date.Today.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#")
 
                     If Rows.Length = 0 Then
                         dt = Nothing
@@ -131,6 +131,8 @@ Public Class UserControlHomeTasksListTasks_Ar
             End If
 
         Catch ex As Exception
+            OrderedByDate = False
+            objEx.DoMyExceptionEvent(ex.Message)
         End Try
     End Sub
 
