@@ -39,7 +39,7 @@ Public Class UserControlHomeTasksListTasks_En
     End Sub
 
     ''' <summary>
-    ''' Any exception ends the fill silently, keeping the rows added so far.
+    ''' Any exception ends the fill and is reported, keeping the rows added so far.
     ''' </summary>
     Public Sub fillTaks(ByVal lstView As ListView)
         Try
@@ -120,6 +120,7 @@ Public Class UserControlHomeTasksListTasks_En
             End If
 
         Catch ex As Exception
+            objEx.DoMyExceptionEvent(ex.Message)
         End Try
 
     End Sub
