@@ -94,6 +94,7 @@ Public Class UserControlHomeTasksListTasks_Simple_Ar
             End If
 
         Catch ex As Exception
+            objEx.DoMyExceptionEvent(ex.Message)
         End Try
 
     End Sub
