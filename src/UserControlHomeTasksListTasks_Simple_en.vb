@@ -58,7 +58,7 @@ Public Class UserControlHomeTasksListTasks_Simple_En
                 ' The last-week window excludes its first day and includes today. With today the
                 ' 10th, a task starting on the 3rd is left out.
                 If OrderedByDate = True Then
-                    If dtSearch.Select("Task_StartDate > #" & dueDate & "# and Task_StartDate <= #" & Date.Today & "#").Length = 0 Then
+                    If dtSearch.Select("Task_StartDate > #" & dueDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# and Task_StartDate <= #" & Date.Today.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#").Length = 0 Then
                         ' If no task starts in the window, the list stays empty.
                         dtDateSearch = Nothing
 
@@ -95,6 +95,7 @@ Public Class UserControlHomeTasksListTasks_Simple_En
                 OrderedByDate = False
             End If
         Catch ex As Exception
+            objEx.DoMyExceptionEvent(ex.Message)
         End Try
     End Sub
 
