@@ -548,7 +548,7 @@ Public Class clsSimFont
       Next cntj
 
       rtfString += "\pard"
-      rtfString += "\intbl \row "
+      rtfString += "\intbl " + New StringBuilder().Insert(0, "\cell ", col).ToString() + "\row "
     Next cnti
 
     ' After the table, paragraph formatting is reset and given a left indent of 1500 twips.
