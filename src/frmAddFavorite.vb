@@ -27,6 +27,7 @@ Public Class frmAddFavorite
             txtName.Focus()
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -77,6 +78,11 @@ Public Class frmAddFavorite
         ' that was created.
         Dim dtb_folders As DataTable = InternetDB.GetFavFolders("")
         InternetDB.Procedurs.LoadFolders(treeFolders, dtb_folders)
+        Dim RootNode As New TreeNode
+        RootNode.Text = "Favorites"
+        RootNode.Tag = 0
+        RootNode.ImageIndex = 0
+        treeFolders.Nodes.Insert(0, RootNode)
     End Sub
 
     Private Sub treeFolders_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles treeFolders.AfterSelect
