@@ -25,10 +25,11 @@ Partial Public Class frmCreateMessageSimulator
             ' The control at index 0 of tlpMainPage is never removed. The ones after it are taken
             ' out before the instructions panel is added.
             If tlpMainPage.Controls.Count > 1 Then
-                For count As Integer = 1 To tlpMainPage.Controls.Count - 1
+                For count As Integer = tlpMainPage.Controls.Count - 1 To 1 Step -1
                     Dim ctrl As New Control
                     ctrl = tlpMainPage.Controls.Item(count)
                     tlpMainPage.Controls.Remove(ctrl)
+                    ctrl.Dispose()
                 Next
             End If
             tlpMainPage.Controls.Add(usrTimZone)
@@ -104,6 +105,7 @@ Partial Public Class frmCreateMessageSimulator
                 End If
                 ' Case changes rewrite the selected text itself. Only the first set flag applies,
                 ' in the order lower, upper, capitalize, toggle.
+                Dim intCaseSelStart As Integer = rtbMessageBody.SelectionStart
                 If objEditor.Lower = True Then
                     rtbMessageBody.SelectedText = objEditor.ToLower(rtbMessageBody.SelectedText)
                 ElseIf objEditor.Upper = True Then
@@ -113,10 +115,12 @@ Partial Public Class frmCreateMessageSimulator
                 ElseIf objEditor.Toogle = True Then
                     rtbMessageBody.SelectedText = objEditor.ToToogle(rtbMessageBody.SelectedText)
                 End If
+                If rtbMessageBody.SelectionStart <> intCaseSelStart Then rtbMessageBody.Select(intCaseSelStart, rtbMessageBody.SelectionStart - intCaseSelStart)
 
                 ' Bold, italic, strikeout and underline are all set here together. A flag that is
                 ' False clears that style on the whole selection.
                 rtbMessageBody.SelectionFont = New Font(tmpfont.FontFamily, objEditor.ComplexFontSize, tmpFontstyle)
+                tmpfont.Dispose()
                 ' Runs only when a font was applied to the selection.
                 objEditor.FunctionVariablesDefaultValues()
             End If
@@ -250,7 +254,10 @@ Partial Public Class frmCreateMessageSimulator
             btnAlignLeft.Checked = False
             btnAlignRight.Checked = False
             btnAlignCenter.Checked = False
-            ' The three main buttons are cleared first, so when btn is one of them the toggle
+            btnTextFormatAlignLeft.Checked = False
+            btnTextFormatAlignRight.Checked = False
+            btnTextFormatAlignCenter.Checked = False
+            ' All six align buttons are cleared first, so when btn is one of them the toggle
             ' leaves it checked. A btn that is not a KryptonCheckButton throws at the cast and is
             ' reported with prefix 8.
             CType(btn, ComponentFactory.Krypton.Toolkit.KryptonCheckButton).Checked = Not CType(btn, ComponentFactory.Krypton.Toolkit.KryptonCheckButton).Checked
@@ -267,6 +274,7 @@ Partial Public Class frmCreateMessageSimulator
         Try
             Select Case ReplaceAll
                 Case True
+                    rtbMessageBody.SelectionLength = 0
                     ' Each pass selects the first remaining match from the start of the text and
                     ' replaces it. The loop runs at most TextLength + 1 times. ReplaceText must
                     ' not contain FindText, or the same spot is matched again until that cap.
@@ -302,6 +310,7 @@ Partial Public Class frmCreateMessageSimulator
                     Next
 
                 Case False
+                    rtbMessageBody.SelectionLength = 0
                     If MatchCase Then
                         If WholeWord Then
                             rtbMessageBody.Find(FindText, RichTextBoxFinds.WholeWord Or RichTextBoxFinds.MatchCase)
