@@ -97,9 +97,9 @@ Partial Public Class frmCreateMessageSimulator
     '////////////////////////////////////////////////////////////////////////////////////////////////////////
     Sub SpellDicWord()
         ' create instance of Word reference
-        On Error Resume Next
-        ' With On Error Resume Next, a failing step does not stop the method; every later line
-        ' still runs, including the completion message.
+        On Error GoTo SpellFailed
+        ' A failing step jumps to SpellFailed, which closes Word and reports the error instead of
+        ' the completion message.
         Dim appWord = CreateObject("Word.Application")
         appWord.Visible = False
 
@@ -126,6 +126,15 @@ Partial Public Class frmCreateMessageSimulator
         Else
             MessageBox.Show("The spelling check is complete.", "Spell Checker", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
+        Exit Sub
+SpellFailed:
+        Dim strSpellError As String = Err.Description
+        ' Resume leaves the handler, so that On Error Resume Next covers the Quit below.
+        Resume SpellQuit
+SpellQuit:
+        On Error Resume Next
+        If appWord IsNot Nothing Then appWord.Quit(SaveChanges:=False)
+        MessageBox.Show(strSpellError, "Spell Checker", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
     '////////////////////////////////////////////////////////////////////////////////////////////////////////
@@ -177,10 +186,9 @@ Partial Public Class frmCreateMessageSimulator
                     strAttachment &= ";"
                 End If
                 If Not dtMessage.Rows(0)("msgBody") Is DBNull.Value Then
-                    ' The English heading follows three blank lines and runs straight into the
-                    ' body. The Arabic heading has no leading blank lines and ends with a new
-                    ' line.
-                    Dim OriginalMassage As String = vbCr + vbCr + vbCr + " --Original Message --"
+                    ' The English heading follows three blank lines. The Arabic heading has no
+                    ' leading blank lines. Both end with a new line.
+                    Dim OriginalMassage As String = vbCr + vbCr + vbCr + " --Original Message --" & vbNewLine
                     If objGlobalCandidate.CAN_Language = Language.Arabic Then
                         OriginalMassage = "-- الرسالة الأصلية  --" & vbNewLine
                     End If
