@@ -162,6 +162,7 @@ Partial Public Class frmCreateMessageSimulator
                     Dim con As New System.Windows.Forms.Control
                     con = tlpMainPage.Controls.Item(i)
                     tlpMainPage.Controls.Remove(con)
+                    con.Dispose()
                 Next
             End If
             tlpMainPage.Controls.Add(ICTUserControl1)
@@ -186,6 +187,7 @@ Partial Public Class frmCreateMessageSimulator
                     Dim con As New System.Windows.Forms.Control
                     con = tlpMainPage.Controls.Item(i)
                     tlpMainPage.Controls.Remove(con)
+                    con.Dispose()
                 Next
             End If
             tlpMainPage.Controls.Add(ICTUserControl)
