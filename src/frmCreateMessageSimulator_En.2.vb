@@ -69,9 +69,9 @@ Partial Public Class frmCreateMessageSimulator_En
     End Sub
 
     Public Sub SpellDicWord()
-        ' Any failing Word call is skipped and the next statement runs, so no exception leaves
-        ' this method.
-        On Error Resume Next
+        ' A failing Word call jumps to SpellFailed, which closes Word and reports the error instead
+        ' of the completion message.
+        On Error GoTo SpellFailed
         Dim wordApp, wordDoc As Object
         wordApp = CreateObject("Word.Application")
 
@@ -95,7 +95,14 @@ Partial Public Class frmCreateMessageSimulator_En
         Else
             MessageBox.Show("The spelling check is complete.", "Spell Checker", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
-
+        Exit Sub
+SpellFailed:
+        Dim strSpellError As String = Err.Description
+        Resume SpellQuit
+SpellQuit:
+        On Error Resume Next
+        If wordApp IsNot Nothing Then wordApp.Quit(SaveChanges:=False)
+        MessageBox.Show(strSpellError, "Spell Checker", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
     Public Sub FillMessage()
         If TempMessageState = eMessageState.Update Then
@@ -139,7 +146,7 @@ Partial Public Class frmCreateMessageSimulator_En
                 If dTable.Rows(0)("msgBody") Is DBNull.Value = False Then
                     ' The English header has three CRs before it. The Arabic header replaces it
                     ' and ends with CrLf.
-                    Dim str As String = vbCr + vbCr + vbCr + " --Original Message --"
+                    Dim str As String = vbCr + vbCr + vbCr + " --Original Message --" + vbCrLf
                     If objGlobalCandidate.CAN_Language = Language.Arabic Then
                         str = "-- الرسالة الأصلية  --" + vbCrLf
                     End If
