@@ -7,7 +7,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
     ''' </summary>
     Private Sub btnSaveAndNew_Click(sender As Object, e As EventArgs) Handles btnSaveAndNew.Click
         Try
-            SaveContact()
+            If Not SaveContact() Then Exit Sub
             ClearFields()
             btnGeneral_Click(sender, e)
             ' These flags are set before the page switch below, so they are already in place when
@@ -87,6 +87,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
                     Dim ucPrevious As New Control
                     ucPrevious = tlpMainPage.Controls(i)
                     tlpMainPage.Controls.Remove(ucPrevious)
+                    ucPrevious.Dispose()
                 Next
             End If
             tlpMainPage.Controls.Add(userinfosub)
@@ -112,6 +113,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
                     Dim ucPrevious As New Control
                     ucPrevious = tlpMainPage.Controls(i)
                     tlpMainPage.Controls.Remove(ucPrevious)
+                    ucPrevious.Dispose()
                 Next
             End If
             tlpMainPage.Controls.Add(userprintsub)
@@ -140,6 +142,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
                     Dim ucPrevious As New Control
                     ucPrevious = tlpMainPage.Controls(i)
                     tlpMainPage.Controls.Remove(ucPrevious)
+                    ucPrevious.Dispose()
                 Next
             End If
             tlpMainPage.Controls.Add(userinstructionsub)
@@ -408,6 +411,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
             txtCompany.Text = ""
             txtJob.Text = ""
             txtEmailAddress.Text = ""
+            lstEmails.Items.Clear()
             txtShowingAs.Text = ""
             txtWebPage.Text = ""
             txtIM.Text = ""
@@ -475,6 +479,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
                 End If
                 ' Only one case change is applied, checked in this order: Lower, Upper,
                 ' Capitalize, Toggle.
+                Dim intCaseSelStart As Integer = rtbNotes.SelectionStart
                 If objEditor.Lower Then
                     rtbNotes.SelectedText = objEditor.ToLower(rtbNotes.SelectedText)
                 ElseIf objEditor.Upper Then
@@ -484,7 +489,9 @@ Partial Public Class frmCreateNewContactsSimulator_En
                 ElseIf objEditor.Toogle Then
                     rtbNotes.SelectedText = objEditor.ToToogle(rtbNotes.SelectedText)
                 End If
+                If rtbNotes.SelectionStart <> intCaseSelStart Then rtbNotes.Select(intCaseSelStart, rtbNotes.SelectionStart - intCaseSelStart)
                 rtbNotes.SelectionFont = New System.Drawing.Font(selFont.FontFamily, objEditor.ComplexFontSize, currFontStyle)
+                selFont.Dispose()
                 objEditor.FunctionVariablesDefaultValues()
             End If
             rtbNotes.Focus()
@@ -604,6 +611,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
                     ' The For bound is evaluated once, so there are at most TextLength + 1 passes.
                     ' Each pass replaces one match found by Find.
                     For Start = 0 To rtbNotes.TextLength
+                        rtbNotes.SelectionLength = 0
                         If MatchCase = True Then 'Replace all words 
 
                             If WholeWord = True Then
@@ -635,6 +643,7 @@ Partial Public Class frmCreateNewContactsSimulator_En
                         End If
                     Next
                 Case False
+                    rtbNotes.SelectionLength = 0
                     If MatchCase = True Then 'Replace only selected word
 
                         If WholeWord = True Then
