@@ -243,8 +243,11 @@ Partial Public Class frmCreateNewContactsSimulator_En
                 If tmparrDisplayName.Length > 0 Then
                     If tmparrDisplayName.Length = 1 Then
                         txtFirst.Text = tmparrDisplayName(0)
+                        txtMiddle.Text = ""
+                        txtLast.Text = ""
                     ElseIf tmparrDisplayName.Length = 2 Then
                         txtFirst.Text = tmparrDisplayName(0)
+                        txtMiddle.Text = ""
                         txtLast.Text = tmparrDisplayName(1)
                     ElseIf tmparrDisplayName.Length = 3 Then
                         txtFirst.Text = tmparrDisplayName(0)
