@@ -89,7 +89,7 @@ Partial Public Class frmCreateNewMeeting
             ' Building the form also displays it, so callers must not call Show again.
             Show()
         Catch ex As Exception
-
+            objEx.DoMyExceptionEvent("7:" & ex.Message)
         End Try
     End Sub
 
