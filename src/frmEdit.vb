@@ -53,6 +53,7 @@ Public Class frmEdit
                     frmOutLookMainSimulator.LoadFolders(True)
                 End If
                 Me.LoadFolders()
+                Me.treeFolders.SelectedNode = getParentNode(.Tag, Me.treeFolders)
             End With
 
         End If
