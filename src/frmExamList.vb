@@ -367,10 +367,6 @@ Public Class frmExamList
             arrlistGeneratedRandomPartsIDs.Add(rowExamPart("texp_id"))
         Next
 
-        For Each PartID As Integer In arrlistGeneratedRandomPartsIDs
-            objDB.InsertExamHistory(objGlobalCandidate.CAN_ID, Now, 0.0, objGlobalExam.EXAM_TIME_DURATION, objGlobalExam.EXAM_ID, PartID, False)
-        Next
-
         Dim strTempMessage As String
         If Not GlobalCheckExamFiles(arrlistGeneratedRandomPartsIDs) Then
             strTempMessage = ""
@@ -381,6 +377,10 @@ Public Class frmExamList
             EVVENIXMessage.Show(objGlobalKeys.GetKey(8, EVVENIXLanguage.[Nothing]).Replace("@@@", strTempMessage), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False, "Message")
             End
         End If
+
+        For Each PartID As Integer In arrlistGeneratedRandomPartsIDs
+            objDB.InsertExamHistory(objGlobalCandidate.CAN_ID, Now, 0.0, objGlobalExam.EXAM_TIME_DURATION, objGlobalExam.EXAM_ID, PartID, False)
+        Next
 
     End Sub
 
