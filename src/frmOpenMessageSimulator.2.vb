@@ -12,7 +12,7 @@ Partial Public Class frmOpenMessageSimulator
 
 
     Private Sub btnSaveAs_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSaveAs.Click
-        ' Any failure is swallowed, so the user sees no error.
+        ' Any failure is reported to the user.
         Try
             Dim objSaveFileDialog As New SaveFileDialog()
             objSaveFileDialog.Filter = "txt files (*.txt)|*.txt|All files (*.*)|*.*"
@@ -32,30 +32,34 @@ Partial Public Class frmOpenMessageSimulator
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
     Private Sub lstViewAttachments_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles lstViewAttachments.DoubleClick
         Try
-            ' Guards Items(0) against an empty list.
-            If lstViewAttachments.Items.Count > 0 Then
+            ' Guards SelectedItems(0) against an empty selection.
+            If lstViewAttachments.SelectedItems.Count > 0 Then
                 Dim objSaveFileDialog As New SaveFileDialog()
                 objSaveFileDialog.Title = "This Dialog is to save specifc file"
                 objSaveFileDialog.Filter = "All files|*.*"
-                ' Always uses the first listed attachment, whichever item was clicked; the list is
-                ' non-empty here.
-                objSaveFileDialog.FileName = lstViewAttachments.Items(0).Text
+                ' Uses the clicked attachment; the selection is non-empty here.
+                objSaveFileDialog.FileName = lstViewAttachments.SelectedItems(0).Text
 
                 If objSaveFileDialog.ShowDialog() = DialogResult.OK Then
+                    Dim strSourcePath As String
+                    If GlobalDeclarations.objGlobalCandidate.CAN_Language = Language.Arabic Then
+                        strSourcePath = strArabicFolderPath & "\" & lstViewAttachments.SelectedItems(0).Text
+                    Else
+                        strSourcePath = strEnglishFolderPath & "\" & lstViewAttachments.SelectedItems(0).Text
+                    End If
+                    Dim bytAttachment() As Byte = File.ReadAllBytes(strSourcePath)
                     Dim myStream As Stream
                     myStream = objSaveFileDialog.OpenFile()
                     If (myStream IsNot Nothing) Then
-                        Dim objStreamWriter As IO.StreamWriter = New IO.StreamWriter(myStream)
-                        ' The file receives the chosen path as one line of text, not the
-                        ' attachment's contents.
-                        objStreamWriter.WriteLine(objSaveFileDialog.FileName)
-                        objStreamWriter.Flush()
+                        ' The file receives the attachment's contents.
+                        myStream.Write(bytAttachment, 0, bytAttachment.Length)
+                        myStream.Flush()
                         myStream.Close()
                     End If
 
@@ -63,26 +67,26 @@ Partial Public Class frmOpenMessageSimulator
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
     Private Sub lstViewAttachments_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles lstViewAttachments.SelectedIndexChanged
         Try
-            If lstViewAttachments.Items.Count > 0 Then
+            If lstViewAttachments.SelectedItems.Count > 0 Then
                 Dim strFilepath As String
                 ' Every language other than Arabic opens from the English folder.
                 If GlobalDeclarations.objGlobalCandidate.CAN_Language = Language.Arabic Then
-                    strFilepath = strArabicFolderPath & "\" & lstViewAttachments.Items(0).Text
+                    strFilepath = strArabicFolderPath & "\" & lstViewAttachments.SelectedItems(0).Text
                 Else
-                    strFilepath = strEnglishFolderPath & "\" & lstViewAttachments.Items(0).Text
+                    strFilepath = strEnglishFolderPath & "\" & lstViewAttachments.SelectedItems(0).Text
                 End If
                 If strFilepath.Trim.Length > 0 Then
                     ShellExecute(strFilepath)
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 #End Region
