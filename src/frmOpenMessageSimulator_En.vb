@@ -4,7 +4,7 @@ Partial Public Class frmOpenMessageSimulator_En
 
     ''' <summary>
     ''' Every handler below reports through this object, prefixing the message with its own number
-    ''' ("1:" to "15:") so the failing handler can be told apart.
+    ''' ("1:" to "17:") so the failing handler can be told apart.
     ''' </summary>
     Dim objEx As New UnhandledExceptionRegister.cls_Exception
     Dim DTmsg As DataTable
@@ -443,6 +443,7 @@ Partial Public Class frmOpenMessageSimulator_En
 
 
         Catch ex As Exception
+            objEx.DoMyExceptionEvent("16:" & ex.Message)
         End Try
     End Sub
     Private WithEvents btnSaveAttachments As ComponentFactory.Krypton.Toolkit.KryptonButton
@@ -450,9 +451,8 @@ Partial Public Class frmOpenMessageSimulator_En
     Private Sub lstViewAttachments_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstViewAttachments.DoubleClick
 
         Try
-            ' The suggested file name is always that of the first attachment, whichever item was
-            ' double-clicked.
-            If lstViewAttachments.Items.Count > 0 Then
+            ' The suggested file name is that of the double-clicked attachment.
+            If lstViewAttachments.SelectedItems.Count > 0 Then
 
                 Dim SavedAttachment As Stream
                 Dim saveFileDialog2 As New SaveFileDialog()
@@ -460,24 +460,27 @@ Partial Public Class frmOpenMessageSimulator_En
                 saveFileDialog2.Title = "This Dialog is to save specifc file"
 
                 saveFileDialog2.Filter = "All files|*.*"
-                saveFileDialog2.FileName = lstViewAttachments.Items(0).Text
+                saveFileDialog2.FileName = lstViewAttachments.SelectedItems(0).Text
 
 
                 If saveFileDialog2.ShowDialog = DialogResult.OK Then
+                    Dim strSourcePath As String
+                    If objGlobalCandidate.CAN_Language = Language.Arabic Then
+                        strSourcePath = strArabicFolderPath & "\" & lstViewAttachments.SelectedItems(0).Text
+                    Else
+                        strSourcePath = strEnglishFolderPath & "\" & lstViewAttachments.SelectedItems(0).Text
+                    End If
+                    Dim bytAttachment() As Byte = File.ReadAllBytes(strSourcePath)
                     SavedAttachment = saveFileDialog2.OpenFile()
                     If SavedAttachment IsNot Nothing Then
-
-                        Dim SaveAttachment As StreamWriter
-                        SaveAttachment = New StreamWriter(SavedAttachment)
-                        ' The saved file holds only the chosen path as one line of text.
-                        SaveAttachment.WriteLine(saveFileDialog2.FileName)
-                        SaveAttachment.Flush()
-
+                        ' The saved file holds the attachment's contents.
+                        SavedAttachment.Write(bytAttachment, 0, bytAttachment.Length)
                         SavedAttachment.Close()
                     End If
                 End If
             End If
         Catch ex As Exception
+            objEx.DoMyExceptionEvent("17:" & ex.Message)
         End Try
 
     End Sub
