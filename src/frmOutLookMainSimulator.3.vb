@@ -134,7 +134,7 @@ Partial Public Class frmOutLookMainSimulator
                 ' them.
                 If intSelectedFolderID > 9 Then
                     ' Case Delete must delete with Sub Folders
-                    If treeViewMailFolders.SelectedNode.Parent.Tag = 7 Then
+                    If treeViewMailFolders.SelectedNode.Parent IsNot Nothing AndAlso treeViewMailFolders.SelectedNode.Parent.Tag = 7 Then
                         Dim arrText() As String
                         ' The folder name goes between the first two '@'-separated pieces, so
                         ' "X@Y" with folder "Work" gives "XWorkY". Text after a second '@' is
@@ -249,9 +249,9 @@ Partial Public Class frmOutLookMainSimulator
                 lstViewMessages.Items.Item(intMsgIndex).SubItems.Add("" & dtMessages.Rows(intMsgIndex).Item("msgID"))
                 lstViewMessages.Items.Item(intMsgIndex).Tag = dtMessages.Rows(intMsgIndex).Item("msgID")
             Next
-            ' The first message is always selected after a fill.
+            ' The message at the requested position, or the last one if the list is now shorter, is selected after a fill.
             If lstViewMessages.Items.Count > 0 Then
-                lstViewMessages.Items(0).Selected = True
+                lstViewMessages.Items(Math.Max(0, Math.Min(intSelectedItem, lstViewMessages.Items.Count - 1))).Selected = True
             End If
         Catch ex As Exception
             objEx.DoMyExceptionEvent("21:" + ex.Message)
