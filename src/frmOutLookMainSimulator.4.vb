@@ -107,8 +107,13 @@ Partial Public Class frmOutLookMainSimulator
                         FillMessages(9, 0)
                         intMessageFolder = 9
                     Case Else
-                        FillMessages(treeViewMailFolders.SelectedNode.Tag, 0)
-                        intMessageFolder = treeViewMailFolders.SelectedNode.Tag
+                        If bolTreeViewMailFolders = True Then
+                            FillMessages(treeViewMailFolders.SelectedNode.Tag, 0)
+                            intMessageFolder = treeViewMailFolders.SelectedNode.Tag
+                        Else
+                            FillMessages(treeViewMailFavs.SelectedNode.Tag, 0)
+                            intMessageFolder = treeViewMailFavs.SelectedNode.Tag
+                        End If
                 End Select
                 Me.Text = Me.Text & "-" & strSelected
                 checkToOpen()
@@ -129,7 +134,7 @@ Partial Public Class frmOutLookMainSimulator
             ' before the handler returns.
             bolActiveSelect = False
             Me.treeViewMailFolders.SelectedNode = currentNode
-            currentNode.Expand()
+            If currentNode IsNot Nothing Then currentNode.Expand()
             If (e.Data.GetDataPresent(DataFormats.StringFormat) And (e.AllowedEffect = DragDropEffects.Move)) Then
                 e.Effect = DragDropEffects.Move
             End If
@@ -207,7 +212,8 @@ Partial Public Class frmOutLookMainSimulator
             End If
 
         Catch ex As Exception
-
+            objEx.DoMyExceptionEvent(ex.Message)
+            FillMessages(intMessageFolder, 0)
         End Try
     End Sub
     Private Sub lstViewMessages_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
