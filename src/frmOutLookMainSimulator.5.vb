@@ -188,10 +188,9 @@ Partial Public Class frmOutLookMainSimulator
 
             If EVVENIXMessage.Show("عند فك الحظر سيقوم البرنامج باعادة هذه الرسالة إلى علبة الوارد", MessageBoxButtons.YesNo, MessageBoxIcon.Question, FormStartPosition.CenterParent, False, "Message") = Windows.Forms.DialogResult.Yes Then
 
-                ' This also switches the current folder to 4, so later calls that use
-                ' intMessageFolder work on folder 4 and not the one being viewed.
-                intMessageFolder = 4
-                OutlookDB.ChangeMsgFolder(intMessageFolder, intNoMsgID)
+                ' The message goes to folder 4; the current folder stays the one being
+                ' viewed.
+                OutlookDB.ChangeMsgFolder(4, intNoMsgID)
                 ' Only the selected row is removed. The list is not reloaded.
                 lstViewMessages.Items.RemoveAt(lstViewMessages.SelectedIndices(0))
             End If
@@ -336,7 +335,7 @@ Partial Public Class frmOutLookMainSimulator
 
     ''' <summary>
     ''' Each branch sets only some menu items. The rest keep the state left by the previous opening.
-    ''' For example, after a click on tag 12, Copy stays hidden for tags 2 and 3.
+    ''' For example, a contacts folder with tag 12 keeps the Rename and Copy state of the previous opening.
     ''' </summary>
     Private Sub cmsMailFolders_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
         txtFolderName.Visible = False
@@ -352,12 +351,14 @@ Partial Public Class frmOutLookMainSimulator
                 tsMailRenameFolder.Visible = True
                 tsMailDeleteFolder.Visible = True
                 tsMailMoveFolder.Visible = True
-                ' Tags 2 and 3 allow only New Folder. Tag 12 hides every item.
+                ' Tags 2 and 3 allow only New Folder and Copy. Tag 12 hides every item.
                 If oNode.Tag = 2 Or oNode.Tag = 3 Then
                     tsMailRenameFolder.Visible = False
                     tsMailDeleteFolder.Visible = False
                     tsMailMoveFolder.Visible = False
+                    tsMailCopyFolder.Visible = True
                     tsMailNewFolder.Visible = True
+                    tsMailNewFolder.Enabled = True
                     tsMailEmptyItems.Visible = False
                 ElseIf oNode.Tag = 12 Then
                     tsMailRenameFolder.Visible = False
