@@ -62,7 +62,7 @@ Partial Public Class frmOutLookMainSimulator
                 ' The dialog is modal, so the tree is reloaded only after it closes.
                 frmFolder.ShowDialog()
                 LoadContactsFolders()
-                trContactsFolders.SelectedNode = nodCreate
+                trContactsFolders.SelectedNode = getParentNode(nodCreate.Tag)
                 trContactsFolders.ExpandAll()
                 fillAddresses()
             End If
@@ -446,7 +446,7 @@ Partial Public Class frmOutLookMainSimulator
             frmOutLookMainSimulator.txtSearch.Visible = True
             ' Existing user controls in the panel are disposed so the calendar does not stack on
             ' an earlier view.
-            For Each ctl In frmOutLookMainSimulator.pnlListViewMessages.Controls
+            For Each ctl In frmOutLookMainSimulator.pnlListViewMessages.Controls.Cast(Of Control)().ToList()
                 If TypeOf (ctl) Is UserControl Then
                     ctl.dispose()
                 End If
