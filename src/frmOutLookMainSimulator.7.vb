@@ -78,9 +78,9 @@ Partial Public Class frmOutLookMainSimulator
 #Region "trContactsFolders"
     Public Sub trContactsFolders_AfterSelect(sender As Object, e As TreeViewEventArgs)
         Try
-            ' Only tags 1 and 2 take the folder branch, and only there is delete enabled. Every
+            ' Only positive tags take the folder branch, and only there is delete enabled. Every
             ' other node, including groups, goes to the Else branch.
-            If CInt(e.Node.Tag) > 0 And CInt(e.Node.Tag) <= 2 Then ' folder
+            If CInt(e.Node.Tag) > 0 Then ' folder
                 intCurrentContactsFolder = e.Node.Tag
                 ' intCurrentContactsGroup is a String, and "0" means no group.
                 intCurrentContactsGroup = CStr(0)
@@ -89,8 +89,8 @@ Partial Public Class frmOutLookMainSimulator
 
             Else
                 ' This reads the parent's Tag, so the selected node must have a parent.
-                intCurrentContactsGroup = Math.Abs(CInt(e.Node.Parent.Tag))
-                intCurrentContactsFolder = CInt(e.Node.Tag)
+                intCurrentContactsGroup = Math.Abs(CInt(e.Node.Tag))
+                intCurrentContactsFolder = CInt(e.Node.Parent.Tag)
                 SelectedNode = e.Node
                 btnHomeContactDelete.Enabled = False
 
@@ -445,6 +445,7 @@ Partial Public Class frmOutLookMainSimulator
                         LoadNotesList(True)
                     End If
                 Else
+                    intPageNotesView = 0
                     LoadNotesIcons(True, "")
                 End If
                 ' Backgrounds are cleared first so only the chosen view ends up highlighted.
