@@ -221,7 +221,7 @@ Partial Public Class frmOutLookMainSimulator
                 LoadTasksList(False)
             End If
         Catch ex As Exception
-
+            objEx.DoMyExceptionEvent(ex.Message)
         End Try
     End Sub
 
@@ -266,7 +266,7 @@ Partial Public Class frmOutLookMainSimulator
         Try
             Dim dtTaskDetails As DataTable = OutlookDB.getTaskByTaskID(intTaskID)
 
-            If dtTaskDetails Is Nothing Then Exit Sub
+            If dtTaskDetails Is Nothing OrElse dtTaskDetails.Rows.Count = 0 Then Exit Sub
 
             ' A task that is not completed gets status 3; a completed task goes back to status 1.
             If dtTaskDetails.Rows(0).Item("Task_StatusID") <> OutlookDB.TaskStatus.Completed Then
@@ -293,7 +293,7 @@ Partial Public Class frmOutLookMainSimulator
             End If
 
         Catch ex As Exception
-
+            objEx.DoMyExceptionEvent(ex.Message)
         End Try
     End Sub
 
