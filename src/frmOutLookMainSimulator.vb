@@ -35,7 +35,7 @@ Partial Public Class frmOutLookMainSimulator
     Friend Const LVM_SETEXTENDEDLISTVIEWSTYLE As Integer = 4150
 
     ''' <summary>
-    ''' Each handler tags its error text with its own number ("1:" to "10:") so a logged message
+    ''' Each handler tags its error text with its own number ("1:" to "11:") so a logged message
     ''' shows which handler failed.
     ''' </summary>
     Private Sub frmOutLookMainSimulator_KeyDown(sender As Object, e As KeyEventArgs)
@@ -91,6 +91,7 @@ Partial Public Class frmOutLookMainSimulator
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(35, EVVENIXLanguage.Nothing).Replace("###", vbCr), MessageBoxButtons.OK, MessageBoxIcon.None, FormStartPosition.CenterParent, False, "Message")
                 Return True
             End If
+            Return MyBase.ProcessCmdKey(msg, keyData)
         Catch ex As Exception
             objEx.DoMyExceptionEvent("3:" & ex.Message)
         End Try
@@ -159,6 +160,7 @@ Partial Public Class frmOutLookMainSimulator
                 End If
             End If
         Catch ex As Exception
+            objEx.DoMyExceptionEvent("11:" & ex.Message)
         End Try
     End Sub
 
@@ -183,6 +185,7 @@ Partial Public Class frmOutLookMainSimulator
                     Dim ctlMainPageControl As New Control
                     ctlMainPageControl = tlpMainPage.Controls(i)
                     tlpMainPage.Controls.Remove(ctlMainPageControl)
+                    ctlMainPageControl.Dispose()
                 Next
             End If
 
@@ -209,6 +212,7 @@ Partial Public Class frmOutLookMainSimulator
                     Dim ctlMainPageControl As New Control
                     ctlMainPageControl = tlpMainPage.Controls(i)
                     tlpMainPage.Controls.Remove(ctlMainPageControl)
+                    ctlMainPageControl.Dispose()
                 Next
             End If
 
@@ -249,6 +253,7 @@ Partial Public Class frmOutLookMainSimulator
                     Dim ctlMainPageControl As New Control
                     ctlMainPageControl = tlpMainPage.Controls(i)
                     tlpMainPage.Controls.Remove(ctlMainPageControl)
+                    ctlMainPageControl.Dispose()
                 Next
             End If
 
@@ -276,6 +281,7 @@ Partial Public Class frmOutLookMainSimulator
                     Dim ctlMainPageControl As New Control
                     ctlMainPageControl = tlpMainPage.Controls(i)
                     tlpMainPage.Controls.Remove(ctlMainPageControl)
+                    ctlMainPageControl.Dispose()
                 Next
             End If
 
