@@ -259,8 +259,8 @@ Partial Public Class frmOutLookMainSimulator_En
             Next intRowsCount
 
             If lstViewMessages.Items.Count > 0 Then
-                ' Selects the first message so a list that has items starts with one selected.
-                lstViewMessages.Items(0).Selected = True
+                ' Selects the message at the requested index, kept within the list, so a list that has items starts with one selected.
+                lstViewMessages.Items(Math.Max(0, Math.Min(intSelectedItem, lstViewMessages.Items.Count - 1))).Selected = True
             End If
 
 
