@@ -136,7 +136,7 @@ Partial Public Class frmOutLookMainSimulator_En
             bolActiveSelect = False
             treeViewMailFolders.SelectedNode = nodeNode
 
-            nodeNode.Expand()
+            If nodeNode IsNot Nothing Then nodeNode.Expand()
 
             ' Only text payloads offered as a move get the move cursor. Anything else keeps the
             ' effect it already had.
@@ -219,7 +219,8 @@ Partial Public Class frmOutLookMainSimulator_En
                 End If
             End If
         Catch ex As Exception
-
+            objEx.DoMyExceptionEvent(ex.Message)
+            FillMessages(intMessageFolder, 0)
         End Try
     End Sub
 #End Region
