@@ -170,10 +170,9 @@ Partial Public Class frmOutLookMainSimulator_En
             Dim returnMsgTxt As String = objGlobalKeys.GetKey(34, EVVENIXLanguage.[Nothing]).Replace("@@@", strSenderName).Replace("###", vbCr)
             If EVVENIXMessage.Show("When you unblock this message the program will return it to the Inbox", MessageBoxButtons.YesNo, MessageBoxIcon.Question, FormStartPosition.CenterParent, False, "Message") = DialogResult.Yes Then
 
-                ' This also makes 4 the current folder, so later refreshes through
-                ' intMessageFolder load folder 4 rather than the folder the list was showing.
-                intMessageFolder = 4
-                OutlookDB.ChangeMsgFolder(intMessageFolder, intMsgCode)
+                ' The message goes to folder 4; the current folder stays the one the list was
+                ' showing, so later refreshes through intMessageFolder reload that folder.
+                OutlookDB.ChangeMsgFolder(4, intMsgCode)
                 lstViewMessages.Items.RemoveAt(Me.lstViewMessages.SelectedIndices(0))
 
             End If
@@ -343,12 +342,14 @@ Partial Public Class frmOutLookMainSimulator_En
                 tsMailRenameFolder.Visible = True
                 tsMailDeleteFolder.Visible = True
                 tsMailMoveFolder.Visible = True
-                ' Tags 2 and 3 allow only New Folder. Tag 12 hides every folder action.
+                ' Tags 2 and 3 allow only New Folder and Copy. Tag 12 hides every folder action.
                 If Nd.Tag = 2 Or Nd.Tag = 3 Then
                     tsMailRenameFolder.Visible = False
                     tsMailDeleteFolder.Visible = False
                     tsMailMoveFolder.Visible = False
+                    tsMailCopyFolder.Visible = True
                     tsMailNewFolder.Visible = True
+                    tsMailNewFolder.Enabled = True
                     tsMailEmptyItems.Visible = False
                 ElseIf Nd.Tag = 12 Then
                     tsMailRenameFolder.Visible = False
