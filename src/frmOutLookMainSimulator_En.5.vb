@@ -54,7 +54,7 @@ Partial Public Class frmOutLookMainSimulator_En
                 frmFolder.cmbFolderContentsType.SelectedIndex = 0
                 frmFolder.ShowDialog()
                 LoadContactsFolders()
-                trContactsFolders.SelectedNode = dr
+                trContactsFolders.SelectedNode = getParentNode(dr.Tag)
                 trContactsFolders.ExpandAll()
                 fillAddresses()
             End If
