@@ -19,7 +19,11 @@ Partial Public Class frmOutLookMainSimulator_En
                 ' Group nodes carry their group id negated as the Tag (group 7 becomes -7), so a
                 ' positive Tag always marks a folder and a negative Tag marks a group. The drag,
                 ' select and rename code relies on this sign.
-                CType(getParentNode(dtGroups.Rows(intcountr).Item("grp_fld_id")).Nodes.Add(dtGroups.Rows(intcountr).Item("grp_name")), TreeNode).Tag = CInt(dtGroups.Rows(intcountr).Item("grp_id")) * -1
+                Try
+                    CType(getParentNode(dtGroups.Rows(intcountr).Item("grp_fld_id")).Nodes.Add(dtGroups.Rows(intcountr).Item("grp_name")), TreeNode).Tag = CInt(dtGroups.Rows(intcountr).Item("grp_id")) * -1
+                Catch exRow As Exception
+                    objEx.DoMyExceptionEvent(exRow.Message)
+                End Try
             Next
 
             If trContactsFolders.VisibleCount > 0 Then
@@ -33,19 +37,18 @@ Partial Public Class frmOutLookMainSimulator_En
     'للنقر على مجلد او مجموعه
     Public Sub trContactsFolders_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs)
         Try
-            ' Only Tags 1 and 2 count as folders here and enable Delete. Every other Tag, negative
-            ' ones included, takes the else branch.
-            If CInt(e.Node.Tag) > 0 And CInt(e.Node.Tag) <= 2 Then
+            ' Only positive Tags count as folders here and enable Delete. Groups (negative Tags)
+            ' take the else branch.
+            If CInt(e.Node.Tag) > 0 Then
                 intCurrentContactsFolder = e.Node.Tag
                 intCurrentContactsGroup = 0
                 SelectedNode = e.Node
                 btnHomeContactDelete.Enabled = True
             Else
 
-                ' A node with no parent throws here, and the empty Catch leaves the previous
-                ' selection and contact list unchanged.
-                intCurrentContactsGroup = Math.Abs(CInt(e.Node.Parent.Tag))
-                intCurrentContactsFolder = e.Node.Tag
+                ' A group's folder is its parent node.
+                intCurrentContactsGroup = Math.Abs(CInt(e.Node.Tag))
+                intCurrentContactsFolder = e.Node.Parent.Tag
                 SelectedNode = e.Node
                 btnHomeContactDelete.Enabled = False
             End If
@@ -76,13 +79,17 @@ Partial Public Class frmOutLookMainSimulator_En
                     ' Dropped groups move with ChangeGroupFolder using their positive id.
                     If selnode.Tag > 0 Then
                         For Each id As String In strArraySelectIDs
-                            If CInt(id) > 0 Then
-                                Dim bol As Boolean = OutlookDB.ChangeContactFolder(Math.Abs(CInt(id)), selnode.Tag)
+                            Try
+                                If CInt(id) > 0 Then
+                                    Dim bol As Boolean = OutlookDB.ChangeContactFolder(Math.Abs(CInt(id)), selnode.Tag)
 
-                                bol = OutlookDB.ChangeGroup(CInt(id), 0)
-                            Else
-                                Dim bol As Boolean = OutlookDB.ChangeGroupFolder(Math.Abs(CInt(id)), selnode.Tag)
-                            End If
+                                    bol = OutlookDB.ChangeGroup(CInt(id), 0)
+                                Else
+                                    Dim bol As Boolean = OutlookDB.ChangeGroupFolder(Math.Abs(CInt(id)), selnode.Tag)
+                                End If
+                            Catch exItem As Exception
+                                objEx.DoMyExceptionEvent(exItem.Message)
+                            End Try
                         Next
                     Else
                         ' Dropping on a group (non-positive Tag) handles contacts only, so dragged
@@ -91,12 +98,16 @@ Partial Public Class frmOutLookMainSimulator_En
                         For Each id As String In strArraySelectIDs
 
 
-                            If CInt(id) > 0 Then
-                                Dim intGrpID As Integer = CInt(id)
+                            Try
+                                If CInt(id) > 0 Then
+                                    Dim intGrpID As Integer = CInt(id)
 
-                                Dim bol As Boolean = OutlookDB.ChangeGroup(intGrpID, Math.Abs(selnode.Tag))
-                                bol = OutlookDB.ChangeContactFolder(CInt(id), selnode.Parent.Tag)
-                            End If
+                                    Dim bol As Boolean = OutlookDB.ChangeGroup(intGrpID, Math.Abs(selnode.Tag))
+                                    bol = OutlookDB.ChangeContactFolder(CInt(id), selnode.Parent.Tag)
+                                End If
+                            Catch exItem As Exception
+                                objEx.DoMyExceptionEvent(exItem.Message)
+                            End Try
                         Next
                     End If
                     LoadContactsFolders()
