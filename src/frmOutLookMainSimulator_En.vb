@@ -253,7 +253,9 @@ Partial Public Class frmOutLookMainSimulator_En
                             Me.tabCtrlMainMenu.SelectedIndex = IndexToSelect
                         End If
                     End If
-                    For Each obj As Object In Me.pnlListViewMessages.Controls
+                    Dim arrControls(Me.pnlListViewMessages.Controls.Count - 1) As Control
+                    Me.pnlListViewMessages.Controls.CopyTo(arrControls, 0)
+                    For Each obj As Object In arrControls
                         If TypeOf obj Is UserControl Then
                             obj.dispose()
                         End If
@@ -383,7 +385,9 @@ Partial Public Class frmOutLookMainSimulator_En
             Or Me.txtSearch.Text.Trim = "البحث في علبة الوارد" & " " & "(Ctrl + E)" _
             Or Me.txtSearch.Text.Trim = "Search Current Mailbox (Ctrl + E)" _
             Or Me.txtSearch.Text.Trim = "البحث في التقويم " & " " & "(Ctrl + E)" _
-            Or Me.txtSearch.Text.Trim = "Search Calender (Ctrl +E)" Then
+            Or Me.txtSearch.Text.Trim = "Search Calender (Ctrl +E)" _
+            Or Me.txtSearch.Text.Trim = "البحث في الملاحظات " & " " & "(Ctrl + E)" _
+            Or Me.txtSearch.Text.Trim = "Search Notes (Ctrl +E)" Then
                 Me.txtSearch.Text = ""
             End If
         Catch ex As Exception
