@@ -24,12 +24,12 @@ Public Class AccessPartsTests
         Return strPath
     End Function
 
-    ''' <summary>Opens the database in the Access stand-in as StartPart does, corrects the part; gives the ids marked right.</summary>
-    Private Function Correct(intPart As Integer, strPath As String, enmLanguage As Language, Optional bolOpen As Boolean = True) As Long()
+    ''' <summary>Opens the database (or another, strOpen) in the Access stand-in as StartPart does, corrects the part; gives the ids marked right.</summary>
+    Private Function Correct(intPart As Integer, strPath As String, enmLanguage As Language, Optional bolOpen As Boolean = True, Optional strOpen As String = Nothing) As Long()
         NewCandidateInOnePartExam(enmLanguage)
         objAccessApplication = CreateObject("Access.Application")
         strDBPath = strPath
-        If bolOpen Then objAccessApplication.OpenCurrentDatabase(strPath, False, "")
+        If bolOpen Then objAccessApplication.OpenCurrentDatabase(If(strOpen, strPath), False, "")
         Dim objPart As PartsBase = GetType(PartsBase).Assembly.CreateInstance("AlbeTia.Part_" & intPart)
         objPart.CorrectPart(intPart)
         Assert.AreEqual(11, tblGlobalQuestionReport.Rows.Count)
@@ -68,6 +68,8 @@ Public Class AccessPartsTests
         Assert.AreEqual(Array.Empty(Of Long), Correct(98, MakeDb(98, "evvenix", "Students.accdb", ""), Language.English))
         ' Not open in Access: every sub-question is reported.
         Assert.AreEqual(Array.Empty(Of Long), Correct(98, strPath, Language.English, False))
+        ' Another database open in Access: every sub-question is reported.
+        Assert.AreEqual(Array.Empty(Of Long), Correct(98, strPath, Language.English, True, MakeDb(101, "evvenix", "Translation.accdb", "")))
     End Sub
 
     <Test>
