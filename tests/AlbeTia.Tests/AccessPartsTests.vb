@@ -73,6 +73,16 @@ Public Class AccessPartsTests
     End Sub
 
     <Test>
+    Public Sub AnAccessPartMarksTheRenamedTableOnlyWhenEveryColumnMatches()
+        For Each bolFault In {False, True}
+            ' Arabic Translation renamed to English Translation (the faulty work: with its third column renamed too).
+            Dim strPath = MakeDb(101, "evvenix", "Translation.accdb", "CREATE TABLE [English Translation]([Code] INTEGER PRIMARY KEY, [Language] TEXT(30), [" & If(bolFault, "Page Count", "Pages") & "] INTEGER, [Amount] CURRENCY);" & vbLf &
+                "INSERT INTO [English Translation] SELECT * FROM [Arabic Translation];" & vbLf & "DROP TABLE [Arabic Translation];" & vbLf)
+            Assert.AreEqual(Not bolFault, Correct(101, strPath, Language.English).Contains(1263L))
+        Next
+    End Sub
+
+    <Test>
     Public Sub DBClassReadsAndWritesAnAccessDatabase()
         Dim strDSN = strProvider & MakeDb(98, "evvenix", "Students.accdb", "")
         Assert.AreEqual(3, DBClass.ExecuteSelect("select * from [Students]", strDSN).Rows.Count)
