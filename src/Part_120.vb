@@ -175,7 +175,7 @@ Public Class Part_120
                     ' The message must be addressed first to the contact's default address and
                     ' contain strMsg. And evaluates both sides, so msgbody must already be known
                     ' not to be DBNull.
-                    If InStr("" & dtblTemp.Rows(0).Item("msgTo"), strDefaultEmail) = 1 And InStr(dtblTemp.Rows(0).Item("msgbody"), strMsg) <> 0 Then
+                    If strDefaultEmail <> "" And InStr("" & dtblTemp.Rows(0).Item("msgTo"), strDefaultEmail) = 1 And InStr(dtblTemp.Rows(0).Item("msgbody"), strMsg) <> 0 Then
                         objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(1507))
                     Else
                         ReportQuestion(1507)
