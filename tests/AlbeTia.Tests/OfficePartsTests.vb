@@ -64,6 +64,29 @@ Public Class OfficePartsTests
         Assert.AreEqual({2L, 3L, 4L, 5L, 6L, 7L, 8L}, Correct(objPart, 1, 1, 8))
     End Sub
 
+    ''' <summary>Word as it answers while one of its dialogs is open: it turns the first calls away.</summary>
+    Public Class BusyWord
+        Public objWord As Object, intRejections As Integer = 1
+        Public ReadOnly Property Documents As Object
+            Get
+                intRejections -= 1
+                If intRejections >= 0 Then Throw New Runtime.InteropServices.COMException("Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))")
+                Return objWord.Documents
+            End Get
+        End Property
+    End Class
+
+    <Test>
+    Public Sub AWordPartWaitsForABusyWordAndReportsEachSubQuestionOnce()
+        Dim objPart = Start(1, Language.Arabic)
+        Edit(strArabicFolderPath & "\اعتماد الشهادة الدولية.docx", "word/document.xml", Function(x) x.Replace(">النجار لتقنية المعلومات<", ">شهادة سامر النجار في مهارات تقنية المعلومات<"))
+        ' The candidate answers the part's message that Word is busy, and the part tries again.
+        objWordApplication = New BusyWord With {.objWord = objWordApplication}
+        AnswerMessages(DialogResult.OK)
+        Assert.AreEqual({2L, 3L, 4L, 5L, 6L, 7L, 8L}, Correct(objPart, 1, 1, 8))
+        Assert.AreEqual(1, MessageTexts.Count)
+    End Sub
+
     <Test>
     Public Sub AnExcelPartMarksTheCandidatesWorkbook()
         For Each bolFault In {False, True}
