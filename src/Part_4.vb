@@ -35,18 +35,6 @@ Public Class Part_4
                 Question3()
                 Question4()
                 Question5()
-            ElseIf bolErr = True Then
-                If CheckOpen() = True Then
-                    If bFindDoc = True Then
-                        objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(32))
-                    End If
-                    Question1()
-                    Question2()
-                    Question3()
-                    Question4()
-                    Question5()
-                End If
-
             End If
             ' The part mark is averaged over the exam's parts, so a part mark of 10 in a 5-part
             ' exam adds 2 to the candidate's total.
@@ -102,7 +90,7 @@ Public Class Part_4
             ElseIf ex.Message = ("Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))") Or ex.Message = ("Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))") Then
                 If (EVVENIXMessage.Show(objGlobalKeys.GetKey(82), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False) = DialogResult.OK) Then
                     bolErr = True
-                    CheckOpen()
+                    Return CheckOpen()
                 End If
             Else
                 For intSubQuestionNumber = 32 To 37
@@ -115,6 +103,7 @@ Public Class Part_4
         Try
             Dim i As Object
             Dim x As Object
+            bFindDoc = False
             If Not intDocCount <= 0 Then
                 For i = 1 To objWordApplication.Documents.Count
                     ' Either the original name or the new save name counts as the candidate's
@@ -164,7 +153,7 @@ Public Class Part_4
             If ex.Message = ("Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))") Or ex.Message = ("Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))") Then
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(82), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
                 bolErr = True
-                CheckOpen()
+                Return CheckOpen()
             Else
                 For intSubQuestionNumber = 32 To 37
                     ReportQuestion(intSubQuestionNumber, False)
