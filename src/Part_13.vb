@@ -38,19 +38,6 @@ Public Class Part_13
                 Question3()
                 Question4()
                 Question5()
-            Else
-                ' A failed CheckOpen has already reported all five questions. The second attempt
-                ' only runs after a rejected call, and it starts with a five-second wait.
-                If bolErr Then
-
-                    If CheckOpen() Then
-                        Question1()
-                        Question2()
-                        Question3()
-                        Question4()
-                        Question5()
-                    End If
-                End If
             End If
 
             ' Adds this part's share of the exam mark. For example, a part mark of 10 across 5
@@ -103,7 +90,7 @@ Public Class Part_13
             If ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Or ex.Message = "Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
                 bolErr = True
-                CheckOpen()
+                Return CheckOpen()
 
             Else
                 If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Or ex.Message = "The RPC server is unavailable. (استثناء من HRESULT: 0x800706BA)" Then
