@@ -49,19 +49,6 @@ Public Class Part_16
                 Question4()
 
                 Question5()
-            ElseIf (bolErr AndAlso CheckOpen()) Then
-                GlobalDeclarations.objGlobalCandidate.Can_Part_Mark = GlobalDeclarations.objGlobalCandidate.Can_Part_Mark + CInt(MyBase.GetSubQuestionMark(143))
-
-                Question1()
-
-                Question2()
-
-                Question3()
-
-                Question4()
-
-                Question5()
-
             End If
 
             ' The part mark is spread over all parts. For example, a part mark of 10 with 5 parts
@@ -105,11 +92,11 @@ Public Class Part_16
             mdlVariables.objPowerApplication.Presentations.Count()
         Catch ex As Exception
             ' Retries after the user dismisses the message. The retry sleeps first because bolErr
-            ' is now set. Its result is not used, and execution continues to the scan below.
+            ' is now set, and its result is returned.
             If (ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Or ex.Message = "Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))") Then
                 EVVENIXMessage.Show(GlobalDeclarations.objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation, System.Windows.Forms.FormStartPosition.CenterScreen, False, "Message")
                 bolErr = True
-                CheckOpen()
+                Return CheckOpen()
             Else
                 If (ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Or ex.Message = "The RPC server is unavailable. (استثناء من HRESULT: 0x800706BA)") Then
                     EVVENIXMessage.Show(GlobalDeclarations.objGlobalKeys.GetKey(81, EVVENIXLanguage.[Nothing]).Replace("@@@", GlobalDeclarations.intPartNumber), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation, System.Windows.Forms.FormStartPosition.CenterScreen, False, "Message")
