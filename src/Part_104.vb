@@ -29,14 +29,6 @@ Public Class Part_104
                 Question4()
                 Question5()
 
-            ElseIf bolErr = True Then
-                If CheckOpen() = True Then
-                    Question1()
-                    Question2()
-                    Question3()
-                    Question4()
-                    Question5()
-                End If
             End If
             ' Adds this part's share of the total mark; for example, a part mark of 10 with 5 exam
             ' parts adds 2.
@@ -87,7 +79,7 @@ Public Class Part_104
             If CStr(ex.Message) = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Or CStr(ex.Message) = "Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
                 bolErr = True
-                CheckOpen()
+                Return CheckOpen()
             ElseIf CStr(ex.Message) = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Or CStr(ex.Message) = "The RPC server is unavailable. (استثناء من HRESULT: 0x800706BA)" Then
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(81, EVVENIXLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
                 For id As Integer = 1297 To 1303
