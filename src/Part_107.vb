@@ -30,22 +30,12 @@ Public Class Part_107
             MyBase.CorrectPart(intPartID)
             objGlobalCandidate.Can_Part_Mark = 0
 
-            ' The second pass runs only when the first CheckOpen failed after a rejected call, so
-            ' a busy PowerPoint gets one more try after the 5-second wait.
             If CheckOpen() = True Then
                 Question1()
                 Question2()
                 Question3()
                 Question4()
                 Question5()
-            ElseIf bolErr = True Then
-                If CheckOpen() = True Then
-                    Question1()
-                    Question2()
-                    Question3()
-                    Question4()
-                    Question5()
-                End If
             End If
             ' The part mark is scaled by the number of exam parts; for example, a part mark of 10
             ' in a 5-part exam adds 2.
@@ -88,9 +78,8 @@ Public Class Part_107
             If ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Or ex.Message = "Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False, "Message")
                 bolErr = True
-                ' Retries after the wait; its result is discarded, and this call goes on to its
-                ' own search below.
-                CheckOpen()
+                ' Retries after the wait and returns its result.
+                Return CheckOpen()
             ElseIf ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Or ex.Message = "The RPC server is unavailable. (استثناء من HRESULT: 0x800706BA)" Then
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(81, EVVENIXLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False, "Message")
                 For intQuestionCount As Integer = 1326 To 1330
