@@ -306,4 +306,14 @@ Public Class OutlookArabicTests
         Assert.AreEqual(1, MessageTexts.Count, "the candidate was asked to confirm")
     End Sub
 
+    <Test>
+    Public Sub AContactsFolderTheCandidateAddedListsItsOwnContacts()
+        OutlookDB.InsertContactFolder("العمل", 1)
+        Dim intWork As Integer = OutlookDB.getFolders().Rows.Cast(Of DataRow).Single(Function(r) r("fld_name") = "العمل")("fld_id")
+        OutlookDB.ChangeContactFolder(33, intWork)
+        frmOutlook.kryptonNavigatorMain.SelectedPage = frmOutlook.kryptonNavigatorMain.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "kryptonPageContacts")
+        frmOutlook.trContactsFolders.SelectedNode = AllNodes(frmOutlook.trContactsFolders.Nodes).First(Function(n) n.Tag = intWork)
+        Assert.AreEqual({"33"}, ContactCards().Select(Function(c) c.lblHome_Contacts_Details_Info6.Text).ToArray())
+    End Sub
+
 End Class
