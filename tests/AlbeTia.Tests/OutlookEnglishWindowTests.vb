@@ -140,4 +140,18 @@ Public Class OutlookEnglishWindowTests
         Assert.AreEqual({"10", "Plan Hall"}, {"" & grdDay.Rows(22).Cells(0).Value, "" & grdDay.Rows(23).Cells(1).Value})
     End Sub
 
+    Private Function ContactCards(ctlParent As Control) As IEnumerable(Of UserControlHomeContactDetailButtons2_En)
+        Return ctlParent.Controls.OfType(Of UserControlHomeContactDetailButtons2_En).Concat(ctlParent.Controls.Cast(Of Control).SelectMany(Function(c) ContactCards(c)))
+    End Function
+
+    <Test>
+    Public Sub AContactsFolderTheCandidateAddedListsItsOwnContacts()
+        OutlookDB.InsertContactFolder("Work", 1)
+        Dim intWork As Integer = OutlookDB.getFolders().Rows.Cast(Of DataRow).Single(Function(r) r("fld_name") = "Work")("fld_id")
+        OutlookDB.ChangeContactFolder(33, intWork)
+        frmOutlook.kryptonNavigatorMain.SelectedPage = frmOutlook.kryptonNavigatorMain.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "kryptonPageContacts")
+        frmOutlook.trContactsFolders.SelectedNode = FindNode(frmOutlook.trContactsFolders.Nodes, intWork)
+        Assert.AreEqual({"33"}, ContactCards(frmOutlook.pnlListViewMessages).Select(Function(c) c.lblHome_Contacts_Details_Info6.Text).ToArray())
+    End Sub
+
 End Class
