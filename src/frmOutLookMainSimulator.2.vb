@@ -519,10 +519,11 @@ Partial Public Class frmOutLookMainSimulator
     Private Sub txtSearch_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             ' These strings must match the prompts set in the Selected handler character for
-            ' character, including the double space in the Arabic contacts prompt. The calendar
-            ' and notes prompts are not listed, so they stay in the box on focus.
+            ' character, including the double space in the Arabic prompts.
             If txtSearch.Text.Trim = "البحث في جهات الاتصال  (Ctrl + E)" Or txtSearch.Text.Trim = "Search in the Contacts (Ctrl + E)" _
-                Or txtSearch.Text.Trim = "البحث في علبة البريد الحالية (Ctrl + E)" Or txtSearch.Text.Trim = "Search in the Inbox (Ctrl + E)" Then
+                Or txtSearch.Text.Trim = "البحث في علبة البريد الحالية (Ctrl + E)" Or txtSearch.Text.Trim = "Search in the Inbox (Ctrl + E)" _
+                Or txtSearch.Text.Trim = "البحث في التقويم  (Ctrl + E)" Or txtSearch.Text.Trim = "Search Calender (Ctrl +E)" _
+                Or txtSearch.Text.Trim = "البحث في الملاحظات  (Ctrl + E)" Or txtSearch.Text.Trim = "Search Notes (Ctrl +E)" Then
                 txtSearch.Text = ""
             End If
         Catch ex As Exception
