@@ -158,7 +158,7 @@ Partial Public Class frmOutLookMainSimulator_En
             End If
 
         Catch ex As Exception
-
+            objEx.DoMyExceptionEvent(ex.Message)
         End Try
     End Sub
     Private Sub ListViewTasks_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
@@ -205,7 +205,7 @@ Partial Public Class frmOutLookMainSimulator_En
 
             Dim dt As DataTable = OutlookDB.getTaskByTaskID(mdlVariables.intTaskID)
 
-            If dt IsNot Nothing Then
+            If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then
 
                 ' Toggles the status. A task that is not completed is set to status 3, and a
                 ' completed one is set back to status 1.
@@ -241,7 +241,7 @@ Partial Public Class frmOutLookMainSimulator_En
             End If
 
         Catch ex As Exception
-
+            objEx.DoMyExceptionEvent(ex.Message)
         End Try
     End Sub
 
