@@ -257,6 +257,20 @@ Public Class OutlookArabicTests
     End Sub
 
     <Test>
+    Public Sub TheLastSevenDaysTaskViewListsATaskStartedTwoDaysAgoInASaudiCulture()
+        Assert.IsTrue(OutlookDB.NewTask("Review the plan", Date.Today.AddDays(-2), Date.Today, 1))
+        Dim culBefore As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ar-SA")
+        Try
+            frmOutlook.LoadTasksList(True)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culBefore
+        End Try
+        Dim ucTasks As UserControlHomeTasksListTasks_Ar = frmOutlook.pnlListViewMessages.Controls.OfType(Of UserControlHomeTasksListTasks_Ar).Single
+        Assert.AreEqual({"Review the plan"}, ucTasks.lstvTask.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text).ToArray())
+    End Sub
+
+    <Test>
     Public Sub TheMoveFolderMenuMovesTheSelectedMessageToTheFolderPickedInItsDialog()
         SelectNode(OutlookFolders.Inbox)
         SelectMessage(35)
