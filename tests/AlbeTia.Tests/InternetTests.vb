@@ -45,6 +45,28 @@ Public Class InternetTests
     End Sub
 
     <Test>
+    Public Sub AfterANewFolderTheAddFavoriteDialogStillOffersTheTopOfFavorites()
+        MakeDb("")
+        strFavoriteName = "Society"
+        strFavoriteURL = "http://www.society.example/default_ar_true"
+        Dim frm As New frmAddFavorite
+        frm.Show()
+        Dim tmrWait As New Timer With {.Interval = 50, .Enabled = True}
+        AddHandler tmrWait.Tick, Sub()
+                                     Dim frmFolder As frmCreateNewFolder = Application.OpenForms.OfType(Of frmCreateNewFolder).SingleOrDefault
+                                     If frmFolder Is Nothing OrElse Not frmFolder.Visible Then Exit Sub
+                                     tmrWait.Dispose()
+                                     frmFolder.txtName.Text = "News"
+                                     frmFolder.btnOK.PerformClick()
+                                 End Sub
+        frm.btnNewFolder.PerformClick()
+        Assert.AreEqual({"Favorites", "Links", "News"}, frm.treeFolders.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray())
+        frm.treeFolders.SelectedNode = frm.treeFolders.Nodes(0)
+        frm.btnOK.PerformClick()
+        Assert.AreEqual({"Society", 0L}, Row("select favHeader, favParentFolder from favorites where favID = 3"))
+    End Sub
+
+    <Test>
     Public Sub TheStatusBarItemAndInternetOptionsSaveTheirOptions()
         MakeDb("")
         Dim frm As New InternetMain11
