@@ -91,6 +91,7 @@ Partial Public Class frmCreateMessageSimulator_En
 
                 ' Only one case conversion runs, with precedence Lower, Upper, CapitalizeEachWord,
                 ' Toogle.
+                Dim intCaseSelStart As Integer = rtbMessageBody.SelectionStart
                 If objEditor.Lower Then
                     rtbMessageBody.SelectedText = objEditor.ToLower(rtbMessageBody.SelectedText)
                 ElseIf objEditor.Upper Then
@@ -103,9 +104,10 @@ Partial Public Class frmCreateMessageSimulator_En
                     rtbMessageBody.SelectedText = objEditor.ToToogle(rtbMessageBody.SelectedText)
 
                 End If
-
+                If rtbMessageBody.SelectionStart <> intCaseSelStart Then rtbMessageBody.Select(intCaseSelStart, rtbMessageBody.SelectionStart - intCaseSelStart)
 
                 rtbMessageBody.SelectionFont = New Font(objCustomFont.FontFamily, objEditor.ComplexFontSize, objCustomFontStyle)
+                objCustomFont.Dispose()
                 objEditor.FunctionVariablesDefaultValues()
             End If
             rtbMessageBody.Focus()
@@ -233,8 +235,8 @@ Partial Public Class frmCreateMessageSimulator_En
         End Try
     End Sub
     ''' <summary>
-    ''' Clears the three main alignment buttons and then flips btn. For one of those three, the
-    ''' result is that button alone checked; a button outside them is only inverted. btn must be a
+    ''' Clears the six alignment buttons (main and text format) and then flips btn. For one of those
+    ''' six, the result is that button alone checked; any other button is only inverted. btn must be a
     ''' KryptonCheckButton, otherwise the cast fails and code 8 is logged.
     ''' </summary>
     Private Sub CheckAlignButton(ByVal btn As Object)
@@ -242,6 +244,9 @@ Partial Public Class frmCreateMessageSimulator_En
             btnAlignLeft.Checked = False
             btnAlignRight.Checked = False
             btnAlignCenter.Checked = False
+            btnTextFormatAlignLeft.Checked = False
+            btnTextFormatAlignRight.Checked = False
+            btnTextFormatAlignCenter.Checked = False
             CType(btn, ComponentFactory.Krypton.Toolkit.KryptonCheckButton).Checked = Not CType(btn, ComponentFactory.Krypton.Toolkit.KryptonCheckButton).Checked
         Catch ex As Exception
             objEx.DoMyExceptionEvent("8:" + ex.Message)
@@ -256,6 +261,7 @@ Partial Public Class frmCreateMessageSimulator_En
                     ' Each Find searches the whole text again from the start, so when ReplaceText
                     ' contains FindText (for example "a" to "aa") the same text keeps being found
                     ' and only this cap ends the loop.
+                    rtbMessageBody.SelectionLength = 0
                     For i = 0 To rtbMessageBody.TextLength
                         If MatchCase Then
                             If WholeWord Then
@@ -290,6 +296,7 @@ Partial Public Class frmCreateMessageSimulator_En
 
                     Next
                 Case 0 'replace mode
+                    rtbMessageBody.SelectionLength = 0
                     If MatchCase Then
                         If WholeWord Then
                             rtbMessageBody.Find(FindText, RichTextBoxFinds.MatchCase Or RichTextBoxFinds.WholeWord)
