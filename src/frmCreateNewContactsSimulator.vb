@@ -32,7 +32,7 @@ Partial Public Class frmCreateNewContactsSimulator
     Private Sub btnSaveAndNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveAndNew.Click
         Try
 
-            SaveContact()
+            If Not SaveContact() Then Exit Sub
             ClearFields()
             Me.btnGeneral_Click(sender, e)
             bolGetAllContact = True
@@ -109,6 +109,7 @@ Partial Public Class frmCreateNewContactsSimulator
                     Dim ctl As New Control
                     ctl = tlpMainPage.Controls(f)
                     tlpMainPage.Controls.Remove(ctl)
+                    ctl.Dispose()
                 Next
             End If
             tlpMainPage.Controls.Add(userControl)
@@ -138,6 +139,7 @@ Partial Public Class frmCreateNewContactsSimulator
                     Dim ctl As New Control
                     ctl = tlpMainPage.Controls(f)
                     tlpMainPage.Controls.Remove(ctl)
+                    ctl.Dispose()
                 Next
             End If
 
@@ -170,6 +172,7 @@ Partial Public Class frmCreateNewContactsSimulator
                     Dim ctl As New Control
                     ctl = tlpMainPage.Controls(f)
                     tlpMainPage.Controls.Remove(ctl)
+                    ctl.Dispose()
                 Next
             End If
             tlpMainPage.Controls.Add(UserControl)
@@ -405,6 +408,7 @@ Partial Public Class frmCreateNewContactsSimulator
             txtCompany.Text = ""
             txtJob.Text = ""
             txtEmailAddress.Text = ""
+            lstEmails.Items.Clear()
             txtShowingAs.Text = ""
             txtWebPage.Text = ""
             txtIM.Text = ""
@@ -475,6 +479,7 @@ Partial Public Class frmCreateNewContactsSimulator
                 If objEditor.isHighlightColor Then rtbNotes.SelectionBackColor = objEditor.HighlightColor
                 ' Only one case change runs per call, in this order of precedence: lower, upper,
                 ' capitalize, toggle.
+                Dim intCaseSelStart As Integer = rtbNotes.SelectionStart
                 If objEditor.Lower Then
                     rtbNotes.SelectedText = objEditor.ToLower(rtbNotes.SelectedText)
                 ElseIf objEditor.Upper Then
@@ -484,7 +489,9 @@ Partial Public Class frmCreateNewContactsSimulator
                 ElseIf objEditor.Toogle Then
                     rtbNotes.SelectedText = objEditor.ToToogle(rtbNotes.SelectedText)
                 End If
+                If rtbNotes.SelectionStart <> intCaseSelStart Then rtbNotes.Select(intCaseSelStart, rtbNotes.SelectionStart - intCaseSelStart)
                 rtbNotes.SelectionFont = New Font(objFont.FontFamily, objEditor.ComplexFontSize, objStyle)
+                objFont.Dispose()
                 ' This runs only on the path that changed the selection, after all editor settings
                 ' have been applied to it.
                 objEditor.FunctionVariablesDefaultValues()
@@ -613,6 +620,7 @@ Partial Public Class frmCreateNewContactsSimulator
                 ' the loop ends as soon as a Find leaves nothing selected.
                 Case True
                     Dim i As Integer
+                    rtbNotes.SelectionLength = 0
                     For i = 0 To rtbNotes.TextLength
                         If MatchCase Then
                             If WholeWord Then
@@ -637,6 +645,7 @@ Partial Public Class frmCreateNewContactsSimulator
                         rtbNotes.SelectedText = ReplaceText
                     Next
                 Case Else
+                    rtbNotes.SelectionLength = 0
                     If MatchCase Then
                         If WholeWord Then
                             rtbNotes.Find(FindText, RichTextBoxFinds.WholeWord Or RichTextBoxFinds.MatchCase)
