@@ -91,6 +91,20 @@ Public Class OutlookEnglishFormsTests
     End Sub
 
     <Test>
+    Public Sub SaveAndNewWithoutANameKeepsWhatWasTyped()
+        strEditCase = "New"
+        AnswerMessages(DialogResult.OK)
+        Dim frmContact As New frmCreateNewContactsSimulator_En
+        frmContact.Show()
+        TypeAndLeave(frmContact.txtCompany, "Arab Society", frmContact.txtWebPage)
+        Click(frmContact, "btnSaveAndNew")
+
+        Assert.AreEqual("Arab Society", frmContact.txtCompany.Text)
+        Assert.AreEqual({objGlobalKeys.GetKey(29, EVVENIXLanguage.Nothing).Replace("###", vbCr)}, MessageTexts)
+        frmContact.Close()
+    End Sub
+
+    <Test>
     Public Sub WithAnEmptyClipboardAndTextSelectedOutsideTheFocusTheClipboardButtonsGoDisabled()
         Clipboard.Clear()
         Dim frmMessage As New frmCreateMessageSimulator_En(eMessageState.New)
