@@ -105,6 +105,26 @@ Public Class OutlookEnglishFormsTests
     End Sub
 
     <Test>
+    Public Sub AContactAfterSaveAndNewGetsNoneOfThePreviousContactsEmails()
+        strEditCase = "New"
+        intFolderID = 1
+        intGroupID = 0
+        AnswerMessages(DialogResult.OK)
+        Dim frmContact As New frmCreateNewContactsSimulator_En
+        frmContact.Show()
+        TypeAndLeave(frmContact.txtAllName, "Sara Adams", frmContact.txtCompany)
+        TypeAndLeave(frmContact.txtEmailAddress, "sara@academy.example", frmContact.txtWebPage)
+        Click(frmContact, "btnSaveAndNew")
+        TypeAndLeave(frmContact.txtAllName, "Omar Haddad", frmContact.txtCompany)
+        Click(frmContact, "btnSaveAndClose")
+
+        Dim objContact As New OutlookContacts
+        OutlookDB.GetContact(OutlookDB.GetContactsByName("Omar", "Omar", "Omar").Rows.Cast(Of DataRow).Single()("cnt_id"), objContact)
+        Assert.AreEqual("Haddad", objContact.LastName)
+        Assert.IsEmpty(objContact.EmailAddress)
+    End Sub
+
+    <Test>
     Public Sub WithAnEmptyClipboardAndTextSelectedOutsideTheFocusTheClipboardButtonsGoDisabled()
         Clipboard.Clear()
         Dim frmMessage As New frmCreateMessageSimulator_En(eMessageState.New)
