@@ -79,6 +79,10 @@ Public Module ProgramHelper
 
     ''' <summary>Closes the program from its own thread, as its last window would.</summary>
     Private Sub QuitProgram()
+        ' The windows the test opened on its own thread are closed there, so the program's thread ends only its own.
+        For Each frmTest As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) Not f.InvokeRequired).ToArray()
+            frmTest.Close()
+        Next
         Application.OpenForms(0).BeginInvoke(New MethodInvoker(AddressOf Application.Exit))
     End Sub
 
