@@ -38,10 +38,10 @@ Public Class PartsBase
             row("rep_answer") = QuestionValue
             If QuestionValue = False Then
                 Using objRichTextLanguageAnswer As New RichTextBox
-                ' The stored error description is decompressed to RTF, and the RichTextBox turns
-                ' it into plain text for the report.
-                objRichTextLanguageAnswer.Rtf = objNewTextCompressor.DecompressText(CType(rowSubQuestion(0)("tesq_errorDescription"), String), CType(rowSubQuestion(0)("tesq_MetaData"), String))
-                row("rep_ques_report") = objRichTextLanguageAnswer.Text
+                    ' The stored error description is decompressed to RTF, and the RichTextBox turns
+                    ' it into plain text for the report.
+                    objRichTextLanguageAnswer.Rtf = objNewTextCompressor.DecompressText(CType(rowSubQuestion(0)("tesq_errorDescription"), String), CType(rowSubQuestion(0)("tesq_MetaData"), String))
+                    row("rep_ques_report") = objRichTextLanguageAnswer.Text
                 End Using
             Else
                 row("rep_ques_report") = " "
