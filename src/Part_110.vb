@@ -48,7 +48,7 @@ Public Class Part_110
                 'Question 2:  User presentation template name must be "Ion"
                 Question2()
 
-                'Question 3:  Slide 2 must contain "International diploma for teachers and trainees"
+                'Question 3:  "International diploma for teachers and trainees" must move from slide 2 to slide 3
                 Question3()
 
                 'Question 4:  All user slides must show the footer "Relationship"
@@ -279,7 +279,7 @@ Public Class Part_110
 
     Private Sub Question3()
         Try
-            'Slide 2 must contain "International diploma for teachers and trainees"
+            '"International diploma for teachers and trainees" must move from slide 2 to slide 3
             objSlide = GetSlide(1)
             If Not objSlide Is Nothing Then
                 If objSlide.Shapes.Count > 0 Then

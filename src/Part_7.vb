@@ -90,8 +90,7 @@ Public Class Part_7
             bFindDoc = False
             If intCount > 0 Then
                 For i = 1 To objWordApplication.Documents.Count
-                    ' FullName is lower-cased but the right-hand side is not, so the Latin parts
-                    ' of strArabicFolderPath must already be lower-case for a match. Either the
+                    ' FullName is lower-cased, as strArabicFolderPath is where it is set. Either the
                     ' original .docx or the saved .dotx identifies the candidate's document.
                     If objWordApplication.Documents.Item(i).FullName.ToLower = strArabicFolderPath & "\" & "التعاون المشترك.docx" _
                         Or objWordApplication.Documents.Item(i).FullName.ToLower = strArabicFolderPath & "\" & "تعزيز برامج التعاون المشترك.dotx" Then
