@@ -35,7 +35,10 @@ Public Class BugReportTests
             Threading.Thread.Sleep(100)
             Dim frmReport As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Name = "frmBugReport")
             If frmReport IsNot Nothing AndAlso frmReport.IsHandleCreated AndAlso frmReport.Visible Then
-                AppDomain.CurrentDomain.SetData("shown", frmReport.Invoke(New Func(Of String)(Function() frmReport.Controls("txtDetails").Text)))
+                ' Read once the shown form holds its text box.
+                Dim strShown As Object = frmReport.Invoke(New Func(Of String)(Function() frmReport.Controls("txtDetails")?.Text))
+                If strShown Is Nothing Then Continue For
+                AppDomain.CurrentDomain.SetData("shown", strShown)
                 frmReport.BeginInvoke(New MethodInvoker(AddressOf frmReport.Close))
                 Threading.Thread.Sleep(2000)
                 AppDomain.CurrentDomain.SetData("open", Application.OpenForms.Count)
