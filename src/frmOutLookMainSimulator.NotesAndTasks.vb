@@ -216,7 +216,7 @@ Partial Public Class frmOutLookMainSimulator
                     LoadTasksList(True)
                 End If
             Else
-                intTasksView = 0
+                intTasksView = OutlookDB.TasksView.ListView
 
                 LoadTasksList(False)
             End If
@@ -247,14 +247,14 @@ Partial Public Class frmOutLookMainSimulator
             ' opt_Tasks_View.
             If ListViewTasks.SelectedItems(0).Index = 0 Then
                 LoadTasksList(False)
-                OutlookDB.UpdateTasksView(0)
+                OutlookDB.UpdateTasksView(OutlookDB.TasksView.ListView)
             ElseIf ListViewTasks.SelectedItems(0).Index = 1 Then
 
                 LoadTasksListSimple(False)
-                OutlookDB.UpdateTasksView(1)
+                OutlookDB.UpdateTasksView(OutlookDB.TasksView.ListSimpleView)
             Else
                 LoadTasksList(True)
-                OutlookDB.UpdateTasksView(2)
+                OutlookDB.UpdateTasksView(OutlookDB.TasksView.Last7DaysView)
             End If
 
         End If
@@ -270,7 +270,7 @@ Partial Public Class frmOutLookMainSimulator
 
             ' A task that is not completed gets status 3; a completed task goes back to status 1.
             If dtTaskDetails.Rows(0).Item("Task_StatusID") <> OutlookDB.TaskStatus.Completed Then
-                OutlookDB.UpdateTaskStatus(intTaskID, 3)
+                OutlookDB.UpdateTaskStatus(intTaskID, OutlookDB.TaskStatus.Completed)
             Else
                 OutlookDB.UpdateTaskStatus(intTaskID, 1)
             End If

@@ -145,15 +145,15 @@ Partial Public Class frmOutLookMainSimulator_En
             ' simple list, and any other value the detailed list ordered by date. This matches the
             ' values written in ListViewTasks_SelectedIndexChanged.
             If intView <> -1 Then
-                If intView = 0 Then
+                If intView = OutlookDB.TasksView.ListView Then
                     LoadTasksList(False)
-                ElseIf intView = 1 Then
+                ElseIf intView = OutlookDB.TasksView.ListSimpleView Then
                     LoadTasksListSimple(False)
                 Else
                     LoadTasksList(True)
                 End If
             Else
-                intView = 0
+                intView = OutlookDB.TasksView.ListView
                 LoadTasksList(False)
             End If
 
@@ -184,17 +184,17 @@ Partial Public Class frmOutLookMainSimulator_En
 
 
                 LoadTasksList(False)
-                OutlookDB.UpdateTasksView(0)
+                OutlookDB.UpdateTasksView(OutlookDB.TasksView.ListView)
 
             ElseIf ListViewTasks.SelectedItems(0).Index = 1 Then
 
                 LoadTasksListSimple(False)
-                OutlookDB.UpdateTasksView(1)
+                OutlookDB.UpdateTasksView(OutlookDB.TasksView.ListSimpleView)
             Else
 
 
                 LoadTasksList(True)
-                OutlookDB.UpdateTasksView(2)
+                OutlookDB.UpdateTasksView(OutlookDB.TasksView.Last7DaysView)
             End If
 
         End If
@@ -210,7 +210,7 @@ Partial Public Class frmOutLookMainSimulator_En
                 ' Toggles the status. A task that is not completed is set to status 3, and a
                 ' completed one is set back to status 1.
                 If dt.Rows(0).Item("Task_StatusID") <> OutlookDB.TaskStatus.Completed Then
-                    OutlookDB.UpdateTaskStatus(mdlVariables.intTaskID, 3)
+                    OutlookDB.UpdateTaskStatus(mdlVariables.intTaskID, OutlookDB.TaskStatus.Completed)
                 Else
                     OutlookDB.UpdateTaskStatus(mdlVariables.intTaskID, 1)
                 End If
