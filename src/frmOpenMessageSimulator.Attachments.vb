@@ -47,12 +47,7 @@ Partial Public Class frmOpenMessageSimulator
                 objSaveFileDialog.FileName = lstViewAttachments.SelectedItems(0).Text
 
                 If objSaveFileDialog.ShowDialog() = DialogResult.OK Then
-                    Dim strSourcePath As String
-                    If GlobalDeclarations.objGlobalCandidate.CAN_Language = Language.Arabic Then
-                        strSourcePath = strArabicFolderPath & "\" & lstViewAttachments.SelectedItems(0).Text
-                    Else
-                        strSourcePath = strEnglishFolderPath & "\" & lstViewAttachments.SelectedItems(0).Text
-                    End If
+                    Dim strSourcePath As String = If(GlobalDeclarations.objGlobalCandidate.CAN_Language = Language.Arabic, strArabicFolderPath, strEnglishFolderPath) & "\" & lstViewAttachments.SelectedItems(0).Text
                     Dim bytAttachment() As Byte = File.ReadAllBytes(strSourcePath)
                     Dim myStream As Stream
                     myStream = objSaveFileDialog.OpenFile()

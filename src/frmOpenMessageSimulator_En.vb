@@ -464,12 +464,7 @@ Partial Public Class frmOpenMessageSimulator_En
 
 
                 If saveFileDialog2.ShowDialog = DialogResult.OK Then
-                    Dim strSourcePath As String
-                    If objGlobalCandidate.CAN_Language = Language.Arabic Then
-                        strSourcePath = strArabicFolderPath & "\" & lstViewAttachments.SelectedItems(0).Text
-                    Else
-                        strSourcePath = strEnglishFolderPath & "\" & lstViewAttachments.SelectedItems(0).Text
-                    End If
+                    Dim strSourcePath As String = If(objGlobalCandidate.CAN_Language = Language.Arabic, strArabicFolderPath, strEnglishFolderPath) & "\" & lstViewAttachments.SelectedItems(0).Text
                     Dim bytAttachment() As Byte = File.ReadAllBytes(strSourcePath)
                     SavedAttachment = saveFileDialog2.OpenFile()
                     If SavedAttachment IsNot Nothing Then
