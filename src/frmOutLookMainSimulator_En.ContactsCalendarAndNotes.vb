@@ -19,11 +19,7 @@ Partial Public Class frmOutLookMainSimulator_En
                 ' Group nodes carry their group id negated as the Tag (group 7 becomes -7), so a
                 ' positive Tag always marks a folder and a negative Tag marks a group. The drag,
                 ' select and rename code relies on this sign.
-                Try
-                    CType(getParentNode(dtGroups.Rows(intcountr).Item("grp_fld_id")).Nodes.Add(dtGroups.Rows(intcountr).Item("grp_name")), TreeNode).Tag = CInt(dtGroups.Rows(intcountr).Item("grp_id")) * -1
-                Catch exRow As Exception
-                    objEx.DoMyExceptionEvent(exRow.Message)
-                End Try
+                CType(getParentNode(dtGroups.Rows(intcountr).Item("grp_fld_id")).Nodes.Add(dtGroups.Rows(intcountr).Item("grp_name")), TreeNode).Tag = CInt(dtGroups.Rows(intcountr).Item("grp_id")) * -1
             Next
 
             If trContactsFolders.VisibleCount > 0 Then
