@@ -42,7 +42,7 @@ Public Class Part_104
             If CStr(ex.Message) = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Or CStr(ex.Message) = "Call was rejected by callee. (استثناء من HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
                 bolErr = True
-                CheckOpen()
+                CorrectPart(intPartID)
             ElseIf CStr(ex.Message) = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Or CStr(ex.Message) = "The RPC server is unavailable. (استثناء من HRESULT: 0x800706BA)" Then
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(81, EVVENIXLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False, "Message")
                 ' IDs 1297 to 1303 are every sub-question in this part: one each for questions 1,

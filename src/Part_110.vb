@@ -73,9 +73,9 @@ Public Class Part_110
 
                 EVVENIXMessage.Show(objGlobalKeys.GetKey(82, EVVENIXLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, _
                                                                 FormStartPosition.CenterScreen, False, "Message")
-                ' Returns without adding to Can_Mark. The part mark is not counted for this run.
+                ' Grades the part again; CheckOpen now waits before it asks PowerPoint again.
                 bolErr = True
-                CheckOpen()
+                CorrectPart(intPartID)
                 Exit Sub
             End If
 

@@ -87,6 +87,33 @@ Public Class OfficePartsTests
         Assert.AreEqual(1, MessageTexts.Count)
     End Sub
 
+    ''' <summary>PowerPoint as it answers while one of its dialogs is open: it turns away the second call.</summary>
+    Public Class BusyPowerPoint
+        Public objPowerPoint As Object, intCalls As Integer
+        Public ReadOnly Property Presentations As Object
+            Get
+                intCalls += 1
+                If intCalls = 2 Then Throw New Runtime.InteropServices.COMException("Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))")
+                Return objPowerPoint.Presentations
+            End Get
+        End Property
+    End Class
+
+    <Test>
+    Public Sub APowerPointPartTurnedAwayWhileLookingForThePresentationGradesItAgain()
+        Dim objPart = Start(13, Language.Arabic)
+        ' The first point of slide 3 moved to the end of slide 2, saved in place.
+        Const MOVED = "<a:p><a:pPr algn=""r"" rtl=""1""/><a:r><a:rPr lang=""ar-SA""/><a:t>تسجيل العلامات التجارية</a:t></a:r></a:p>"
+        Dim strShow = strArabicFolderPath & "\مؤسسة النخبة للاستشارات.pptx"
+        Edit(strShow, "ppt/slides/slide3.xml", Function(x) x.Replace(MOVED, ""))
+        Edit(strShow, "ppt/slides/slide2.xml", Function(x) x.Replace("</p:txBody></p:sp></p:spTree>", MOVED & "</p:txBody></p:sp></p:spTree>"))
+        objPowerApplication = New BusyPowerPoint With {.objPowerPoint = objPowerApplication}
+        AnswerMessages(DialogResult.OK)
+        Assert.AreEqual({121L, 122L, 123L, 124L}, Correct(objPart, 13, 120, 124))
+        Assert.AreEqual(20, objGlobalCandidate.Can_Mark)
+        Assert.AreEqual(1, MessageTexts.Count)
+    End Sub
+
     <Test>
     Public Sub AnExcelPartMarksTheCandidatesWorkbook()
         For Each bolFault In {False, True}
