@@ -286,9 +286,11 @@ Partial Public Class frmCreateNewContactsSimulator
                 txtWorkFax.Text = .homeFax
                 txtMobile.Text = .HomeMobile
                 txtWorkPhone.Text = .BusinessPhone
-                Dim strArray As String() = lstEmails.Items(0).Text.Split(New [Char]() {"("c})
-                If strArray.Length > 0 Then
-                    txtEmailAddress.Text = strArray(0).Trim
+                If lstEmails.Items.Count > 0 Then
+                    Dim strArray As String() = lstEmails.Items(0).Text.Split(New [Char]() {"("c})
+                    If strArray.Length > 0 Then
+                        txtEmailAddress.Text = strArray(0).Trim
+                    End If
                 End If
                 txtWebPage.Text = .HomeWebPage
                 txtShowingAs.Text = .ShowWebPageAs

@@ -330,4 +330,15 @@ Public Class OutlookArabicTests
         Assert.AreEqual({"33"}, ContactCards().Select(Function(c) c.lblHome_Contacts_Details_Info6.Text).ToArray())
     End Sub
 
+    <Test>
+    Public Sub AContactWithoutAnEmailOpensWithItsOtherFields()
+        OutlookDB.Add(New OutlookContacts With {.FirstName = "Omar", .Departmant = "Sales", .FolderID = 2})
+        strEditCase = "Edit"
+        intContactID = OutlookDB.GetAllContacts().Rows.Cast(Of DataRow).Last()("cnt_id")
+        Dim frmContact As frmCreateNewContactsSimulator = Global.AlbeTia.My.MyProject.Forms.frmCreateNewContactsSimulator
+        frmContact.Show()
+        Assert.AreEqual({"Sales", "2"}, {frmContact.txtBDept.Text, CStr(intFolderID)})
+        Assert.AreEqual(0, MessageTexts.Count)
+    End Sub
+
 End Class
