@@ -334,6 +334,8 @@ Partial Public Class frmCreateNewContactsSimulator
                     objEditor.ComplexFontName = ddlFont.Text
 
                 End If
+            Else
+                objEditor.ComplexFontName = ddlFont.Text
             End If
 
             ' isComplexFontName is set whether or not the name was accepted above.

@@ -341,4 +341,13 @@ Public Class OutlookArabicTests
         Assert.AreEqual(0, MessageTexts.Count)
     End Sub
 
+    <Test>
+    Public Sub AnInstalledFontTypedInTheFontBoxIsTaken()
+        Dim frmContact As frmCreateNewContactsSimulator = NewContact(0)
+        Dim ddlFont As Control = GetType(frmCreateNewContactsSimulator).GetProperty("ddlFont", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frmContact)
+        ddlFont.Text = FontFamily.GenericSansSerif.Name
+        ddlFont.GetType().GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ddlFont, {EventArgs.Empty})
+        Assert.AreEqual(FontFamily.GenericSansSerif.Name, ddlFont.Text)
+    End Sub
+
 End Class
