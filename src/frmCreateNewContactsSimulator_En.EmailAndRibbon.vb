@@ -340,12 +340,14 @@ Partial Public Class frmCreateNewContactsSimulator_En
           Exit For
         End If
       Next
-      ' This handler writes to ComplexFontName only for a name that is not installed and that the
-      ' user accepts. The flag and the refresh run in every case.
+      ' An installed name is taken; one that is not installed is taken only when the user accepts
+      ' it. The flag and the refresh run in every case.
       If flag = False Then
         If MessageBox.Show("The font '" & Me.ddlFont.Text & "' is not available on your system. Do You want to use it any way?", "Microsoft", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes Then
           Me.objEditor.ComplexFontName = Me.ddlFont.Text
         End If
+      Else
+        Me.objEditor.ComplexFontName = Me.ddlFont.Text
       End If
       objEditor.isComplexFontName = True
       Me.ReflectChangesOnDocument()

@@ -141,4 +141,16 @@ Public Class OutlookEnglishFormsTests
         frmMessage.Close()
     End Sub
 
+    <Test>
+    Public Sub AnInstalledFontTypedInTheContactsFontBoxIsTaken()
+        strEditCase = "New"
+        Dim frmContact As New frmCreateNewContactsSimulator_En
+        frmContact.Show()
+        Dim ddlFont As Control = GetType(frmCreateNewContactsSimulator_En).GetProperty("ddlFont", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frmContact)
+        ddlFont.Text = FontFamily.GenericSansSerif.Name
+        ddlFont.GetType().GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ddlFont, {EventArgs.Empty})
+        Assert.AreEqual(FontFamily.GenericSansSerif.Name, ddlFont.Text)
+        frmContact.Close()
+    End Sub
+
 End Class
