@@ -340,11 +340,10 @@ Partial Public Class frmCreateMessageSimulator
     Private Sub AddPargtaphmark()
         Try
             ' ReplaceAll searches from the start of the text on every pass, so a replacement that
-            ' still held Chr(13) would be found again. "~" stands in for the break, and the second
-            ' pass turns it back into Chr(13). Any "~" already in the text also becomes Chr(13),
-            ' so the text must not otherwise contain it.
-            ReplaceAll(Chr(13), Convert.ToChar(182).ToString & "~", True, False, False, False)
-            ReplaceAll("~", Chr(13), True, False, False, False)
+            ' still held Chr(13) would be found again. ChrW(&HE000), a private-use character that
+            ' no key types, stands in for the break, and the second pass turns it back into Chr(13).
+            ReplaceAll(Chr(13), Convert.ToChar(182).ToString & ChrW(&HE000), True, False, False, False)
+            ReplaceAll(ChrW(&HE000), Chr(13), True, False, False, False)
         Catch ex As Exception
             objEx.DoMyExceptionEvent("10:" & ex.Message)
         End Try

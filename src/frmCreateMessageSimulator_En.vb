@@ -323,11 +323,11 @@ Partial Public Class frmCreateMessageSimulator_En
     Private Sub AddPargtaphmark()
         Try
             ' Two passes are needed, because replacing the CR directly with the pilcrow and a CR
-            ' would let the next search find the same CR again. The "~" stands in for the CR
-            ' first: "a" CR "b" becomes "a¶~b" and then "a¶" CR "b". Any "~" already in the text
-            ' is also turned into a CR.
-            ReplaceAll(vbCr, Convert.ToChar(182).ToString + "~", True, False, False, False)
-            ReplaceAll("~", vbCr, True, False, False, False)
+            ' would let the next search find the same CR again. ChrW(&HE000), a private-use
+            ' character that no key types, stands in for the CR first, and the second pass turns
+            ' it back: "a" CR "b" ends as "a¶" CR "b".
+            ReplaceAll(vbCr, Convert.ToChar(182).ToString + ChrW(&HE000), True, False, False, False)
+            ReplaceAll(ChrW(&HE000), vbCr, True, False, False, False)
 
         Catch ex As Exception
             objEx.DoMyExceptionEvent("10:" + ex.Message)

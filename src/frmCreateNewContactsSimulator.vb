@@ -674,11 +674,11 @@ Partial Public Class frmCreateNewContactsSimulator
     Private Sub AddPargtaphmark()
         Try
             Dim P As String = Convert.ToChar(182).ToString()
-            ' The first pass turns each vbCr into the mark followed by "~", and the second turns
-            ' each "~" back into vbCr. For example, "a" & vbCr & "b" becomes "a" & P & vbCr & "b".
-            ' Any "~" already in the notes also becomes a line break.
-            ReplaceAll(vbCr, P + "~", True, False, False, False)
-            ReplaceAll("~", vbCr, True, False, False, False)
+            ' The first pass turns each vbCr into the mark followed by ChrW(&HE000), a private-use
+            ' character that no key types, and the second turns that character back into vbCr.
+            ' For example, "a" & vbCr & "b" becomes "a" & P & vbCr & "b".
+            ReplaceAll(vbCr, P + ChrW(&HE000), True, False, False, False)
+            ReplaceAll(ChrW(&HE000), vbCr, True, False, False, False)
         Catch ex As System.Exception
             objEx.DoMyExceptionEvent("31:" + ex.Message)
         End Try

@@ -670,10 +670,11 @@ Partial Public Class frmCreateNewContactsSimulator_En
     End Sub
     Private Sub AddPargtaphmark()
         Try
-            ' Each vbCr becomes character 182 followed by "~", so the first pass never finds its
-            ' own output again. The second pass turns the "~" back into vbCr after the mark.
-            ReplaceAll(vbCr, Convert.ToChar(182).ToString & "~", True, False, False, False)
-            ReplaceAll("~", vbCr, True, False, False, False)
+            ' Each vbCr becomes character 182 followed by ChrW(&HE000), a private-use character
+            ' that no key types, so the first pass never finds its own output again. The second
+            ' pass turns that character back into vbCr after the mark.
+            ReplaceAll(vbCr, Convert.ToChar(182).ToString & ChrW(&HE000), True, False, False, False)
+            ReplaceAll(ChrW(&HE000), vbCr, True, False, False, False)
         Catch ex As Exception
             objEx.DoMyExceptionEvent("31:" & ex.Message)
         End Try
