@@ -88,11 +88,15 @@ Partial Public Class frmOutLookMainSimulator_En
 
             Dim rowscount As Integer = dt.Rows.Count
             Dim tableLytPnl = New TableLayoutPanel()
+            For Each ctl As Control In frmOutLookMainSimulator_En.SplitContainerToolsInbox.Panel2.Controls.OfType(Of TableLayoutPanel).ToArray()
+                ctl.Dispose()
+            Next
             tableLytPnl.ColumnCount = 1
             tableLytPnl.RowCount = rowscount
             tableLytPnl.Dock = DockStyle.Fill
             tableLytPnl.AutoScroll = True
             tableLytPnl.RightToLeft = System.Windows.Forms.RightToLeft.No
+            frmOutLookMainSimulator_En.SplitContainerToolsInbox.Panel2.Controls.Add(tableLytPnl)
             For index As Integer = 0 To rowscount - 1
                 Dim btnCheckBackEmail = New KryptonCheckButton
                 btnCheckBackEmail.Name = "btnToolsCalendarEmails" & index

@@ -154,4 +154,13 @@ Public Class OutlookEnglishWindowTests
         Assert.AreEqual({"33"}, ContactCards(frmOutlook.pnlListViewMessages).Select(Function(c) c.lblHome_Contacts_Details_Info6.Text).ToArray())
     End Sub
 
+    <Test>
+    Public Sub AfterADeleteTheToDoBarShowsAButtonForEachFollowUpMessage()
+        OutlookDB.FollowUpMsg(33, FollowUpMessage.FollowUpToday)
+        SelectMessage(34)
+        frmOutlook.cmnuItemDeleteMessage.PerformClick()
+        Dim tlpBar As TableLayoutPanel = frmOutlook.SplitContainerToolsInbox.Panel2.Controls.OfType(Of TableLayoutPanel).Single
+        Assert.AreEqual({"news@academy.example"}, tlpBar.Controls.Cast(Of Control).Select(Function(b) b.Text).ToArray())
+    End Sub
+
 End Class
