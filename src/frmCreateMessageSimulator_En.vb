@@ -255,7 +255,7 @@ Partial Public Class frmCreateMessageSimulator_En
     Sub ReplaceAll(ByVal FindText As String, ByVal ReplaceText As String, ByVal ReplaceAll As Boolean, ByVal MatchCase As Boolean, ByVal WholeWord As Boolean, Optional ByVal bolShowMessage As Boolean = True)
         Try
             Select Case ReplaceAll
-                Case 1 'replace all mode
+                Case True 'replace all mode
                     Dim i As Integer
                     ' The upper bound is read once, so the loop runs at most TextLength + 1 times.
                     ' Each Find searches the whole text again from the start, so when ReplaceText
