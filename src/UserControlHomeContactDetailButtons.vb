@@ -13,8 +13,7 @@ Public Class UserControlHomeContactDetailButtons
     Dim strCharArbic(19) As String
     Dim strCharEnglish(19) As String
     ''' <summary>
-    ''' The language is read again at click time. It must match the language at Load, or the chosen
-    ''' array entry is Nothing, which SearchContact does not accept.
+    ''' The language is read again at click time; Load fills the arrays of both languages.
     ''' </summary>
     Private Sub btnChar0_Click(sender As System.Object, e As System.EventArgs) Handles btnChar0.Click
 
@@ -313,49 +312,46 @@ Public Class UserControlHomeContactDetailButtons
     Private Sub UserControlHomeContactDetailButtons_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
             LoadContacts(bolGetAllContact)
-            ' Only the array for the language at load time is filled; the other stays all Nothing.
+            ' Both arrays are filled, so a language changed later still finds its set.
             ' Indices 0 to 18 pair with btnChar0 to btnChar18 by position.
-            If GlobalDeclarations.objGlobalCandidate.CAN_Language = Language.Arabic Then
-                strCharArbic(0) = "0123456789" 'arbic
-                strCharArbic(1) = "اب" 'arbic
-                strCharArbic(2) = "تث" 'arbic
-                strCharArbic(3) = "جح" 'arbic
-                strCharArbic(4) = "خد" 'arbic
-                strCharArbic(5) = "ذر" 'arbic
-                strCharArbic(6) = "زس" 'arbic
-                strCharArbic(7) = "شص" 'arbic
-                strCharArbic(8) = "ضط" 'arbic
-                strCharArbic(9) = "ظغ" 'arbic
-                strCharArbic(10) = "ع" 'arbic
-                strCharArbic(11) = "ق" 'arbic
-                strCharArbic(12) = "ف" 'arbic
-                strCharArbic(13) = "ك" 'arbic
-                strCharArbic(14) = "لم" 'arbic
-                strCharArbic(15) = "ن" 'arbic
-                strCharArbic(16) = "ه" 'arbic
-                strCharArbic(17) = "و" 'arbic
-                strCharArbic(18) = "ي" 'arbic
-            Else
-                strCharEnglish(0) = "0123456789"
-                strCharEnglish(1) = "ab"
-                strCharEnglish(2) = "cd"
-                strCharEnglish(3) = "ef"
-                strCharEnglish(4) = "gh"
-                strCharEnglish(5) = "ij"
-                strCharEnglish(6) = "kl"
-                strCharEnglish(7) = "mn"
-                strCharEnglish(8) = "op"
-                strCharEnglish(9) = "q"
-                strCharEnglish(10) = "r"
-                strCharEnglish(11) = "s"
-                strCharEnglish(12) = "t"
-                strCharEnglish(13) = "u"
-                strCharEnglish(14) = "v"
-                strCharEnglish(15) = "w"
-                strCharEnglish(16) = "x"
-                strCharEnglish(17) = "y"
-                strCharEnglish(18) = "z"
-            End If
+            strCharArbic(0) = "0123456789" 'arbic
+            strCharArbic(1) = "اب" 'arbic
+            strCharArbic(2) = "تث" 'arbic
+            strCharArbic(3) = "جح" 'arbic
+            strCharArbic(4) = "خد" 'arbic
+            strCharArbic(5) = "ذر" 'arbic
+            strCharArbic(6) = "زس" 'arbic
+            strCharArbic(7) = "شص" 'arbic
+            strCharArbic(8) = "ضط" 'arbic
+            strCharArbic(9) = "ظغ" 'arbic
+            strCharArbic(10) = "ع" 'arbic
+            strCharArbic(11) = "ق" 'arbic
+            strCharArbic(12) = "ف" 'arbic
+            strCharArbic(13) = "ك" 'arbic
+            strCharArbic(14) = "لم" 'arbic
+            strCharArbic(15) = "ن" 'arbic
+            strCharArbic(16) = "ه" 'arbic
+            strCharArbic(17) = "و" 'arbic
+            strCharArbic(18) = "ي" 'arbic
+            strCharEnglish(0) = "0123456789"
+            strCharEnglish(1) = "ab"
+            strCharEnglish(2) = "cd"
+            strCharEnglish(3) = "ef"
+            strCharEnglish(4) = "gh"
+            strCharEnglish(5) = "ij"
+            strCharEnglish(6) = "kl"
+            strCharEnglish(7) = "mn"
+            strCharEnglish(8) = "op"
+            strCharEnglish(9) = "q"
+            strCharEnglish(10) = "r"
+            strCharEnglish(11) = "s"
+            strCharEnglish(12) = "t"
+            strCharEnglish(13) = "u"
+            strCharEnglish(14) = "v"
+            strCharEnglish(15) = "w"
+            strCharEnglish(16) = "x"
+            strCharEnglish(17) = "y"
+            strCharEnglish(18) = "z"
         Catch ex As Exception
             objEx.DoMyExceptionEvent("2:" & ex.Message)
         End Try

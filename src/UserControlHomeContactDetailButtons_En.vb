@@ -13,9 +13,8 @@ Public Class UserControlHomeContactDetailButtons_En
 
 
     ''' <summary>
-    ''' The button index matches the array index. The language is read at click time, but Load fills
-    ''' only the array for the language set then. Index 19 is never filled, and btnChar19 has no
-    ''' handler.
+    ''' The button index matches the array index. The language is read at click time; Load fills the
+    ''' arrays of both languages. Index 19 is never filled, and btnChar19 has no handler.
     ''' </summary>
     Private Sub btnChar0_Click(sender As Object, e As EventArgs) Handles btnChar0.Click
         If GlobalDeclarations.objGlobalCandidate.CAN_Language = Language.Arabic Then
@@ -308,51 +307,46 @@ Public Class UserControlHomeContactDetailButtons_En
     Private Sub UserControlHomeContactDetailButtons_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             LoadContacts(bolGetAllContact)
-            ' The choice between Arabic and English sets is made once here. A later language
-            ' change does not refill the other array.
-            If GlobalDeclarations.objGlobalCandidate.CAN_Language = Language.Arabic Then
-                strCharArbic(0) = "0123456789"
-                strCharArbic(1) = "اب"
-                strCharArbic(2) = "تث"
-                strCharArbic(3) = "جح"
-                strCharArbic(4) = "خد"
-                strCharArbic(5) = "ذر"
-                strCharArbic(6) = "زس"
-                strCharArbic(7) = "شص"
-                strCharArbic(8) = "ضط"
-                strCharArbic(9) = "ظغ"
-                strCharArbic(10) = "ع"
-                strCharArbic(11) = "ق"
-                strCharArbic(12) = "ف"
-                strCharArbic(13) = "ك"
-                strCharArbic(14) = "لم"
-                strCharArbic(15) = "ن"
-                strCharArbic(16) = "ه"
-                strCharArbic(17) = "و"
-                strCharArbic(18) = "ي"
+            ' Both sets are filled, so a language changed later still finds its set.
+            strCharArbic(0) = "0123456789"
+            strCharArbic(1) = "اب"
+            strCharArbic(2) = "تث"
+            strCharArbic(3) = "جح"
+            strCharArbic(4) = "خد"
+            strCharArbic(5) = "ذر"
+            strCharArbic(6) = "زس"
+            strCharArbic(7) = "شص"
+            strCharArbic(8) = "ضط"
+            strCharArbic(9) = "ظغ"
+            strCharArbic(10) = "ع"
+            strCharArbic(11) = "ق"
+            strCharArbic(12) = "ف"
+            strCharArbic(13) = "ك"
+            strCharArbic(14) = "لم"
+            strCharArbic(15) = "ن"
+            strCharArbic(16) = "ه"
+            strCharArbic(17) = "و"
+            strCharArbic(18) = "ي"
 
-            Else
-                strCharEnglish(0) = "0123456789"
-                strCharEnglish(1) = "ab"
-                strCharEnglish(2) = "cd"
-                strCharEnglish(3) = "ef"
-                strCharEnglish(4) = "gh"
-                strCharEnglish(5) = "ij"
-                strCharEnglish(6) = "kl"
-                strCharEnglish(7) = "m"
-                strCharEnglish(8) = "n"
-                strCharEnglish(9) = "op"
-                strCharEnglish(10) = "q"
-                strCharEnglish(11) = "r"
-                strCharEnglish(12) = "s"
-                strCharEnglish(13) = "t"
-                strCharEnglish(14) = "uv"
-                strCharEnglish(15) = "w"
-                strCharEnglish(16) = "x"
-                strCharEnglish(17) = "y"
-                strCharEnglish(18) = "z"
-
-            End If
+            strCharEnglish(0) = "0123456789"
+            strCharEnglish(1) = "ab"
+            strCharEnglish(2) = "cd"
+            strCharEnglish(3) = "ef"
+            strCharEnglish(4) = "gh"
+            strCharEnglish(5) = "ij"
+            strCharEnglish(6) = "kl"
+            strCharEnglish(7) = "m"
+            strCharEnglish(8) = "n"
+            strCharEnglish(9) = "op"
+            strCharEnglish(10) = "q"
+            strCharEnglish(11) = "r"
+            strCharEnglish(12) = "s"
+            strCharEnglish(13) = "t"
+            strCharEnglish(14) = "uv"
+            strCharEnglish(15) = "w"
+            strCharEnglish(16) = "x"
+            strCharEnglish(17) = "y"
+            strCharEnglish(18) = "z"
         Catch exx As Exception
             objEx.DoMyExceptionEvent("2:" + exx.Message)
         End Try

@@ -163,4 +163,16 @@ Public Class OutlookEnglishWindowTests
         Assert.AreEqual({"news@academy.example"}, tlpBar.Controls.Cast(Of Control).Select(Function(b) b.Text).ToArray())
     End Sub
 
+    <Test>
+    Public Sub ALetterButtonClickedAfterTheLanguageChangedMarksAContact()
+        ' All contacts, as at the program's start (a contacts folder chosen in another test clears the flag).
+        bolGetAllContact = True
+        objGlobalCandidate.CAN_Language = Language.Arabic
+        frmOutlook.kryptonNavigatorMain.SelectedPage = frmOutlook.kryptonNavigatorMain.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "kryptonPageContacts")
+        objGlobalCandidate.CAN_Language = Language.English
+        Dim ctlLetters As UserControlHomeContactDetailButtons_En = frmOutlook.pnlListViewMessages.Controls.OfType(Of UserControlHomeContactDetailButtons_En).Single
+        CType(GetType(UserControlHomeContactDetailButtons_En).GetProperty("btnChar1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(ctlLetters), Button).PerformClick()
+        Assert.AreEqual({"Saeed  Khatib"}, ContactCards(ctlLetters).Where(Function(c) c.lblHome_Contacts_Details_Info_Header.BackColor = Color.Orange).Select(Function(c) c.lblHome_Contacts_Details_Info_Header.Text).ToArray())
+    End Sub
+
 End Class
