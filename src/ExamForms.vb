@@ -127,7 +127,7 @@ Public Class ExamForms
             intNameLen = GetWindowText(lngTempCurrentWindow, strTempWindowText, conNAME_LENGTH)
             ' Blank captions and captions starting with a null character are skipped. Only the
             ' intNameLen characters actually copied are searched, not the padding.
-            If Len(Trim(strTempWindowText)) <> 0 And _
+            If Len(Trim(strTempWindowText)) <> 0 AndAlso _
                Asc(Trim(strTempWindowText)) <> 0 Then
                 'ignore the application windows that has empty captions
                 If InStr(Left(strTempWindowText, intNameLen), lpstrCaption) <> 0 Then
