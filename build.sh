@@ -10,9 +10,8 @@ export MONO_IOMAP=all
 X=""
 # -noreset: without it Xvfb resets when its first client leaves, and a window opened at that moment finds no display.
 [ -z "$DISPLAY" ] && X="xvfb-run -a -s -screen\ 0\ 1280x1024x24\ -noreset"
-# The host as Windows has it: the task manager's policy key in Mono's registry, and a printer (CUPS' PDF printer).
+# The host as Windows has it: a printer (CUPS' PDF printer).
 if [ -n "$1" ]; then
-  mkdir -p ~/.mono/registry/CurrentUser/software/microsoft/windows/currentversion/policies/system
   pgrep -x cupsd >/dev/null || cupsd
   lpstat -v PDF >/dev/null 2>&1 || { lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd; lpadmin -d PDF; }
 fi

@@ -23,16 +23,16 @@ Public Class Operations
     Public Shared Sub DisableTskMngr()
         On Error Resume Next
         Dim regkey As Microsoft.Win32.RegistryKey
-        regkey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey( _
-        "SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System", True)
+        regkey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey( _
+        "SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System")
 
         regkey.SetValue("DisableTaskMgr", 1)
     End Sub
     Public Shared Sub EnableTskMngr()
         On Error Resume Next
         Dim regkey As Microsoft.Win32.RegistryKey
-        regkey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey( _
-        "SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System", True)
+        regkey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey( _
+        "SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System")
 
         regkey.SetValue("DisableTaskMgr", 0)
     End Sub

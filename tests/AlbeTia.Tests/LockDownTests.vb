@@ -4,6 +4,8 @@ Public Class LockDownTests
 
     <Test>
     Public Sub TheTaskManagerIsLockedForTheExamAndGivenBack()
+        ' A user who has no policy key yet.
+        Registry.CurrentUser.DeleteSubKeyTree("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System", False)
         Operations.DisableTskMngr()
         Dim keyPolicies As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System")
         Assert.AreEqual(1, keyPolicies.GetValue("DisableTaskMgr"))
