@@ -255,6 +255,9 @@ Public Class TextCompressor
             'Close the streams.
             objMemoryStream.Close()
             objCryptoStream.Close()
+        Catch ex As CryptographicException
+            ' A wrong key or damaged text: no plain text comes back.
+            Return String.Empty
         Catch
 
         End Try

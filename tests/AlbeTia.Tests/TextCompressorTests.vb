@@ -8,7 +8,7 @@ Public Class TextCompressorTests
         Dim strHidden As String = objCompressor.CompressText("نص الامتحان - exam text", "key-1")
         Assert.AreNotEqual("نص الامتحان - exam text", strHidden)
         Assert.AreEqual("نص الامتحان - exam text", objCompressor.DecompressText(strHidden, "key-1"))
-        Assert.AreNotEqual("نص الامتحان - exam text", objCompressor.DecompressText(strHidden, "key-2"))
+        Assert.AreEqual("", objCompressor.DecompressText(strHidden, "key-2"))
     End Sub
 
     <Test>
