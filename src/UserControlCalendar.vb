@@ -150,9 +150,9 @@ Public Class UserControlCalendar
                         Exit Sub
                     Else
                         kryDGVCalendar.Focus()
-                        ' Kind 0 opens the appointment form and any other kind the meeting form,
-                        ' each in the user's language.
-                        If clickCellOperatorType = 0 Then
+                        ' An appointment opens the appointment form and any other kind the meeting
+                        ' form, each in the user's language.
+                        If clickCellOperatorType = OutlookDB.OperatorType.AppointmentOper Then
                             If objGlobalCandidate.CAN_Language = Language.Arabic Then
                                 Dim frm As New frmCreateNewAppointment(clickCellID)
                             Else

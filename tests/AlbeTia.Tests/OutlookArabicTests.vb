@@ -350,4 +350,16 @@ Public Class OutlookArabicTests
         Assert.AreEqual(FontFamily.GenericSansSerif.Name, ddlFont.Text)
     End Sub
 
+    <Test>
+    Public Sub AnAppointmentDoubleClickedInTheDayGridOpensInTheAppointmentForm()
+        OutlookDB.NewAppointment("Visit", "Library", Date.Today, Date.Today, "8:00 ص", "9:00 ص")
+        frmOutlook.kryptonNavigatorMain.SelectedPage = frmOutlook.kryptonNavigatorMain.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "kryptonPageCalendar")
+        ' In the day grid row 18 is labelled 8 AM and holds the appointment.
+        Dim grdDay As DataGridView = frmOutlook.pnlListViewMessages.Controls.OfType(Of UserControlCalendar).Single.kryDGVCalendar
+        grdDay.Rows(18).Cells(1).Selected = True
+        grdDay.GetType().GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grdDay, {New DataGridViewCellEventArgs(1, 18)})
+        Assert.AreEqual({"Visit"}, Application.OpenForms.OfType(Of frmCreateNewAppointment).Select(Function(f) f.txtSubject.Text).ToArray())
+        Assert.IsFalse(Application.OpenForms.OfType(Of frmCreateNewMeeting).Any, "no meeting form opens for it")
+    End Sub
+
 End Class
