@@ -156,6 +156,7 @@ Partial Public Class frmOutLookMainSimulator
                     myStream = saveFileDialog1.OpenFile()
                     If (myStream IsNot Nothing) Then
                         myStream.Close()
+                        My.Computer.FileSystem.WriteAllText(saveFileDialog1.FileName, "" & OutlookDB.GetOneMessage(msgId).Rows(0)("msgBody"), False)
                     End If
                 End If
             End If

@@ -362,4 +362,17 @@ Public Class OutlookArabicTests
         Assert.IsFalse(Application.OpenForms.OfType(Of frmCreateNewMeeting).Any, "no meeting form opens for it")
     End Sub
 
+    <Test>
+    Public Sub SaveAsWritesTheSelectedMessagesTextToTheChosenFile()
+        Dim strPath As String = IO.Path.Combine(IO.Path.GetTempPath(), "message_ar.txt")
+        IO.File.Delete(strPath)
+        SelectNode(OutlookFolders.Inbox)
+        frmOutlook.lstViewMessages.SelectedItems.Clear()
+        SelectMessage(34)
+        ShowFileTab(frmOutlook)
+        SaveAsWhenShown(strPath)
+        Click(frmOutlook, "btnSaveAs")
+        Assert.AreEqual(OutlookDB.GetOneMessage(34).Rows(0)("msgBody"), IO.File.ReadAllText(strPath))
+    End Sub
+
 End Class

@@ -32,6 +32,25 @@ Public Module ProgramHelper
         CType(frm.GetType().GetProperty(strButton, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), Button).PerformClick()
     End Sub
 
+    ''' <summary>Shows the File tab of the form's ribbon, where Save As is.</summary>
+    Public Sub ShowFileTab(ByVal frm As Form)
+        Dim navMenu As ComponentFactory.Krypton.Navigator.KryptonNavigator = frm.GetType().GetProperty("tabCtrlMainMenu", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)
+        navMenu.SelectedPage = navMenu.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "tabFile")
+    End Sub
+
+    ''' <summary>Once the Save As dialog (Mono's file dialog) shows, types strPath as the file name and presses Save.</summary>
+    Public Sub SaveAsWhenShown(ByVal strPath As String)
+        Dim tmrWait As New Timer With {.Interval = 50, .Enabled = True}
+        AddHandler tmrWait.Tick, Sub()
+                                     Dim frmDialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm")
+                                     If frmDialog Is Nothing Then Exit Sub
+                                     tmrWait.Dispose()
+                                     Dim dlgSave As FileDialog = frmDialog.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frmDialog)
+                                     CType(GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dlgSave), ComboBox).Text = strPath
+                                     CType(GetType(FileDialog).GetField("openSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dlgSave), Button).PerformClick()
+                                 End Sub
+    End Sub
+
     ''' <summary>Makes the SQLite file strPath anew from these scripts of src/DB (the exam databases' own scripts).</summary>
     Public Sub MakeDbFromScripts(ByVal strPath As String, ParamArray arrScripts() As String)
         IO.File.Delete(strPath)
