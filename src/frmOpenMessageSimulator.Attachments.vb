@@ -25,10 +25,11 @@ Partial Public Class frmOpenMessageSimulator
                 OutlookDB.PrintMsg(intCurrentMessageID)
                 Dim myStream As Stream
                 ' OpenFile creates or truncates the chosen file. It is closed at once so the
-                ' handle is not held.
+                ' handle is not held, and the message's text is then written to it.
                 myStream = objSaveFileDialog.OpenFile()
                 If (myStream IsNot Nothing) Then
                     myStream.Close()
+                    My.Computer.FileSystem.WriteAllText(objSaveFileDialog.FileName, "" & DTmsg.Rows(0)("msgBody"), False)
                 End If
             End If
         Catch ex As Exception

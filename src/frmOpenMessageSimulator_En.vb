@@ -433,11 +433,12 @@ Partial Public Class frmOpenMessageSimulator_En
                 ' PrintMsg runs only after the learner confirms a file name.
                 OutlookDB.PrintMsg(intCurrentMessageID)
 
-                ' OpenFile creates or truncates the chosen file. Nothing is written to it here.
+                ' OpenFile creates or truncates the chosen file; the message's text is written to it.
                 fs = saveFileDialog1.OpenFile()
 
                 If Not fs Is Nothing Then
                     fs.Close()
+                    My.Computer.FileSystem.WriteAllText(saveFileDialog1.FileName, "" & DTmsg.Rows(0)("msgBody"), False)
                 End If
             End If
 

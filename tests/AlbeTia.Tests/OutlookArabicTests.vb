@@ -375,4 +375,15 @@ Public Class OutlookArabicTests
         Assert.AreEqual(OutlookDB.GetOneMessage(34).Rows(0)("msgBody"), IO.File.ReadAllText(strPath))
     End Sub
 
+    <Test>
+    Public Sub SaveAsOfAnOpenedMessageWritesItsTextToTheChosenFile()
+        Dim strPath As String = IO.Path.Combine(IO.Path.GetTempPath(), "open_message_ar.txt")
+        IO.File.Delete(strPath)
+        Dim frmOpen As New frmOpenMessageSimulator(OutlookFolders.Inbox, 35)
+        ShowFileTab(frmOpen)
+        SaveAsWhenShown(strPath)
+        Click(frmOpen, "btnSaveAs")
+        Assert.AreEqual(OutlookDB.GetOneMessage(35).Rows(0)("msgBody"), IO.File.ReadAllText(strPath))
+    End Sub
+
 End Class

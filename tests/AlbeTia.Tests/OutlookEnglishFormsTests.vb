@@ -153,4 +153,16 @@ Public Class OutlookEnglishFormsTests
         frmContact.Close()
     End Sub
 
+    <Test>
+    Public Sub SaveAsOfAnOpenMessageWritesItsTextToTheChosenFile()
+        Dim strPath As String = IO.Path.Combine(IO.Path.GetTempPath(), "open_message_en.txt")
+        IO.File.Delete(strPath)
+        Dim frmOpen As New frmOpenMessageSimulator_En(OutlookFolders.Inbox, 34)
+        ShowFileTab(frmOpen)
+        SaveAsWhenShown(strPath)
+        Click(frmOpen, "btnSaveAs")
+        frmOpen.Close()
+        Assert.AreEqual("Please send us the C.V. of Mr. Saeed to complete the nomination file.", IO.File.ReadAllText(strPath))
+    End Sub
+
 End Class
