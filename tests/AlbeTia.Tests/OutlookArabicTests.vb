@@ -207,7 +207,7 @@ Public Class OutlookArabicTests
 
     <Test>
     Public Sub AMeetingIsSentAndAnAppointmentSavedFromTheCalendarButtons()
-        frmOutlook.kryptonNavigatorMain.SelectedPage = frmOutlook.kryptonNavigatorMain.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "kryptonPageCalendar")
+        ShowPage(frmOutlook.kryptonNavigatorMain, "kryptonPageCalendar")
         Click(frmOutlook, "btnNewMeeting")
         Dim frmMeeting As frmCreateNewMeeting = Application.OpenForms.OfType(Of frmCreateNewMeeting).Single
         frmMeeting.txtTo.Text = "asem@academy.example"
@@ -244,7 +244,7 @@ Public Class OutlookArabicTests
 
     <Test>
     Public Sub ATaskIsSavedWithItsStatusFromTheNewTaskButton()
-        frmOutlook.kryptonNavigatorMain.SelectedPage = frmOutlook.kryptonNavigatorMain.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "kryptonPageTasks")
+        ShowPage(frmOutlook.kryptonNavigatorMain, "kryptonPageTasks")
         Click(frmOutlook, "btnNewTask")
         Dim frmTask As frmCreateNewTasks = Application.OpenForms.OfType(Of frmCreateNewTasks).Single
         frmTask.txtSubject.Text = "Prepare slides"
@@ -302,14 +302,14 @@ Public Class OutlookArabicTests
 
     <Test>
     Public Sub TheContactsSearchBoxListsOnlyTheMatchingContact()
-        frmOutlook.kryptonNavigatorMain.SelectedPage = frmOutlook.kryptonNavigatorMain.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "kryptonPageContacts")
+        ShowPage(frmOutlook.kryptonNavigatorMain, "kryptonPageContacts")
         frmOutlook.txtSearch.Text = "النجار"
         Assert.AreEqual({"32"}, ContactCards().Select(Function(c) c.lblHome_Contacts_Details_Info6.Text).ToArray())
     End Sub
 
     <Test>
     Public Sub AContactIsDeletedOnceTheCandidateConfirms()
-        frmOutlook.kryptonNavigatorMain.SelectedPage = frmOutlook.kryptonNavigatorMain.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "kryptonPageContacts")
+        ShowPage(frmOutlook.kryptonNavigatorMain, "kryptonPageContacts")
         Dim lblName As Label = ContactCards().First(Function(c) c.lblHome_Contacts_Details_Info6.Text = "31").lblHome_Contacts_Details_Info_Header
         lblName.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lblName, {EventArgs.Empty})
         Click(frmOutlook, "btnHomeContactDelete")
@@ -325,7 +325,7 @@ Public Class OutlookArabicTests
         OutlookDB.InsertContactFolder("العمل", 1)
         Dim intWork As Integer = OutlookDB.getFolders().Rows.Cast(Of DataRow).Single(Function(r) r("fld_name") = "العمل")("fld_id")
         OutlookDB.ChangeContactFolder(33, intWork)
-        frmOutlook.kryptonNavigatorMain.SelectedPage = frmOutlook.kryptonNavigatorMain.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "kryptonPageContacts")
+        ShowPage(frmOutlook.kryptonNavigatorMain, "kryptonPageContacts")
         frmOutlook.trContactsFolders.SelectedNode = AllNodes(frmOutlook.trContactsFolders.Nodes).First(Function(n) n.Tag = intWork)
         Assert.AreEqual({"33"}, ContactCards().Select(Function(c) c.lblHome_Contacts_Details_Info6.Text).ToArray())
     End Sub
@@ -344,16 +344,13 @@ Public Class OutlookArabicTests
     <Test>
     Public Sub AnInstalledFontTypedInTheFontBoxIsTaken()
         Dim frmContact As frmCreateNewContactsSimulator = NewContact(0)
-        Dim ddlFont As Control = GetType(frmCreateNewContactsSimulator).GetProperty("ddlFont", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frmContact)
-        ddlFont.Text = FontFamily.GenericSansSerif.Name
-        ddlFont.GetType().GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ddlFont, {EventArgs.Empty})
-        Assert.AreEqual(FontFamily.GenericSansSerif.Name, ddlFont.Text)
+        Assert.AreEqual(FontFamily.GenericSansSerif.Name, LeaveFontBox(frmContact, FontFamily.GenericSansSerif.Name))
     End Sub
 
     <Test>
     Public Sub AnAppointmentDoubleClickedInTheDayGridOpensInTheAppointmentForm()
         OutlookDB.NewAppointment("Visit", "Library", Date.Today, Date.Today, "8:00 ص", "9:00 ص")
-        frmOutlook.kryptonNavigatorMain.SelectedPage = frmOutlook.kryptonNavigatorMain.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "kryptonPageCalendar")
+        ShowPage(frmOutlook.kryptonNavigatorMain, "kryptonPageCalendar")
         ' In the day grid row 18 is labelled 8 AM and holds the appointment.
         Dim grdDay As DataGridView = frmOutlook.pnlListViewMessages.Controls.OfType(Of UserControlCalendar).Single.kryDGVCalendar
         grdDay.Rows(18).Cells(1).Selected = True

@@ -146,10 +146,7 @@ Public Class OutlookEnglishFormsTests
         strEditCase = "New"
         Dim frmContact As New frmCreateNewContactsSimulator_En
         frmContact.Show()
-        Dim ddlFont As Control = GetType(frmCreateNewContactsSimulator_En).GetProperty("ddlFont", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frmContact)
-        ddlFont.Text = FontFamily.GenericSansSerif.Name
-        ddlFont.GetType().GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ddlFont, {EventArgs.Empty})
-        Assert.AreEqual(FontFamily.GenericSansSerif.Name, ddlFont.Text)
+        Assert.AreEqual(FontFamily.GenericSansSerif.Name, LeaveFontBox(frmContact, FontFamily.GenericSansSerif.Name))
         frmContact.Close()
     End Sub
 

@@ -127,7 +127,7 @@ Public Class OutlookEnglishWindowTests
 
     <Test>
     Public Sub AMeetingSentAtTenAMShowsInTheDayGrid()
-        frmOutlook.kryptonNavigatorMain.SelectedPage = frmOutlook.kryptonNavigatorMain.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "kryptonPageCalendar")
+        ShowPage(frmOutlook.kryptonNavigatorMain, "kryptonPageCalendar")
         Click(frmOutlook, "btnNewMeeting")
         Dim frmMeeting As frmCreateNewMeeting_En = Application.OpenForms.OfType(Of frmCreateNewMeeting_En).Single
         frmMeeting.txtTo.Text = "saeed@academy.example"
@@ -149,7 +149,7 @@ Public Class OutlookEnglishWindowTests
         OutlookDB.InsertContactFolder("Work", 1)
         Dim intWork As Integer = OutlookDB.getFolders().Rows.Cast(Of DataRow).Single(Function(r) r("fld_name") = "Work")("fld_id")
         OutlookDB.ChangeContactFolder(33, intWork)
-        frmOutlook.kryptonNavigatorMain.SelectedPage = frmOutlook.kryptonNavigatorMain.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "kryptonPageContacts")
+        ShowPage(frmOutlook.kryptonNavigatorMain, "kryptonPageContacts")
         frmOutlook.trContactsFolders.SelectedNode = FindNode(frmOutlook.trContactsFolders.Nodes, intWork)
         Assert.AreEqual({"33"}, ContactCards(frmOutlook.pnlListViewMessages).Select(Function(c) c.lblHome_Contacts_Details_Info6.Text).ToArray())
     End Sub
@@ -168,7 +168,7 @@ Public Class OutlookEnglishWindowTests
         ' All contacts, as at the program's start (a contacts folder chosen in another test clears the flag).
         bolGetAllContact = True
         objGlobalCandidate.CAN_Language = Language.Arabic
-        frmOutlook.kryptonNavigatorMain.SelectedPage = frmOutlook.kryptonNavigatorMain.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "kryptonPageContacts")
+        ShowPage(frmOutlook.kryptonNavigatorMain, "kryptonPageContacts")
         objGlobalCandidate.CAN_Language = Language.English
         Dim ctlLetters As UserControlHomeContactDetailButtons_En = frmOutlook.pnlListViewMessages.Controls.OfType(Of UserControlHomeContactDetailButtons_En).Single
         CType(GetType(UserControlHomeContactDetailButtons_En).GetProperty("btnChar1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(ctlLetters), Button).PerformClick()

@@ -34,9 +34,21 @@ Public Module ProgramHelper
 
     ''' <summary>Shows the File tab of the form's ribbon, where Save As is.</summary>
     Public Sub ShowFileTab(ByVal frm As Form)
-        Dim navMenu As ComponentFactory.Krypton.Navigator.KryptonNavigator = frm.GetType().GetProperty("tabCtrlMainMenu", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)
-        navMenu.SelectedPage = navMenu.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = "tabFile")
+        ShowPage(frm.GetType().GetProperty("tabCtrlMainMenu", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), "tabFile")
     End Sub
+
+    ''' <summary>Selects the navigator's page of this name.</summary>
+    Public Sub ShowPage(ByVal navPages As ComponentFactory.Krypton.Navigator.KryptonNavigator, ByVal strName As String)
+        navPages.SelectedPage = navPages.Pages.Cast(Of ComponentFactory.Krypton.Navigator.KryptonPage).First(Function(p) p.Name = strName)
+    End Sub
+
+    ''' <summary>Types strFont in the form's font box and leaves it; gives the box's text then.</summary>
+    Public Function LeaveFontBox(ByVal frm As Form, ByVal strFont As String) As String
+        Dim ddlFont As Control = frm.GetType().GetProperty("ddlFont", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)
+        ddlFont.Text = strFont
+        ddlFont.GetType().GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ddlFont, {EventArgs.Empty})
+        Return ddlFont.Text
+    End Function
 
     ''' <summary>Once the Save As dialog (Mono's file dialog) shows, types strPath as the file name and presses Save.</summary>
     Public Sub SaveAsWhenShown(ByVal strPath As String)
